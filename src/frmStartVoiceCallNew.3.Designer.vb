@@ -1,0 +1,56 @@
+Partial Class frmStartVoiceCallNew
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents cmdstop7 As System.Windows.Forms.Button
+    Public WithEvents cmdstart7 As System.Windows.Forms.Button
+    Public WithEvents cmdstop3 As System.Windows.Forms.Button
+    Public WithEvents cmdstart3 As System.Windows.Forms.Button
+    Public WithEvents cmdstop8 As System.Windows.Forms.Button
+    Public WithEvents cmdstart8 As System.Windows.Forms.Button
+    Public WithEvents cmdstop2 As System.Windows.Forms.Button
+    Public WithEvents cmdstart2 As System.Windows.Forms.Button
+    Public WithEvents cmdstop11 As System.Windows.Forms.Button
+    Public WithEvents cmdstart11 As System.Windows.Forms.Button
+    Public WithEvents cmdstop15 As System.Windows.Forms.Button
+    Public WithEvents cmdstart15 As System.Windows.Forms.Button
+    Public WithEvents cmdstop14 As System.Windows.Forms.Button
+    Public WithEvents cmdstart14 As System.Windows.Forms.Button
+    Public WithEvents cmdstop16 As System.Windows.Forms.Button
+    Public WithEvents cmdstart16 As System.Windows.Forms.Button
+    Public WithEvents cmdstop20 As System.Windows.Forms.Button
+    Public WithEvents cmdstart20 As System.Windows.Forms.Button
+    Public WithEvents cmdstop19 As System.Windows.Forms.Button
+    Public WithEvents cmdstart19 As System.Windows.Forms.Button
+    Public WithEvents cmdstop17 As System.Windows.Forms.Button
+    Public WithEvents cmdstart17 As System.Windows.Forms.Button
+    Public WithEvents cmdstop13 As System.Windows.Forms.Button
+    Public WithEvents cmdstart13 As System.Windows.Forms.Button
+    Public WithEvents cmdstop18 As System.Windows.Forms.Button
+    Public WithEvents cmdstart18 As System.Windows.Forms.Button
+    Public WithEvents cmdstop12 As System.Windows.Forms.Button
+    Public WithEvents cmdstart12 As System.Windows.Forms.Button
+    Public WithEvents cmdstop21 As System.Windows.Forms.Button
+    Public WithEvents cmdstart21 As System.Windows.Forms.Button
+    Public WithEvents cmdstop25 As System.Windows.Forms.Button
+    Public WithEvents cmdstart25 As System.Windows.Forms.Button
+    Public WithEvents cmdstop24 As System.Windows.Forms.Button
+    Public WithEvents cmdstart24 As System.Windows.Forms.Button
+    Public WithEvents cmdstop26 As System.Windows.Forms.Button
+    Public WithEvents cmdstart26 As System.Windows.Forms.Button
+    Public WithEvents cmdstop30 As System.Windows.Forms.Button
+    Public WithEvents cmdstart30 As System.Windows.Forms.Button
+    Public WithEvents cmdstop27 As System.Windows.Forms.Button
+    Public WithEvents cmdstart27 As System.Windows.Forms.Button
+    Public WithEvents cmdstop23 As System.Windows.Forms.Button
+    Public WithEvents cmdstart23 As System.Windows.Forms.Button
+    Public WithEvents cmdstop28 As System.Windows.Forms.Button
+    Public WithEvents cmdstart28 As System.Windows.Forms.Button
+    Public WithEvents cmdstop22 As System.Windows.Forms.Button
+    Public WithEvents cmdstart22 As System.Windows.Forms.Button
+    Public WithEvents cmdstop29 As System.Windows.Forms.Button
+    Public WithEvents cmdstart29 As System.Windows.Forms.Button
+    Public WithEvents cmdstop31 As System.Windows.Forms.Button
+    Public WithEvents cmdstart31 As System.Windows.Forms.Button
+    Public WithEvents cmdstop32 As System.Windows.Forms.Button
+    Public WithEvents cmdstart32 As System.Windows.Forms.Button
+End Class
