@@ -289,6 +289,78 @@ Public Class MDIParent
         objSchThr = Nothing
     End Sub
 
+    ''' <summary>
+    ''' Mirror of StopSchedule: only the Stop items are left enabled, and objSchThr moves each due
+    ''' UnProcessed schedule row into the outbox until scheduleflag is set.
+    ''' </summary>
+    Public Sub StartSchedule()
+        StatusStrip.Items(1).Text = "Schedule Started....."
+        scheduleflag = False
+        startschtool.Enabled = False
+        mnustartsch.Enabled = False
+        stopschtool.Enabled = True
+        mnustopsch.Enabled = True
+        objSchThr = New System.Threading.Thread(AddressOf RunSchedule)
+        objSchThr.IsBackground = True
+        objSchThr.Start()
+    End Sub
+
+    ''' <summary>
+    ''' The scheduler thread. A row is due once its date and time have come; Pause rows wait. It
+    ''' ends when scheduleflag is set or another Start has replaced it.
+    ''' </summary>
+    Private Sub RunSchedule()
+        Dim me_thread As System.Threading.Thread = System.Threading.Thread.CurrentThread
+        While scheduleflag = False And objSchThr Is me_thread
+            Try
+                Using cn As New OleDb.OleDbConnection(con.ConnectionString)
+                    cn.Open()
+                    Dim due As New List(Of Object())
+                    Dim rd As OleDb.OleDbDataReader = New OleDb.OleDbCommand("select autono,mobileno,audiopath,channel,priority,scheduledate,scheduletime from schedule where status='UnProcessed' order by autono", cn).ExecuteReader
+                    While rd.Read
+                        If CDate(rd("scheduledate")).Date.Add(CDate(rd("scheduletime")).TimeOfDay) <= Now Then
+                            due.Add(New Object() {rd(0), rd(1), rd(2), rd(3), rd(4)})
+                        End If
+                    End While
+                    rd.Close()
+                    For Each row In due
+                        CreateOutBoxEntry(FindNextNo("outbox"), row(1), row(2), row(3), row(4), 0)
+                        Dim upd As New OleDb.OleDbCommand("update schedule set status='Processed' where autono=?", cn)
+                        upd.Parameters.AddWithValue("@autono", row(0))
+                        upd.ExecuteNonQuery()
+                    Next
+                End Using
+            Catch ex As Exception
+            End Try
+            System.Threading.Thread.Sleep(1000)
+        End While
+    End Sub
+
+    ''' <summary>
+    ''' The Inbox, Outbox, Success and Fail buttons show their row counts, as Groups and Contacts
+    ''' do, and the "Today :" labels beside them today's counts.
+    ''' </summary>
+    Public Sub RefreshCaption()
+        Try
+            CountCaption(cmdinbox, "Inbox", lblin, "inbox", "createddttm")
+            CountCaption(cmdoutbox, "Outbox", lblout, "outbox", "createddttm")
+            CountCaption(cmdsent, "Success", lblsuc, "success", "calldttm")
+            CountCaption(cmdfailure, "Fail", lblfail, "fail", "calldttm")
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub CountCaption(ByVal button As Button, ByVal name As String, ByVal today As Label, ByVal table As String, ByVal dated As String)
+        Dim ch As Integer = New OleDb.OleDbCommand("select count(*) from " & table, con).ExecuteScalar
+        If ch <> 0 Then
+            button.Text = name & " (" & ch & ")"
+        Else
+            button.Text = name
+        End If
+        ch = New OleDb.OleDbCommand("select count(*) from " & table & " where Format (" & dated & ", 'Short Date') ='" & Now.Date & "'", con).ExecuteScalar
+        today.Text = "Today : " & ch
+    End Sub
+
     Private Sub mnuexit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuexit.Click
         flag = True
         CloseApplication()
@@ -494,13 +566,13 @@ Public Class MDIParent
                 ObjDirOutbox.Show()
                 ObjDirOutbox.BringToFront()
             Else
-                ObjDirOutbox = New frmOutboxDirectory
+                ObjDirOutbox = New frmForwardFromDir
                 ObjDirOutbox.MdiParent = Me
                 ObjDirOutbox.Show()
 
             End If
         Else
-            ObjDirOutbox = New frmOutboxDirectory
+            ObjDirOutbox = New frmForwardFromDir
             ObjDirOutbox.MdiParent = Me
             ObjDirOutbox.Show()
 

@@ -181,9 +181,9 @@ Public Class frmSchedule
 
     Private Sub pausetool_Click(sender As Object, e As EventArgs) Handles pausetool.Click
         For Each li In lsvschedule.CheckedItems
-            mobile = li.SubItems(1).Text
-            strdt = li.SubItems(3).Text
-            strtime = li.SubItems(4).Text
+            mobile = li.SubItems(2).Text
+            strdt = li.SubItems(6).Text
+            strtime = li.SubItems(7).Text
             com1 = New OleDbCommand("select status from schedule where mobileno=? and scheduledate like ? and scheduletime like ? ", con)
             com1.Parameters.AddWithValue("@mobileno", mobile)
             com1.Parameters.Add("@scheduledate", OleDbType.Date).Value = CDate(strdt)
@@ -192,7 +192,7 @@ Public Class frmSchedule
             dr1.Read()
             ' Only UnProcessed calls are paused. Any other status is left alone.
             If dr1("status") = "UnProcessed" Then
-                com = New OleDbCommand("update schedulesms set status='Pause' where mobileno=? and scheduledate like ? and scheduletime like ? ", con)
+                com = New OleDbCommand("update schedule set status='Pause' where mobileno=? and scheduledate like ? and scheduletime like ? ", con)
                 com.Parameters.AddWithValue("@mobileno", mobile)
                 com.Parameters.Add("@scheduledate", OleDbType.Date).Value = CDate(strdt)
                 com.Parameters.Add("@scheduletime", OleDbType.Date).Value = CDate(strtime)
@@ -207,10 +207,10 @@ Public Class frmSchedule
 
     Private Sub resumetool_Click(sender As Object, e As EventArgs) Handles resumetool.Click
         For Each li In lsvschedule.CheckedItems
-            mobile = li.SubItems(1).Text
-            strdt = li.SubItems(3).Text
-            strtime = li.SubItems(4).Text
-            com1 = New OleDbCommand("select status from schedulesms where mobileno=? and scheduledate like ? and scheduletime like ? ", con)
+            mobile = li.SubItems(2).Text
+            strdt = li.SubItems(6).Text
+            strtime = li.SubItems(7).Text
+            com1 = New OleDbCommand("select status from schedule where mobileno=? and scheduledate like ? and scheduletime like ? ", con)
             com1.Parameters.AddWithValue("@mobileno", mobile)
             com1.Parameters.Add("@scheduledate", OleDbType.Date).Value = CDate(strdt)
             com1.Parameters.Add("@scheduletime", OleDbType.Date).Value = CDate(strtime)
@@ -218,7 +218,7 @@ Public Class frmSchedule
             dr1.Read()
             ' Only paused calls go back to UnProcessed.
             If dr1("status") = "Pause" Then
-                com = New OleDbCommand("update schedulesms set status='UnProcessed' where mobileno=? and scheduledate like ? and scheduletime like ? ", con)
+                com = New OleDbCommand("update schedule set status='UnProcessed' where mobileno=? and scheduledate like ? and scheduletime like ? ", con)
                 com.Parameters.AddWithValue("@mobileno", mobile)
                 com.Parameters.Add("@scheduledate", OleDbType.Date).Value = CDate(strdt)
                 com.Parameters.Add("@scheduletime", OleDbType.Date).Value = CDate(strtime)
@@ -270,7 +270,7 @@ Public Class frmSchedule
         sw = New StreamWriter(filename)
         ' The header order must match the select order below.
         sw.WriteLine("Mobile No,AudioPath,Channel,Priority,Schedule Date,Schedule Time,Status")
-        com = New OleDbCommand("select MobileNo,AudioPath,Channel,Priority,ScheduleDate,ScheduleTime,Status from Schedulesms order by autono", con)
+        com = New OleDbCommand("select MobileNo,AudioPath,Channel,Priority,ScheduleDate,ScheduleTime,Status from schedule order by autono", con)
         dr = com.ExecuteReader
         While dr.Read
 
@@ -315,7 +315,7 @@ Public Class frmSchedule
         f.CopyTo(filename, True)
         objBook = ObjExcel.Workbooks.Open(filename)
         objsheet = objBook.ActiveSheet
-        com = New OleDbCommand("select MobileNo,AudioPath,Channel,Priority,ScheduleDate,ScheduleTime,Status from Schedulesms order by autono", con)
+        com = New OleDbCommand("select MobileNo,AudioPath,Channel,Priority,ScheduleDate,ScheduleTime,Status from schedule order by autono", con)
         dr = com.ExecuteReader
         ' Data starts on row 2. Row 1 stays as the template has it.
         k = 2

@@ -1,7 +1,7 @@
 Partial Public Class frmStartVoiceCallNew
     Inherits Form
 
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Try
 
             If Me.cmdstart1.Enabled = False Then
