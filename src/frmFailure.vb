@@ -63,7 +63,8 @@ Public Class frmFailure
         Else
             totpg = CInt(Math.Truncate(totrow / FailCount))
         End If
-        ReadFolder()
+        ' Mono activates an MDI child before its Load has set the query; Load reads the list then.
+        If query <> "" Then ReadFolder()
     End Sub
     Private Sub frmFailure_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.Width = ScreenW
@@ -508,8 +509,8 @@ Public Class frmFailure
         If Panel1.Visible = True Then
             Exit Sub
         End If
-        Me.dtpfrom.Text = Now
-        Me.dtpto.Text = Now
+        Me.dtpfrom.Value = Now
+        Me.dtpto.Value = Now
         Me.txtdtfrom.Clear()
         Me.txtdtto.Clear()
         Me.txtmobile.Clear()
@@ -644,8 +645,8 @@ Public Class frmFailure
         Panel1.Hide()
     End Sub
     Private Sub cmdreset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdreset.Click
-        Me.dtpfrom.Text = Now
-        Me.dtpto.Text = Now
+        Me.dtpfrom.Value = Now
+        Me.dtpto.Value = Now
         Me.txtdtfrom.Clear()
         Me.txtdtto.Clear()
 

@@ -45,7 +45,8 @@ Public Class frmInbox
         ' form regains focus, and the page resets to 1.
         FillChannel()
         FillReason()
-        ReadFolder()
+        ' Mono activates an MDI child before its Load has set the query; Load reads the list then.
+        If query <> "" Then ReadFolder()
     End Sub
 
     Private Sub FillChannel()
@@ -391,7 +392,7 @@ Public Class frmInbox
 
     Private Sub serachtool_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles serachtool.Click
         If Panel1.Visible = False Then
-            dtpfrom.Text = Now : dtpto.Text = Now
+            dtpfrom.Value = Now : dtpto.Value = Now
             txtdtfrom.Clear() : txtdtto.Clear()
             txtmobile.Clear() : cmbchannel.Text = "" : cmbreason.Text = ""
             txtdtfrom.Focus()
@@ -411,7 +412,7 @@ Public Class frmInbox
     End Sub
 
     Private Sub cmdreset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdreset.Click
-        dtpfrom.Text = Now : dtpto.Text = Now
+        dtpfrom.Value = Now : dtpto.Value = Now
         txtdtfrom.Clear() : txtdtto.Clear()
         txtmobile.Clear() : cmbchannel.Text = "" : cmbreason.Text = ""
         txtdtfrom.Focus()

@@ -36,7 +36,8 @@ Public Class frmOutbox
         End If
         FillChannel()
         FillAudioPath()
-        ReadFolder()
+        ' Mono activates an MDI child before its Load has set the query; Load reads the list then.
+        If query <> "" Then ReadFolder()
     End Sub
 
     Private Sub FillChannel()
@@ -475,8 +476,8 @@ Public Class frmOutbox
     End Sub
 
     Private Sub cmdreset_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdreset.Click
-        dtpfrom.Text = Now
-        dtpto.Text = Now
+        dtpfrom.Value = Now
+        dtpto.Value = Now
         txtdtfrom.Clear()
         txtdtto.Clear()
         txtmobile.Clear()
@@ -651,8 +652,8 @@ Public Class frmOutbox
     Private Sub serachtool_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles serachtool.Click
         ' An open panel keeps its entries. Fields are reset only when it is shown again.
         If Panel1.Visible = False Then
-            dtpfrom.Text = Now
-            dtpto.Text = Now
+            dtpfrom.Value = Now
+            dtpto.Value = Now
             txtdtfrom.Clear()
             txtdtto.Clear()
             txtmobile.Clear()

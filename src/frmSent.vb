@@ -47,7 +47,8 @@ Public Class frmSent
         Else
             totpg = CInt(System.Math.Truncate(totrow / SentCount))
         End If
-        ReadFolder()
+        ' Mono activates an MDI child before its Load has set the query; Load reads the list then.
+        If query <> "" Then ReadFolder()
     End Sub
 
     Private Sub frmSent_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -515,8 +516,8 @@ Public Class frmSent
         ' Fields are reset only when the panel is hidden, so reopening it while shown keeps the
         ' entries.
         If Panel1.Visible = False Then
-            dtpfrom.Text = Now
-            dtpto.Text = Now
+            dtpfrom.Value = Now
+            dtpto.Value = Now
             txtdtfrom.Clear()
             txtdtto.Clear()
             txtmobile.Clear()
@@ -555,8 +556,8 @@ Public Class frmSent
     End Sub
 
     Private Sub cmdreset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdreset.Click
-        dtpfrom.Text = Now
-        dtpto.Text = Now
+        dtpfrom.Value = Now
+        dtpto.Value = Now
         txtdtfrom.Clear()
         txtdtto.Clear()
         txtmobile.Clear()

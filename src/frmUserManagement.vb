@@ -25,7 +25,7 @@ Public Class frmUserManagement
         EnableButton()
         Panel5.Enabled = False
         txtvalidity.Text = DateTimePicker1.Text
-        DateTimePicker1.Text = Now
+        DateTimePicker1.Value = Now
         FillList()
         FillProfile()
     End Sub
@@ -105,7 +105,7 @@ Public Class frmUserManagement
 
                         Panel5.Enabled = False
                         txtvalidity.Text = DateTimePicker1.Text
-                        DateTimePicker1.Text = Now
+                        DateTimePicker1.Value = Now
                         FillList()
                     End If
                 Else
@@ -130,7 +130,7 @@ Public Class frmUserManagement
 
                     Panel5.Enabled = False
                     txtvalidity.Text = DateTimePicker1.Text
-                    DateTimePicker1.Text = Now
+                    DateTimePicker1.Value = Now
                     FillList()
                 End If
                 dr22.Close()
@@ -156,7 +156,7 @@ Public Class frmUserManagement
 
                 Panel5.Enabled = False
                 txtvalidity.Text = DateTimePicker1.Text
-                DateTimePicker1.Text = Now
+                DateTimePicker1.Value = Now
                 FillList()
             End If
         Catch ex As Exception
@@ -465,7 +465,7 @@ Public Class frmUserManagement
         EnableButton()
         Panel5.Enabled = False
         txtvalidity.Text = DateTimePicker1.Text
-        DateTimePicker1.Text = Now
+        DateTimePicker1.Value = Now
         FillList()
     End Sub
     Private Sub cmdreset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdreset.Click

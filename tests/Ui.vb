@@ -10,12 +10,15 @@ Public Module Ui
     Public Sub Run(ByVal body As Action)
         Dim failure As Exception = Nothing
         Dim thread As New Thread(Sub()
+                                     Dim boxes As New System.Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
+                                     AddHandler boxes.Tick, AddressOf AnswerBoxes
                                      Try
                                          NewDatabase()
                                          body()
                                      Catch ex As Exception
                                          failure = ex
                                      Finally
+                                         boxes.Dispose()
                                          CleanUp()
                                      End Try
                                  End Sub)
@@ -26,6 +29,22 @@ Public Module Ui
     End Sub
 
     Public Folder As String
+
+    ''' <summary>The button that message boxes are answered with.</summary>
+    Public Answer As String
+    ''' <summary>The texts of the message boxes shown so far, each as "caption: text".</summary>
+    Public Boxes As New List(Of String)
+
+    ''' <summary>Mono's message box is a form: read it and press the answer's button.</summary>
+    Private Sub AnswerBoxes(ByVal sender As Object, ByVal e As EventArgs)
+        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+            Dim text = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
+            Boxes.Add(box.Text & ": " & text)
+            Dim buttons = box.Controls.OfType(Of Button)()
+            Dim chosen = If(buttons.FirstOrDefault(Function(b) b.Text.Replace("&", "") = Answer), buttons.First())
+            chosen.PerformClick()
+        Next
+    End Sub
 
     ''' <summary>The test's output folder, which holds what the program's folder holds.</summary>
     Public ReadOnly Home As String = AppDomain.CurrentDomain.BaseDirectory
@@ -42,6 +61,8 @@ Public Module Ui
         con = Activator.CreateInstance(con.GetType(), "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Folder & "\VoiceCall.mdb")
         con.Open()
         FTry = 0 : FPrior = 0
+        Answer = "No"
+        Boxes.Clear()
     End Sub
 
     Private Sub CleanUp()
