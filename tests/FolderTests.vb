@@ -1,0 +1,83 @@
+''' <summary>Inbox, Outbox, Success and Fail through their screens' own Jet queries.</summary>
+Public Class FolderTests
+    Private Function Find(Of T As Class)(ByVal form As Form, ByVal name As String) As T
+        Dim control = form.Controls.Find(name, True).FirstOrDefault()
+        If control IsNot Nothing Then Return TryCast(control, T)
+        Return TryCast(form.Controls.OfType(Of ToolStrip)().SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Name = name), T)
+    End Function
+
+    Private Sub Click(ByVal form As Form, ByVal name As String)
+        Dim button = Find(Of Object)(form, name)
+        button.PerformClick()
+        Pump(0.2)
+    End Sub
+
+    ''' <summary>
+    ''' 1500 rows of today (mobile 90001 to 91500, Channel1 and Channel2) and one of ten days ago
+    ''' (5550000 on Channel7): today's first page, the four paging buttons, then a search by date
+    ''' range, by mobile number and by channel.
+    ''' </summary>
+    Private Sub CheckFolder(ByVal tool As Func(Of MDIParent, ToolStripItem), ByVal list As String, ByVal row As Func(Of Integer, String, String, String, String))
+        Execute("begin")
+        For i As Integer = 1 To 1500
+            Execute(row(i, "9" & Format(i, "0000"), "Channel" & (1 + i Mod 2), Format(Today.AddHours(1), "M/d/yyyy HH:mm:ss")))
+        Next
+        Execute(row(1501, "5550000", "Channel7", Format(Today.AddDays(-10).AddHours(9), "M/d/yyyy HH:mm:ss")))
+        Execute("commit")
+        Dim main = StartProgram()
+        tool(main).PerformClick()
+        Pump(0.5)
+        Dim form = main.MdiChildren.First(Function(f) f.Controls.Find(list, True).Any())
+        Dim lsv = Find(Of ListView)(form, list)
+        Dim first = Function() lsv.Items(0).SubItems(2).Text
+        Assert.Equal(1000, lsv.Items.Count)
+        Click(form, "cmdlast")
+        Assert.Equal(500, lsv.Items.Count)
+        Assert.Equal("91001", first())
+        Click(form, "cmdprevious")
+        Assert.Equal(1000, lsv.Items.Count)
+        Assert.Equal("90001", first())
+        Click(form, "cmdnext")
+        Assert.Equal("91001", first())
+        Click(form, "cmdfirst")
+        Assert.Equal("90001", first())
+
+        Click(form, "serachtool")
+        Dim day = Today.AddDays(-10).ToShortDateString
+        Find(Of TextBox)(form, "txtdtfrom").Text = day
+        Find(Of TextBox)(form, "txtdtto").Text = day
+        Click(form, "cmdsearch")
+        Assert.Equal(1, lsv.Items.Count)
+        Assert.Equal("5550000", first())
+        Click(form, "serachtool")
+        Find(Of TextBox)(form, "txtmobile").Text = "1499"
+        Click(form, "cmdsearch")
+        Assert.Equal(1, lsv.Items.Count)
+        Assert.Equal("91499", first())
+        Click(form, "serachtool")
+        Find(Of ComboBox)(form, "cmbchannel").Text = "Channel7"
+        Click(form, "cmdsearch")
+        Assert.Equal(1, lsv.Items.Count)
+        Assert.Equal("", String.Join(" | ", Boxes))
+    End Sub
+
+    <Fact>
+    Public Sub InboxShowsSearchesAndPages()
+        Ui.Run(Sub() CheckFolder(Function(m) m.inboxtool, "lsvinbox", Function(i, mobile, channel, time) String.Format("insert into inbox values({0},'{1}','a.wav','{2}',#{3}#,5,'Complete','Answered','',  'In','')", i, mobile, channel, time)))
+    End Sub
+
+    <Fact>
+    Public Sub OutboxShowsSearchesAndPages()
+        Ui.Run(Sub() CheckFolder(Function(m) m.outboxtool, "lsvoutbox", Function(i, mobile, channel, time) String.Format("insert into outbox values({0},'{1}','a.wav','{2}',#{3}#,1,'Pending','{0}',0)", i, mobile, channel, time)))
+    End Sub
+
+    <Fact>
+    Public Sub SuccessShowsSearchesAndPages()
+        Ui.Run(Sub() CheckFolder(Function(m) m.senttool, "lsvsend", Function(i, mobile, channel, time) String.Format("insert into success values({0},'{1}','a.wav','{2}','{2}',#{3}#,1,#{3}#,1,5,'Complete','Answered','','{0}','')", i, mobile, channel, time)))
+    End Sub
+
+    <Fact>
+    Public Sub FailShowsSearchesAndPages()
+        Ui.Run(Sub() CheckFolder(Function(m) m.failuretool, "lsvfailure", Function(i, mobile, channel, time) String.Format("insert into fail values({0},'{1}','a.wav','{2}','{2}',#{3}#,1,#{3}#,0,'Busy','','Busy','{0}',0)", i, mobile, channel, time)))
+    End Sub
+End Class
