@@ -1,0 +1,88 @@
+''' <summary>User Management and Settings through their screens.</summary>
+Public Class SettingsTests
+    <Fact>
+    Public Sub UserManagementSavesEditsSearchesAndDeletes()
+        Ui.Run(Sub()
+                   Dim main = StartProgram()
+                   main.mnuuser.PerformClick()
+                   Pump(0.3)
+                   Dim users = ObjUserMgt
+                   users.addtool1.PerformClick()
+                   users.txtuname.Text = "Alice"
+                   users.txtpword.Text = "secret"
+                   users.txtvalidity.Text = Today.AddDays(5).ToShortDateString
+                   users.txtcredit.Text = "10"
+                   users.cmbpriority.Text = "1"
+                   users.cmbChannel.Text = "Any"
+                   users.savetool1.PerformClick()
+                   Pump(0.3)
+                   Assert.Equal(Today.AddDays(5), CDate(Scalar("select validity from usermanagement where username='Alice'")))
+
+                   users.lsvsearch.Items(0).Checked = True
+                   users.edittool1.PerformClick()
+                   users.txtcredit.Text = "20"
+                   users.savetool1.PerformClick()
+                   Pump(0.3)
+                   Assert.Equal(20, CInt(Scalar("select credit from usermanagement where username='Alice'")))
+
+                   users.SearchTool1.PerformClick()
+                   users.txtsearchname.Text = "ALI"
+                   users.cmdsearch.PerformClick()
+                   Pump(0.3)
+                   Assert.Equal(1, users.lsvsearch.Items.Count)
+                   users.SearchTool1.PerformClick()
+                   users.txtFromDate.Text = Today.AddDays(4).ToShortDateString
+                   users.txtToDate.Text = Today.AddDays(6).ToShortDateString
+                   users.cmdsearch.PerformClick()
+                   Pump(0.3)
+                   Assert.Equal(1, users.lsvsearch.Items.Count)
+                   users.SearchTool1.PerformClick()
+                   users.txtFromDate.Text = Today.AddDays(6).ToShortDateString
+                   users.txtToDate.Text = Today.AddDays(9).ToShortDateString
+                   users.cmdsearch.PerformClick()
+                   Pump(0.3)
+                   Assert.Equal(0, users.lsvsearch.Items.Count)
+
+                   users.SearchTool1.PerformClick()
+                   users.cmdcancel.PerformClick()
+                   users.lsvsearch.Items(0).Checked = True
+                   Answer = "Yes"
+                   users.deletetool1.PerformClick()
+                   Pump(0.3)
+                   Assert.Equal(0, CInt(Scalar("select count(*) from usermanagement")))
+                   Assert.DoesNotContain(Boxes, Function(b) b.StartsWith("Error"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SettingsAddsEditsAndDeletesButKeepsDefault()
+        Ui.Run(Sub()
+                   Dim main = StartProgram()
+                   main.mnusetting1.PerformClick()
+                   Pump(0.3)
+                   Dim settings = ObjSetting1
+                   settings.addtool1.PerformClick()
+                   settings.cmbchannel.Text = "Channel3"
+                   settings.txtdelayd.Text = "2"
+                   settings.cmbtyped.Text = "Before"
+                   settings.savetool1.PerformClick()
+                   Pump(0.3)
+                   Assert.Equal(2, CInt(Scalar("select dialdelay from settings where channel='Channel3'")))
+
+                   settings.lsvsetting.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(1).Text = "Channel3").Checked = True
+                   settings.edittool1.PerformClick()
+                   settings.txtdelayd.Text = "4"
+                   settings.savetool1.PerformClick()
+                   Pump(0.3)
+                   Assert.Equal(4, CInt(Scalar("select dialdelay from settings where channel='Channel3'")))
+
+                   settings.chkall.Checked = True
+                   Answer = "Yes"
+                   settings.deletetool1.PerformClick()
+                   Pump(0.3)
+                   Assert.Equal(0, CInt(Scalar("select count(*) from settings where channel='Channel3'")))
+                   Assert.Equal(1, CInt(Scalar("select count(*) from settings where channel='Default'")))
+                   Assert.Contains("Default Entry: Cannot Delete Default Entry.", Boxes)
+               End Sub)
+    End Sub
+End Class
