@@ -79,6 +79,54 @@ Public Class frmForwardFromDir
 
     End Sub
 
+    ''' <summary>
+    ''' Mirror of cmdstop_Click: objFOutbox reads the saved folder until fOutFlag is set.
+    ''' </summary>
+    Private Sub cmdstart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdstart.Click
+        fOutFlag = False
+        cmdstart.Enabled = False
+        cmdstop.Enabled = True
+        objFOutbox = New System.Threading.Thread(AddressOf ReadFolder)
+        objFOutbox.IsBackground = True
+        objFOutbox.Start()
+    End Sub
+
+    ''' <summary>The list files already read, so that each is read once.</summary>
+    Dim done As New List(Of String)
+
+    ''' <summary>
+    ''' Each list file in the saved folder becomes outbox entries: one number a line, or
+    ''' "number,audio file" with the file in the saved audio folder. The saved profile gives the
+    ''' audio of plain lines, the channel and the priority.
+    ''' </summary>
+    Private Sub ReadFolder()
+        Dim me_thread As System.Threading.Thread = System.Threading.Thread.CurrentThread
+        While fOutFlag = False And objFOutbox Is me_thread
+            Try
+                Using cn As New OleDbConnection(con.ConnectionString)
+                    cn.Open()
+                    Dim rd As OleDbDataReader = New OleDbCommand("select f.folderpath, f.audiopath, p.audiopath, p.channel, p.priority from forwardoutbox f, voiceprofile p where p.vprofilename = f.voiceprofile", cn).ExecuteReader
+                    If rd.Read Then
+                        Dim folder As String = rd(0), audiofolder As String = rd(1), audio As String = rd(2), channel As String = rd(3), priority As Integer = rd(4)
+                        rd.Close()
+                        For Each file In Directory.GetFiles(folder)
+                            If done.Contains(file) Then Continue For
+                            done.Add(file)
+                            For Each line In System.IO.File.ReadAllLines(file)
+                                Dim part() As String = line.Split(","c)
+                                If part(0).Trim = "" Then Continue For
+                                CreateOutBoxEntry(FindNextNo("outbox"), part(0).Trim, If(part.Length > 1, Path.Combine(audiofolder, part(1).Trim), audio), channel, priority, 0)
+                            Next
+                        Next
+                    End If
+                    rd.Close()
+                End Using
+            Catch ex As Exception
+            End Try
+            System.Threading.Thread.Sleep(1000)
+        End While
+    End Sub
+
     Private Sub cmdstop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdstop.Click
         ' Start and Stop are swapped so only Start stays active once the forwarder is stopped.
         fOutFlag = True

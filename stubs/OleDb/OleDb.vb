@@ -36,11 +36,10 @@ Namespace Global.System.Data.OleDb
         Public Sub Open()
             Dim path As String = Regex.Match(ConnectionString, "Data Source=([^;]+)", RegexOptions.IgnoreCase).Groups(1).Value.Replace("\", "/")
             Dim create As Boolean = Not File.Exists(path)
-            Sqlite = New SqliteConnection("Data Source=" & path & ";Version=3;Default Timeout=30")
+            Sqlite = New SqliteConnection("Data Source=" & path & ";Version=3;Default Timeout=30;Journal Mode=Wal")
             Sqlite.Open()
             If Not registered Then SqliteFunction.RegisterFunction(GetType(JetShortDate))
             registered = True
-            Execute("PRAGMA journal_mode=WAL")
             If create Then
                 For Each schema In Directory.GetFiles(IO.Path.GetDirectoryName(path), "*.sql")
                     For Each statement In Regex.Split(File.ReadAllText(schema), ";\s*(?:\r?\n|$)")
