@@ -155,39 +155,36 @@ Namespace Global.System.Data.OleDb
         End Function
     End Class
 
+    ''' <summary>
+    ''' The rows of a query, read whole when it runs: Jet lets a program write on the connection
+    ''' while a reader is open, and an SQLite statement left open would hold its snapshot.
+    ''' </summary>
     Public Class OleDbDataReader
         Implements IDisposable
 
-        Private ReadOnly reader As SqliteDataReader
+        Private ReadOnly names As New List(Of String)
+        Private ReadOnly rows As New List(Of Object())
+        Private position As Integer = -1
 
         Friend Sub New(ByVal reader As SqliteDataReader)
-            Me.reader = reader
+            Using reader
+                Dim types As New List(Of String)
+                For i As Integer = 0 To reader.FieldCount - 1
+                    names.Add(reader.GetName(i))
+                    types.Add(If(reader.GetDataTypeName(i), "").ToUpperInvariant())
+                Next
+                While reader.Read()
+                    Dim row(reader.FieldCount - 1) As Object
+                    For i As Integer = 0 To row.Length - 1
+                        row(i) = JetValue(reader.GetValue(i), types(i))
+                    Next
+                    rows.Add(row)
+                End While
+            End Using
         End Sub
 
-        Public Function Read() As Boolean
-            Return reader.Read()
-        End Function
-
-        Public ReadOnly Property FieldCount As Integer
-            Get
-                Return reader.FieldCount
-            End Get
-        End Property
-
-        Public ReadOnly Property HasRows As Boolean
-            Get
-                Return reader.HasRows
-            End Get
-        End Property
-
-        Public Function GetName(ByVal i As Integer) As String
-            Return reader.GetName(i)
-        End Function
-
         ''' <summary>The value as Jet gives it: dates as Date, yes/no as Boolean, numbers as Integer.</summary>
-        Public Function GetValue(ByVal i As Integer) As Object
-            Dim value As Object = reader.GetValue(i)
-            Dim type As String = If(reader.GetDataTypeName(i), "").ToUpperInvariant()
+        Private Shared Function JetValue(ByVal value As Object, ByVal type As String) As Object
             If TypeOf value Is String AndAlso type.StartsWith("DATETIME") Then
                 Return Date.Parse(CStr(value), CultureInfo.InvariantCulture)
             ElseIf TypeOf value Is Long AndAlso type = "BIT" Then
@@ -198,6 +195,31 @@ Namespace Global.System.Data.OleDb
             Return value
         End Function
 
+        Public Function Read() As Boolean
+            position += 1
+            Return position < rows.Count
+        End Function
+
+        Public ReadOnly Property FieldCount As Integer
+            Get
+                Return names.Count
+            End Get
+        End Property
+
+        Public ReadOnly Property HasRows As Boolean
+            Get
+                Return rows.Count > 0
+            End Get
+        End Property
+
+        Public Function GetName(ByVal i As Integer) As String
+            Return names(i)
+        End Function
+
+        Public Function GetValue(ByVal i As Integer) As Object
+            Return rows(position)(i)
+        End Function
+
         Default Public ReadOnly Property Item(ByVal i As Integer) As Object
             Get
                 Return GetValue(i)
@@ -206,16 +228,14 @@ Namespace Global.System.Data.OleDb
 
         Default Public ReadOnly Property Item(ByVal name As String) As Object
             Get
-                Return GetValue(reader.GetOrdinal(name))
+                Return GetValue(names.FindIndex(Function(n) String.Equals(n, name, StringComparison.OrdinalIgnoreCase)))
             End Get
         End Property
 
         Public Sub Close()
-            reader.Close()
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose
-            Close()
         End Sub
     End Class
 
