@@ -87,7 +87,7 @@ Public Class VoiceCallClass
         Dim calltime As Date = Now
         Dim setup, duration As Integer
         Dim dtmf As String = "", complete As String = "", reason As String = "", detail As New System.Text.StringBuilder
-        Log("Calling " & MobNo(channel) & " with " & AFile(channel))
+        Log("Calling " & MobNo(channel) & ": " & args)
         Dim client As New Process
         client.StartInfo = New ProcessStartInfo(SipClient, args)
         client.StartInfo.UseShellExecute = False
