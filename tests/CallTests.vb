@@ -106,4 +106,20 @@ Public Class CallTests
                    Assert.Equal("", String.Join(" | ", Boxes))
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub OlderTenChannelScreenStartsAndStopsItsChannels()
+        Ui.Run(Sub()
+                   Dim main = StartProgram()
+                   Dim older As New frmStartVoiceCall With {.MdiParent = main}
+                   older.Show()
+                   Pump(0.3)
+                   older.cmdstartall.PerformClick()
+                   Assert.True(Enumerable.Range(1, 10).All(Function(n) Not Voiceflag(n)))
+                   older.cmdstopall.PerformClick()
+                   older.cmdclear.PerformClick()
+                   Assert.True(Enumerable.Range(1, 10).All(Function(n) Voiceflag(n)))
+                   Assert.Equal("", String.Join(" | ", Boxes))
+               End Sub)
+    End Sub
 End Class
