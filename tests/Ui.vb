@@ -35,8 +35,18 @@ Public Module Ui
     ''' <summary>The texts of the message boxes shown so far, each as "caption: text".</summary>
     Public Boxes As New List(Of String)
 
-    ''' <summary>Mono's message box is a form: read it and press the answer's button.</summary>
+    ''' <summary>The file that a file dialog is answered with.</summary>
+    Public FileName As String
+
+    ''' <summary>
+    ''' Mono's message box and file dialog are forms: read the message box and press the answer's
+    ''' button; type FileName into the file dialog and press Save or Open.
+    ''' </summary>
     Private Sub AnswerBoxes(ByVal sender As Object, ByVal e As EventArgs)
+        For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "DialogForm").ToList()
+            dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
+            dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" Or b.Text = "Open").PerformClick()
+        Next
         For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
             Dim text = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
             Boxes.Add(box.Text & ": " & text)
