@@ -281,7 +281,8 @@ Namespace Global.System.Data.OleDb
                 parts(p) = Regex.Replace(parts(p), "\bTrue\b", "1", RegexOptions.IgnoreCase)
                 parts(p) = Regex.Replace(parts(p), "\bFalse\b", "0", RegexOptions.IgnoreCase)
                 parts(p) = Regex.Replace(parts(p), "\bLCase\s*\(", "lower(", RegexOptions.IgnoreCase)
-                parts(p) = Regex.Replace(parts(p), "\?", Function(m) "@p" & markers.Count & Mark(markers, parts, p, m.Index))
+                Dim part As Integer = p
+                parts(p) = Regex.Replace(parts(p), "\?", Function(m) "@p" & markers.Count & Mark(markers, parts, part, m.Index))
             Next
             sql = String.Join("", parts)
             ' [Select ...; ]. as t1 derived tables, innermost first, then select top N.
