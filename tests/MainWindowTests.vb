@@ -107,4 +107,24 @@ Public Class MainWindowTests
                    Assert.Equal("Today : 0", main.lblout.Text)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ScheduleEntriesPauseAndResumeTheCheckedEntry()
+        Ui.Run(Sub()
+                   Execute("insert into schedule values(1,'8101','a.wav','Any',1," & Stamp(Today.AddDays(2)) & "," & Stamp(New Date(1, 1, 1, 10, 30, 0)) & ",'UnProcessed')")
+                   Execute("insert into schedule values(2,'8102','a.wav','Any',1," & Stamp(Today.AddDays(2)) & "," & Stamp(New Date(1, 1, 1, 11, 0, 0)) & ",'UnProcessed')")
+                   Dim main = StartProgram()
+                   main.mnuschentries.PerformClick()
+                   Pump(0.3)
+                   ObjSchedule.lsvschedule.Items(0).Checked = True
+                   ObjSchedule.pausetool.PerformClick()
+                   Assert.Equal("Pause", Scalar("select status from schedule where autono=1"))
+                   Assert.Equal("UnProcessed", Scalar("select status from schedule where autono=2"))
+                   ObjSchedule.lsvschedule.Items(0).Checked = True
+                   ObjSchedule.resumetool.PerformClick()
+                   Assert.Equal("UnProcessed", Scalar("select status from schedule where autono=1"))
+                   Assert.Equal("Schedule (2)", main.cmdschedule.Text)
+                   Assert.Equal("", String.Join(" | ", Boxes))
+               End Sub)
+    End Sub
 End Class
