@@ -53,14 +53,7 @@ Public Class VoiceCallClass
         End If
         Dim cmd As New OleDbCommand("select top 1 * from outbox where status='Pending' and (channel=? or channel='Any') order by priority, autono", cn)
         cmd.Parameters.AddWithValue("@channel", "Channel" & channel)
-        Dim row As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
-        Dim rd As OleDbDataReader = cmd.ExecuteReader
-        If rd.Read Then
-            For i As Integer = 0 To rd.FieldCount - 1
-                row(rd.GetName(i)) = rd(i)
-            Next
-        End If
-        rd.Close()
+        Dim row As Dictionary(Of String, Object) = FirstRow(cmd)
         If row.Count = 0 Then
             Status(channel) = "Waiting"
             Return False
@@ -173,20 +166,26 @@ Public Class VoiceCallClass
 
     ''' <summary>The settings row of this channel, else the Default row.</summary>
     Private Function ReadSettings(ByVal cn As OleDbConnection) As Dictionary(Of String, Object)
-        Dim setting As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
         For Each name As String In New String() {"Channel" & channel, "Default"}
             Dim cmd As New OleDbCommand("select * from settings where channel=?", cn)
             cmd.Parameters.AddWithValue("@channel", name)
-            Dim rd As OleDbDataReader = cmd.ExecuteReader
-            If rd.Read Then
-                For i As Integer = 0 To rd.FieldCount - 1
-                    setting(rd.GetName(i)) = If(IsDBNull(rd(i)), "", rd(i))
-                Next
-            End If
-            rd.Close()
+            Dim setting As Dictionary(Of String, Object) = FirstRow(cmd)
             If setting.Count > 0 Then Return setting
         Next
         Throw New InvalidOperationException("No settings row for Channel" & channel & " or Default")
+    End Function
+
+    ''' <summary>The query's first row by column name, a null as ""; empty when there is none.</summary>
+    Private Function FirstRow(ByVal cmd As OleDbCommand) As Dictionary(Of String, Object)
+        Dim row As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
+        Dim rd As OleDbDataReader = cmd.ExecuteReader
+        If rd.Read Then
+            For i As Integer = 0 To rd.FieldCount - 1
+                row(rd.GetName(i)) = If(IsDBNull(rd(i)), "", rd(i))
+            Next
+        End If
+        rd.Close()
+        Return row
     End Function
 
     ''' <summary>True when now lies between the start and end times; an unreadable time sets no bound.</summary>

@@ -108,7 +108,6 @@ Public Class frmForwardFromDir
                     Dim rd As OleDbDataReader = New OleDbCommand("select f.folderpath, f.audiopath, p.audiopath, p.channel, p.priority from forwardoutbox f, voiceprofile p where p.vprofilename = f.voiceprofile", cn).ExecuteReader
                     If rd.Read Then
                         Dim folder As String = rd(0), audiofolder As String = rd(1), audio As String = rd(2), channel As String = rd(3), priority As Integer = rd(4)
-                        rd.Close()
                         For Each file In Directory.GetFiles(folder)
                             If done.Contains(file) Then Continue For
                             done.Add(file)

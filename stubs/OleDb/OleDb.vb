@@ -19,19 +19,9 @@ Namespace Global.System.Data.OleDb
         Friend Columns As New Dictionary(Of String, List(Of String))(StringComparer.OrdinalIgnoreCase)
         Friend DateColumns As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(ByVal connectionString As String)
             Me.ConnectionString = connectionString
         End Sub
-
-        Public ReadOnly Property State As ConnectionState
-            Get
-                If Sqlite Is Nothing Then Return ConnectionState.Closed
-                Return Sqlite.State
-            End Get
-        End Property
 
         Public Sub Open()
             Dim path As String = Regex.Match(ConnectionString, "Data Source=([^;]+)", RegexOptions.IgnoreCase).Groups(1).Value.Replace("\", "/")
@@ -79,18 +69,9 @@ Namespace Global.System.Data.OleDb
     End Class
 
     Public Class OleDbCommand
-        Implements IDisposable
-
-        Public Property CommandText As String
-        Public Property Connection As OleDbConnection
+        Private ReadOnly CommandText As String
+        Private ReadOnly Connection As OleDbConnection
         Public ReadOnly Property Parameters As New OleDbParameters
-
-        Public Sub New()
-        End Sub
-
-        Public Sub New(ByVal commandText As String)
-            Me.CommandText = commandText
-        End Sub
 
         Public Sub New(ByVal commandText As String, ByVal connection As OleDbConnection)
             Me.CommandText = commandText
@@ -135,9 +116,6 @@ Namespace Global.System.Data.OleDb
                 Return cmd.ExecuteNonQuery()
             End Using
         End Function
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-        End Sub
     End Class
 
     ''' <summary>The command's parameters, bound to the ? markers in the order they were added.</summary>
@@ -203,12 +181,6 @@ Namespace Global.System.Data.OleDb
         Public ReadOnly Property FieldCount As Integer
             Get
                 Return names.Count
-            End Get
-        End Property
-
-        Public ReadOnly Property HasRows As Boolean
-            Get
-                Return rows.Count > 0
             End Get
         End Property
 
