@@ -55,6 +55,31 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub UserWithEmptyValidityAndCreditIsRefusedAndTheListStays()
+        Ui.Run(Sub()
+                   Execute("insert into usermanagement values('Bob','pw',#1/2/2030#,5,True,'High','Any','')")
+                   Dim main = StartProgram()
+                   main.mnuuser.PerformClick()
+                   Pump(0.3)
+                   Dim users = ObjUserMgt
+                   users.addtool1.PerformClick()
+                   users.txtuname.Text = "Alice"
+                   users.txtvalidity.Text = ""
+                   users.txtcredit.Text = ""
+                   users.savetool1.PerformClick()
+                   Pump(0.3)
+                   Assert.Contains(Boxes, Function(b) b.StartsWith("Error: Data type mismatch in criteria expression."))
+                   Assert.Equal(1, CInt(Scalar("select count(*) from usermanagement")))
+                   Boxes.Clear()
+                   users.Close()
+                   main.mnuuser.PerformClick()
+                   Pump(0.3)
+                   Assert.Equal(1, ObjUserMgt.lsvsearch.Items.Count)
+                   Assert.Empty(Boxes)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SettingsAddsEditsAndDeletesButKeepsDefault()
         Ui.Run(Sub()
                    Dim main = StartProgram()
@@ -65,6 +90,8 @@ Public Class SettingsTests
                    settings.cmbchannel.Text = "Channel3"
                    settings.txtdelayd.Text = "2"
                    settings.cmbtyped.Text = "Before"
+                   settings.txtdtmfthrd.Text = "0"
+                   settings.txtdtmfinvd.Text = "0"
                    settings.savetool1.PerformClick()
                    Pump(0.3)
                    Assert.Equal(2, CInt(Scalar("select dialdelay from settings where channel='Channel3'")))

@@ -18,6 +18,8 @@ Namespace Global.System.Data.OleDb
         ''' <summary>Column names per table, in order, and the names of all date columns.</summary>
         Friend Columns As New Dictionary(Of String, List(Of String))(StringComparer.OrdinalIgnoreCase)
         Friend DateColumns As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
+        ''' <summary>The LONG columns, each as "table.column".</summary>
+        Friend NumberColumns As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
 
         Public Sub New(ByVal connectionString As String)
             Me.ConnectionString = connectionString
@@ -45,6 +47,7 @@ Namespace Global.System.Data.OleDb
                         While cols.Read()
                             names.Add(cols.GetString(1))
                             If cols.GetString(2).ToUpperInvariant().StartsWith("DATETIME") Then DateColumns.Add(cols.GetString(1))
+                            If cols.GetString(2).ToUpperInvariant().StartsWith("INTEGER") Then NumberColumns.Add(tables.GetString(0) & "." & cols.GetString(1))
                         End While
                     End Using
                     Columns(tables.GetString(0)) = names
@@ -78,12 +81,16 @@ Namespace Global.System.Data.OleDb
             Me.Connection = connection
         End Sub
 
-        ''' <summary>The SQLite command: the SQL translated, ? markers bound by position.</summary>
+        ''' <summary>
+        ''' The SQLite command: the SQL translated, ? markers bound by position. Like Jet, it
+        ''' refuses text that is not a date for a date column, or not a number for a LONG one.
+        ''' </summary>
         Private Function Prepare() As SqliteCommand
             Dim markers As New List(Of String)
             Dim sql As String = Jet.Translate(CommandText, markers)
             Dim cmd As New SqliteCommand(sql, Connection.Sqlite)
             Dim table As String = Regex.Match(CommandText, "^\s*insert\s+into\s+(\w+)\s+values", RegexOptions.IgnoreCase).Groups(1).Value
+            Dim target As String = Regex.Match(CommandText, "^\s*(?:insert\s+into|update|delete\s+from|select\b.*?\bfrom)\s+(\w+)", RegexOptions.IgnoreCase Or RegexOptions.Singleline).Groups(1).Value
             For i As Integer = 0 To markers.Count - 1
                 Dim value As Object = DBNull.Value
                 If i < Parameters.Count Then value = Parameters(i).Value
@@ -92,7 +99,10 @@ Namespace Global.System.Data.OleDb
                     Dim position As Integer = Integer.Parse(column)
                     column = If(position < Connection.Columns(table).Count, Connection.Columns(table)(position), "")
                 End If
-                If TypeOf value Is String AndAlso Connection.DateColumns.Contains(column) AndAlso IsDate(value) Then value = CDate(value)
+                If TypeOf value Is String AndAlso (Connection.DateColumns.Contains(column) AndAlso Not IsDate(value) OrElse Connection.NumberColumns.Contains(target & "." & column) AndAlso Not IsNumeric(value)) Then
+                    Throw New InvalidOperationException("Data type mismatch in criteria expression.")
+                End If
+                If TypeOf value Is String AndAlso Connection.DateColumns.Contains(column) Then value = CDate(value)
                 If TypeOf value Is Date Then value = Jet.DateText(CDate(value))
                 If value Is Nothing Then value = DBNull.Value
                 cmd.Parameters.Add(New SqliteParameter("@p" & i, value))
