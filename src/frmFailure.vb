@@ -641,6 +641,7 @@ Public Class frmFailure
         query = query & " order by AutoNo"
         wherepart1 = " order by autono"
         search = True
+        pgnum = 1
         Me.ReadFolder()
         Panel1.Hide()
     End Sub

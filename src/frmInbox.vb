@@ -539,6 +539,16 @@ Public Class frmInbox
             searchvalues.Add(cmbchannel.Text)
             flag = True
         End If
+        If Not cmbaudio.Text = "" Then
+            If flag = True Then
+                query = query & " and " : expquery = expquery & " and " : cntquery = cntquery & " and "
+            End If
+            expquery = expquery & " audiopath =? "
+            query = query & " audiopath =? "
+            cntquery = cntquery & " audiopath =? "
+            searchvalues.Add(cmbaudio.Text)
+            flag = True
+        End If
         If Not cmbreason.Text = "" Then
             If flag = True Then
                 query = query & " and " : expquery = expquery & " and " : cntquery = cntquery & " and "
@@ -558,6 +568,7 @@ Public Class frmInbox
         ' Setting search to True makes ReadFolder bind searchvalues to both the list and count
         ' queries.
         search = True
+        pgnum = 1
         ReadFolder() : Panel1.Hide()
     End Sub
 End Class

@@ -567,6 +567,7 @@ Public Class frmOutbox
         query = query & " order by AutoNo"
         wherepart1 = " order by autono"
         search = True
+        pgnum = 1
         ReadFolder()
         Panel1.Hide()
     End Sub

@@ -676,6 +676,7 @@ Public Class frmSent
             ' wherepart1 is the order clause that the paging buttons append to wherepart.
             wherepart1 = " order by autono"
             search = True
+            pgnum = 1
             ReadFolder()
             Panel1.Hide()
         End If

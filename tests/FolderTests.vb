@@ -14,10 +14,11 @@ Public Class FolderTests
 
     ''' <summary>
     ''' 1500 rows of today (mobile 90001 to 91500, Channel1 and Channel2) and one of ten days ago
-    ''' (5550000 on Channel7): today's first page, the four paging buttons, then a search by date
-    ''' range, by mobile number and by channel.
+    ''' (5550000 on Channel7): today's first page, the four paging buttons, a search made from the
+    ''' last page that starts on its own first page, then a search by date range, by mobile number
+    ''' and by channel. Returns the folder's screen.
     ''' </summary>
-    Private Sub CheckFolder(ByVal tool As Func(Of MDIParent, ToolStripItem), ByVal list As String, ByVal row As Func(Of Integer, String, String, String, String))
+    Private Function CheckFolder(ByVal tool As Func(Of MDIParent, ToolStripItem), ByVal list As String, ByVal row As Func(Of Integer, String, String, String, String))
         Execute("begin")
         For i As Integer = 1 To 1500
             Execute(row(i, "9" & Format(i, "0000"), "Channel" & (1 + i Mod 2), Format(Today.AddHours(1), "M/d/yyyy HH:mm:ss")))
@@ -42,6 +43,22 @@ Public Class FolderTests
         Click(form, "cmdfirst")
         Assert.Equal("90001", first())
 
+        Click(form, "cmdlast")
+        Click(form, "serachtool")
+        Find(Of TextBox)(form, "txtdtfrom").Text = Today.ToShortDateString
+        Find(Of TextBox)(form, "txtdtto").Text = Today.ToShortDateString
+        Click(form, "cmdsearch")
+        Assert.Equal(1000, lsv.Items.Count)
+        Assert.Equal("90001", first())
+        Assert.Equal("1 To & 1000", Find(Of Label)(form, "lblrec").Text)
+        Click(form, "cmdnext")
+        Assert.Equal(500, lsv.Items.Count)
+        Assert.Equal("91001", first())
+        Assert.Equal("1001 To & 1500", Find(Of Label)(form, "lblrec").Text)
+        Click(form, "cmdfirst")
+        Click(form, "cmdlast")
+        Assert.Equal("91001", first())
+
         Click(form, "serachtool")
         Dim day = Today.AddDays(-10).ToShortDateString
         Find(Of TextBox)(form, "txtdtfrom").Text = day
@@ -59,11 +76,22 @@ Public Class FolderTests
         Click(form, "cmdsearch")
         Assert.Equal(1, lsv.Items.Count)
         Assert.Equal("", String.Join(" | ", Boxes))
-    End Sub
+        Return form
+    End Function
 
     <Fact>
     Public Sub InboxShowsSearchesAndPages()
-        Ui.Run(Sub() CheckFolder(Function(m) m.inboxtool, "lsvinbox", Function(i, mobile, channel, time) String.Format("insert into inbox values({0},'{1}','a.wav','{2}',#{3}#,5,'Complete','Answered','',  'In','')", i, mobile, channel, time)))
+        Ui.Run(Sub()
+                   Dim form = CheckFolder(Function(m) m.inboxtool, "lsvinbox", Function(i, mobile, channel, time) String.Format("insert into inbox values({0},'{1}','a.wav','{2}',#{3}#,5,'Complete','Answered','',  'In','')", i, mobile, channel, time))
+                   Execute("insert into inbox values(1502,'5559999','b.wav','Channel1',#1/2/2030#,5,'Complete','Answered','','In','')")
+                   Click(form, "serachtool")
+                   Find(Of ComboBox)(form, "cmbaudio").Text = "b.wav"
+                   Click(form, "cmdsearch")
+                   Dim lsv = Find(Of ListView)(form, "lsvinbox")
+                   Assert.Equal(1, lsv.Items.Count)
+                   Assert.Equal("5559999", lsv.Items(0).SubItems(2).Text)
+                   Assert.Equal("", String.Join(" | ", Boxes))
+               End Sub)
     End Sub
 
     <Fact>
