@@ -91,13 +91,11 @@ Public Class frmForwardFromDir
         objFOutbox.Start()
     End Sub
 
-    ''' <summary>The list files already read, so that each is read once.</summary>
-    Dim done As New List(Of String)
-
     ''' <summary>
     ''' Each list file in the saved folder becomes outbox entries: one number a line, or
     ''' "number,audio file" with the file in the saved audio folder. The saved profile gives the
-    ''' audio of plain lines, the channel and the priority.
+    ''' audio of plain lines, the channel and the priority. Once queued, a list file leaves the
+    ''' folder, so that it is read once.
     ''' </summary>
     Private Sub ReadFolder()
         Dim me_thread As System.Threading.Thread = System.Threading.Thread.CurrentThread
@@ -109,13 +107,12 @@ Public Class frmForwardFromDir
                     If rd.Read Then
                         Dim folder As String = rd(0), audiofolder As String = rd(1), audio As String = rd(2), channel As String = rd(3), priority As Integer = rd(4)
                         For Each file In Directory.GetFiles(folder)
-                            If done.Contains(file) Then Continue For
-                            done.Add(file)
                             For Each line In System.IO.File.ReadAllLines(file)
                                 Dim part() As String = line.Split(","c)
                                 If part(0).Trim = "" Then Continue For
                                 CreateOutBoxEntry(FindNextNo("outbox"), part(0).Trim, If(part.Length > 1, Path.Combine(audiofolder, part(1).Trim), audio), channel, priority, 0)
                             Next
+                            System.IO.File.Delete(file)
                         Next
                     End If
                     rd.Close()

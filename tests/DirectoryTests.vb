@@ -24,7 +24,7 @@ Public Class DirectoryTests
     End Sub
 
     <Fact>
-    Public Sub StartedFolderTurnsEachDroppedListIntoOutboxEntriesUntilStopped()
+    Public Sub StartedFolderQueuesEachDroppedListOnceUntilStopped()
         Ui.Run(Sub()
                    Dim lists = Path.Combine(Folder, "lists")
                    Directory.CreateDirectory(lists)
@@ -46,11 +46,21 @@ Public Class DirectoryTests
                    Assert.Equal(3, CInt(Scalar("select priority from outbox where mobileno='5551002'")))
                    File.WriteAllLines(Path.Combine(lists, "two.txt"), {"5552001"})
                    Assert.True(WaitFor(Function() CInt(Scalar("select count(*) from outbox")) = 3, 10))
+                   Assert.True(WaitFor(Function() Directory.GetFiles(lists).Length = 0, 5))
                    form.cmdstop.PerformClick()
                    Pump(1.5)
                    File.WriteAllLines(Path.Combine(lists, "three.txt"), {"5553001"})
                    Pump(3)
                    Assert.Equal(3, CInt(Scalar("select count(*) from outbox")))
+                   form.cmdclose.PerformClick()
+                   main.mnuoutdir.PerformClick()
+                   Pump(0.3)
+                   ObjDirOutbox.cmdstart.PerformClick()
+                   Assert.True(WaitFor(Function() CInt(Scalar("select count(*) from outbox")) = 4, 10))
+                   Pump(2.5)
+                   Assert.Equal(4, CInt(Scalar("select count(*) from outbox")))
+                   Assert.Equal(1, CInt(Scalar("select count(*) from outbox where mobileno='5553001'")))
+                   Assert.Empty(Directory.GetFiles(lists))
                End Sub)
     End Sub
 End Class
