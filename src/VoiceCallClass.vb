@@ -55,12 +55,15 @@ Public Class VoiceCallClass
         cmd.Parameters.AddWithValue("@channel", "Channel" & channel)
         Dim row As Dictionary(Of String, Object) = FirstRow(cmd)
         If row.Count = 0 Then
-            Status(channel) = "Waiting"
+            ' The last call's outcome stays on screen until the next call starts.
+            If Status(channel) = "Outside call hours" Then Status(channel) = "Waiting"
             Return False
         End If
-        ' Claim the row; another channel may have taken it first.
-        cmd = New OleDbCommand("update outbox set status='Processing' where autono=? and status='Pending'", cn)
+        ' Claim the row; another channel may have taken it first. Resend may give two rows one
+        ' AutoNo, so the row is named by its AutoNo and its number.
+        cmd = New OleDbCommand("update outbox set status='Processing' where autono=? and mobileno=? and status='Pending'", cn)
         cmd.Parameters.AddWithValue("@autono", row("autono"))
+        cmd.Parameters.AddWithValue("@mobileno", row("mobileno"))
         If cmd.ExecuteNonQuery() = 0 Then Return True
 
         MobNo(channel) = row("mobileno").ToString
@@ -90,8 +93,9 @@ Public Class VoiceCallClass
             client.Start()
         Catch ex As Exception
             ' Without the client no call can be placed: put the row back and stop the channel.
-            cmd = New OleDbCommand("update outbox set status='Pending' where autono=?", cn)
+            cmd = New OleDbCommand("update outbox set status='Pending' where autono=? and mobileno=?", cn)
             cmd.Parameters.AddWithValue("@autono", row("autono"))
+            cmd.Parameters.AddWithValue("@mobileno", row("mobileno"))
             cmd.ExecuteNonQuery()
             ObjPBSignal(channel) = AppPath & "\Resources\Signal_strength_0.png"
             Status(channel) = "Stopped"
@@ -102,7 +106,7 @@ Public Class VoiceCallClass
         ObjPBSignal(channel) = AppPath & "\Resources\Signal_strength_5.png"
         Dim line As String = client.StandardOutput.ReadLine
         While line IsNot Nothing
-            detail.AppendLine(line)
+            detail.Append(If(detail.Length = 0, "", " ") & line)
             Dim word() As String = line.Split(New Char() {" "c}, 3)
             Select Case word(0)
                 Case "CONNECTED"
@@ -127,7 +131,7 @@ Public Class VoiceCallClass
             cmd.Parameters.AddWithValue("@autono", FindNextNo("success"))
             AddCallValues(cmd, row, calltime, setup)
             cmd.Parameters.AddWithValue("@callduration", duration)
-            cmd.Parameters.AddWithValue("@callcomplete", complete)
+            cmd.Parameters.AddWithValue("@callcomplete", complete = "Complete")
             cmd.Parameters.AddWithValue("@reason", "Answered")
             cmd.Parameters.AddWithValue("@detail", detail.ToString)
             cmd.Parameters.AddWithValue("@messageid", row("messageid"))
@@ -146,8 +150,9 @@ Public Class VoiceCallClass
             Status(channel) = "Failed: " & reason
         End If
         cmd.ExecuteNonQuery()
-        cmd = New OleDbCommand("delete from outbox where autono=?", cn)
+        cmd = New OleDbCommand("delete from outbox where autono=? and mobileno=?", cn)
         cmd.Parameters.AddWithValue("@autono", row("autono"))
+        cmd.Parameters.AddWithValue("@mobileno", row("mobileno"))
         cmd.ExecuteNonQuery()
         Return True
     End Function
@@ -188,13 +193,26 @@ Public Class VoiceCallClass
         Return row
     End Function
 
-    ''' <summary>True when now lies between the start and end times; an unreadable time sets no bound.</summary>
+    ''' <summary>
+    ''' True when now lies between the start and end times; an unreadable time sets no bound. A
+    ''' start after the end gives hours that run over midnight.
+    ''' </summary>
     Private Function InHours(ByVal starttime As Object, ByVal endtime As Object) As Boolean
         Dim time As TimeSpan = Now.TimeOfDay
-        If IsDate(starttime) AndAlso time < CDate(starttime).TimeOfDay Then Return False
-        If IsDate(endtime) AndAlso time > CDate(endtime).TimeOfDay Then Return False
-        Return True
+        Dim started As Boolean = Not IsDate(starttime) OrElse time >= CDate(starttime).TimeOfDay
+        Dim ended As Boolean = IsDate(endtime) AndAlso time > CDate(endtime).TimeOfDay
+        If IsDate(starttime) AndAlso IsDate(endtime) AndAlso CDate(starttime).TimeOfDay > CDate(endtime).TimeOfDay Then Return started Or Not ended
+        Return started And Not ended
     End Function
+
+    ''' <summary>
+    ''' Puts back to Pending the calls that were cut off when the program last closed; the start
+    ''' runs it once the connection is open, before any channel.
+    ''' </summary>
+    Public Shared Sub RequeueUnfinished()
+        Dim cmd As New OleDbCommand("update outbox set status='Pending' where status='Processing'", con)
+        cmd.ExecuteNonQuery()
+    End Sub
 
     ''' <summary>Waits the given seconds, or less once the channel is stopped.</summary>
     Private Sub Pause(ByVal seconds As Double)

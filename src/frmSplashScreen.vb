@@ -7,6 +7,7 @@ Public Class frmSplashScreen
     Private Sub frmSplashScreen_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         Application.DoEvents()
         con.Open()
+        VoiceCallClass.RequeueUnfinished()
         ObjMDI = New MDIParent
         ObjMDI.Show()
         Me.Hide()

@@ -30,16 +30,24 @@ Public Class CallTests
                    calls.cmdstart1.PerformClick()
                    Assert.True(WaitFor(Function() CInt(Scalar("select count(*) from outbox")) = 1, 30))
                    Assert.Equal("5550004", Scalar("select mobileno from outbox"))
-                   Assert.Equal("Complete", Scalar("select callcomplete from success where mobileno='5550001'"))
+                   Assert.Equal(True, Scalar("select callcomplete from success where mobileno='5550001'"))
+                   Assert.DoesNotContain(vbLf, CStr(Scalar("select detail from success where mobileno='5550001'")))
                    Assert.Equal("Channel1", Scalar("select processbychannel from success where mobileno='5550001'"))
                    Assert.Equal("Invalid number 55-x", Scalar("select failreason from fail where mobileno='55-x'"))
                    Assert.StartsWith("Invalid audio file", Scalar("select failreason from fail where mobileno='5550003'"))
                    Pump(0.5)
                    Assert.Equal("5550003", calls.lblmobile1.Text)
+                   Assert.StartsWith("Failed: Invalid audio file", calls.lblstatus1.Text)
                    Assert.Contains("Calling 5550001", calls.txtlog1.Text)
                    calls.cmdstop1.PerformClick()
                    Assert.True(Voiceflag(1))
                    Assert.True(calls.cmdstart1.Enabled)
+                   main.senttool.PerformClick()
+                   Pump(0.3)
+                   ObjSent.serachtool.PerformClick()
+                   ObjSent.cmbcomplete.Text = "True"
+                   ObjSent.cmdsearch.PerformClick()
+                   Assert.Equal("5550001", ObjSent.lsvsend.Items.Cast(Of ListViewItem).Single().SubItems(2).Text)
                    Assert.Equal("", String.Join(" | ", Boxes))
                End Sub)
     End Sub
@@ -56,11 +64,54 @@ Public Class CallTests
                    Pump(3)
                    Assert.Equal("Pending", Scalar("select status from outbox"))
                    Assert.Equal("Outside call hours", Status(1))
-                   Execute("update settings set starttime='00:00' where channel='Channel1'")
+                   ' Hours that run over midnight and hold now.
+                   Execute("update settings set starttime='" & Format(Now.AddHours(2), "HH:mm") & "', endtime='" & Format(Now.AddHours(1), "HH:mm") & "' where channel='Channel1'")
                    Assert.True(WaitFor(Function() CInt(Scalar("select count(*) from success")) = 1, 15))
-                   Assert.Equal("Cut", Scalar("select callcomplete from success"))
+                   Assert.Equal(False, Scalar("select callcomplete from success"))
+                   Pump(1.5)
+                   Assert.Equal("Success", Status(1))
                    Assert.Contains("/play """ & beep & """ /play """ & message & """", VoiceLog(1))
                    Assert.Contains("/maxplay 1", VoiceLog(1))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ResendComposeResendPlacesEveryQueuedNumberOnce()
+        Ui.Run(Sub()
+                   Dim stamp = "#" & Format(Now, "M/d/yyyy HH:mm:ss") & "#"
+                   Execute("insert into success values(1,'9201','a.wav','Any','Channel1'," & stamp & ",1," & stamp & ",1,5,True,'Answered','','1','')")
+                   Execute("insert into success values(2,'9202','a.wav','Any','Channel1'," & stamp & ",1," & stamp & ",1,5,True,'Answered','','2','')")
+                   Dim main = StartProgram()
+                   main.senttool.PerformClick()
+                   Pump(0.3)
+                   ObjSent.lsvsend.Items(0).Checked = True
+                   ObjSent.resendtool.PerformClick()
+                   main.cmdcompose.PerformClick()
+                   Pump(0.3)
+                   ObjCompose.txtmobileno.Text = "5557"
+                   ObjCompose.txtaudio.Text = "a.wav"
+                   ObjCompose.cmbchannel.Text = "Channel1"
+                   ObjCompose.cmdsend.PerformClick()
+                   ObjSent.lsvsend.Items(1).Checked = True
+                   ObjSent.resendtool.PerformClick()
+                   Assert.Equal(3, CInt(Scalar("select count(*) from outbox")))
+                   ObjVoiceCallNew.cmdstart1.PerformClick()
+                   Assert.True(WaitFor(Function() CInt(Scalar("select count(*) from outbox")) = 0, 20))
+                   For Each mobile In {"9201", "5557", "9202"}
+                       Assert.Equal(1, CInt(Scalar("select count(*) from fail where mobileno='" & mobile & "'")))
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CallCutOffByExitIsPlacedAfterRestart()
+        Ui.Run(Sub()
+                   Queue(1, "5550001", Wav("good.wav", 0.1), "Any")
+                   Execute("update outbox set status='Processing'")
+                   Dim main = StartProgram()
+                   Assert.Equal("Pending", Scalar("select status from outbox"))
+                   ObjVoiceCallNew.cmdstart1.PerformClick()
+                   Assert.True(WaitFor(Function() CInt(Scalar("select count(*) from success where mobileno='5550001'")) = 1, 15))
                End Sub)
     End Sub
 

@@ -82,8 +82,8 @@ Public Class FolderTests
     <Fact>
     Public Sub InboxShowsSearchesAndPages()
         Ui.Run(Sub()
-                   Dim form = CheckFolder(Function(m) m.inboxtool, "lsvinbox", Function(i, mobile, channel, time) String.Format("insert into inbox values({0},'{1}','a.wav','{2}',#{3}#,5,'Complete','Answered','',  'In','')", i, mobile, channel, time))
-                   Execute("insert into inbox values(1502,'5559999','b.wav','Channel1',#1/2/2030#,5,'Complete','Answered','','In','')")
+                   Dim form = CheckFolder(Function(m) m.inboxtool, "lsvinbox", Function(i, mobile, channel, time) String.Format("insert into inbox values({0},'{1}','a.wav','{2}',#{3}#,5,True,'Answered','',  'In','')", i, mobile, channel, time))
+                   Execute("insert into inbox values(1502,'5559999','b.wav','Channel1',#1/2/2030#,5,True,'Answered','','In','')")
                    Click(form, "serachtool")
                    Find(Of ComboBox)(form, "cmbaudio").Text = "b.wav"
                    Click(form, "cmdsearch")
@@ -101,7 +101,7 @@ Public Class FolderTests
 
     <Fact>
     Public Sub SuccessShowsSearchesAndPages()
-        Ui.Run(Sub() CheckFolder(Function(m) m.senttool, "lsvsend", Function(i, mobile, channel, time) String.Format("insert into success values({0},'{1}','a.wav','{2}','{2}',#{3}#,1,#{3}#,1,5,'Complete','Answered','','{0}','')", i, mobile, channel, time)))
+        Ui.Run(Sub() CheckFolder(Function(m) m.senttool, "lsvsend", Function(i, mobile, channel, time) String.Format("insert into success values({0},'{1}','a.wav','{2}','{2}',#{3}#,1,#{3}#,1,5,True,'Answered','','{0}','')", i, mobile, channel, time)))
     End Sub
 
     <Fact>

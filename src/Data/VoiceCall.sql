@@ -1,9 +1,9 @@
 -- Tables of the VoiceCall database (Access DDL). AutoNo columns are plain numbers that the
 -- program fills with FindNextNo.
 CREATE TABLE outbox (AutoNo LONG, MobileNo TEXT(50), AudioPath TEXT(255), Channel TEXT(50), CreateddtTm DATETIME, Priority LONG, Status TEXT(50), MessageID TEXT(50), Attempt LONG);
-CREATE TABLE success (AutoNo LONG, MobileNo TEXT(50), AudioPath TEXT(255), Channel TEXT(50), ProcessByChannel TEXT(50), CreateddtTm DATETIME, Priority LONG, CallDttm DATETIME, CallSetupDuration LONG, CallDuration LONG, CallComplete TEXT(50), Reason TEXT(255), Detail MEMO, MessageID TEXT(50), DTMFEntry TEXT(50));
+CREATE TABLE success (AutoNo LONG, MobileNo TEXT(50), AudioPath TEXT(255), Channel TEXT(50), ProcessByChannel TEXT(50), CreateddtTm DATETIME, Priority LONG, CallDttm DATETIME, CallSetupDuration LONG, CallDuration LONG, CallComplete YESNO, Reason TEXT(255), Detail MEMO, MessageID TEXT(50), DTMFEntry TEXT(50));
 CREATE TABLE fail (AutoNo LONG, MobileNo TEXT(50), AudioPath TEXT(255), Channel TEXT(50), ProcessByChannel TEXT(50), CreateddtTm DATETIME, Priority LONG, CallDttm DATETIME, CallSetupDuration LONG, Reason TEXT(255), Detail MEMO, FailReason TEXT(255), MessageID TEXT(50), Attempt LONG);
-CREATE TABLE inbox (AutoNo LONG, MobileNo TEXT(50), AudioPath TEXT(255), Channel TEXT(50), CreateddtTm DATETIME, CallDuration LONG, CallComplete TEXT(50), Reason TEXT(255), Detail MEMO, CallType TEXT(50), DTMFEntry TEXT(50));
+CREATE TABLE inbox (AutoNo LONG, MobileNo TEXT(50), AudioPath TEXT(255), Channel TEXT(50), CreateddtTm DATETIME, CallDuration LONG, CallComplete YESNO, Reason TEXT(255), Detail MEMO, CallType TEXT(50), DTMFEntry TEXT(50));
 CREATE TABLE schedule (AutoNo LONG, MobileNo TEXT(50), AudioPath TEXT(255), Channel TEXT(50), Priority LONG, ScheduleDate DATETIME, ScheduleTime DATETIME, Status TEXT(50));
 CREATE TABLE groupmaster (GroupName TEXT(50), NoOfContact LONG);
 CREATE TABLE contactmaster (FirstName TEXT(50), LastName TEXT(50), MobileNo TEXT(50), GroupName TEXT(50), Active YESNO);
