@@ -59,12 +59,8 @@ Public Class VoiceCallClass
             If Status(channel) = "Outside call hours" Then Status(channel) = "Waiting"
             Return False
         End If
-        ' Claim the row; another channel may have taken it first. Resend may give two rows one
-        ' AutoNo, so the row is named by its AutoNo and its number.
-        cmd = New OleDbCommand("update outbox set status='Processing' where autono=? and mobileno=? and status='Pending'", cn)
-        cmd.Parameters.AddWithValue("@autono", row("autono"))
-        cmd.Parameters.AddWithValue("@mobileno", row("mobileno"))
-        If cmd.ExecuteNonQuery() = 0 Then Return True
+        ' Claim the row; another channel may have taken it first.
+        If OnRow("update outbox set status='Processing' where autono=? and mobileno=? and status='Pending'", cn, row) = 0 Then Return True
 
         MobNo(channel) = row("mobileno").ToString
         AFile(channel) = row("audiopath").ToString
@@ -93,10 +89,7 @@ Public Class VoiceCallClass
             client.Start()
         Catch ex As Exception
             ' Without the client no call can be placed: put the row back and stop the channel.
-            cmd = New OleDbCommand("update outbox set status='Pending' where autono=? and mobileno=?", cn)
-            cmd.Parameters.AddWithValue("@autono", row("autono"))
-            cmd.Parameters.AddWithValue("@mobileno", row("mobileno"))
-            cmd.ExecuteNonQuery()
+            OnRow("update outbox set status='Pending' where autono=? and mobileno=?", cn, row)
             ObjPBSignal(channel) = AppPath & "\Resources\Signal_strength_0.png"
             Status(channel) = "Stopped"
             Log("Cannot run the SIP client " & SipClient & ": " & ex.Message)
@@ -150,11 +143,19 @@ Public Class VoiceCallClass
             Status(channel) = "Failed: " & reason
         End If
         cmd.ExecuteNonQuery()
-        cmd = New OleDbCommand("delete from outbox where autono=? and mobileno=?", cn)
+        OnRow("delete from outbox where autono=? and mobileno=?", cn, row)
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Runs the SQL on the call's outbox row and returns the rows it changed. Resend may give two
+    ''' rows one AutoNo, so the row is named by its AutoNo and its number.
+    ''' </summary>
+    Private Function OnRow(ByVal sql As String, ByVal cn As OleDbConnection, ByVal row As Dictionary(Of String, Object)) As Integer
+        Dim cmd As New OleDbCommand(sql, cn)
         cmd.Parameters.AddWithValue("@autono", row("autono"))
         cmd.Parameters.AddWithValue("@mobileno", row("mobileno"))
-        cmd.ExecuteNonQuery()
-        Return True
+        Return cmd.ExecuteNonQuery()
     End Function
 
     ''' <summary>The columns that success and fail share, from MobileNo to CallSetupDuration.</summary>
