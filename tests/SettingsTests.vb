@@ -90,8 +90,6 @@ Public Class SettingsTests
                    settings.cmbchannel.Text = "Channel3"
                    settings.txtdelayd.Text = "2"
                    settings.cmbtyped.Text = "Before"
-                   settings.txtdtmfthrd.Text = "0"
-                   settings.txtdtmfinvd.Text = "0"
                    settings.savetool1.PerformClick()
                    Pump(0.3)
                    Assert.Equal(2, CInt(Scalar("select dialdelay from settings where channel='Channel3'")))

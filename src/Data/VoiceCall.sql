@@ -7,7 +7,7 @@ CREATE TABLE inbox (AutoNo LONG, MobileNo TEXT(50), AudioPath TEXT(255), Channel
 CREATE TABLE schedule (AutoNo LONG, MobileNo TEXT(50), AudioPath TEXT(255), Channel TEXT(50), Priority LONG, ScheduleDate DATETIME, ScheduleTime DATETIME, Status TEXT(50));
 CREATE TABLE groupmaster (GroupName TEXT(50), NoOfContact LONG);
 CREATE TABLE contactmaster (FirstName TEXT(50), LastName TEXT(50), MobileNo TEXT(50), GroupName TEXT(50), Active YESNO);
-CREATE TABLE settings (Channel TEXT(50), DialDelay LONG, DefaultFile TEXT(255), PlayType TEXT(50), PlayDelay LONG, InDelay LONG, Volume LONG, ConnectDelay LONG, StartTime TEXT(50), EndTime TEXT(50), FailAttempt LONG, FailPriority LONG, EnableDTMF YESNO, DTMFThresold LONG, DTMFInterval LONG);
+CREATE TABLE settings (Channel TEXT(50), DialDelay LONG, DefaultFile TEXT(255), PlayType TEXT(50), PlayDelay LONG, InDelay LONG, Volume LONG, ConnectDelay LONG, StartTime TEXT(50), EndTime TEXT(50), FailAttempt LONG, FailPriority LONG, EnableDTMF YESNO, DTMFThresold TEXT(50), DTMFInterval TEXT(50));
 CREATE TABLE smssettings (Channel TEXT(50), SMSText MEMO);
 CREATE TABLE usermanagement (UserName TEXT(50), UPassword TEXT(50), Validity DATETIME, Credit LONG, CheckActive YESNO, Priority TEXT(50), Channel TEXT(50), profile TEXT(50));
 CREATE TABLE forwardoutbox (FolderPath TEXT(255), AudioPath TEXT(255), VoiceProfile TEXT(50));
