@@ -10,6 +10,9 @@ Public Class VoiceCallClass
     ''' <summary>The SIP client program that Voip Settings starts, in the application folder.</summary>
     Public Shared SipClient As String = Path.Combine(Application.StartupPath, "brasatix-sipua.exe")
 
+    ''' <summary>Held by all channels while one files its call under the next AutoNo.</summary>
+    Private Shared ReadOnly FileLock As New Object
+
     Private ReadOnly channel As Integer
     Private ReadOnly volume As Integer
 
@@ -119,30 +122,33 @@ Public Class VoiceCallClass
         End While
         client.WaitForExit()
 
-        If complete <> "" Then
-            cmd = New OleDbCommand("insert into success values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cn)
-            cmd.Parameters.AddWithValue("@autono", FindNextNo("success"))
-            AddCallValues(cmd, row, calltime, setup)
-            cmd.Parameters.AddWithValue("@callduration", duration)
-            cmd.Parameters.AddWithValue("@callcomplete", complete = "Complete")
-            cmd.Parameters.AddWithValue("@reason", "Answered")
-            cmd.Parameters.AddWithValue("@detail", detail.ToString)
-            cmd.Parameters.AddWithValue("@messageid", row("messageid"))
-            cmd.Parameters.AddWithValue("@dtmfentry", dtmf)
-            Status(channel) = "Success"
-        Else
-            If reason = "" Then reason = "No answer from the SIP client"
-            cmd = New OleDbCommand("insert into fail values(?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cn)
-            cmd.Parameters.AddWithValue("@autono", FindNextNo("fail"))
-            AddCallValues(cmd, row, calltime, setup)
-            cmd.Parameters.AddWithValue("@reason", reason)
-            cmd.Parameters.AddWithValue("@detail", detail.ToString)
-            cmd.Parameters.AddWithValue("@failreason", reason)
-            cmd.Parameters.AddWithValue("@messageid", row("messageid"))
-            cmd.Parameters.AddWithValue("@attempt", row("attempt"))
-            Status(channel) = "Failed: " & reason
-        End If
-        cmd.ExecuteNonQuery()
+        ' One channel at a time takes the next AutoNo and files its row under it.
+        SyncLock FileLock
+            If complete <> "" Then
+                cmd = New OleDbCommand("insert into success values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cn)
+                cmd.Parameters.AddWithValue("@autono", FindNextNo("success"))
+                AddCallValues(cmd, row, calltime, setup)
+                cmd.Parameters.AddWithValue("@callduration", duration)
+                cmd.Parameters.AddWithValue("@callcomplete", complete = "Complete")
+                cmd.Parameters.AddWithValue("@reason", "Answered")
+                cmd.Parameters.AddWithValue("@detail", detail.ToString)
+                cmd.Parameters.AddWithValue("@messageid", row("messageid"))
+                cmd.Parameters.AddWithValue("@dtmfentry", dtmf)
+                Status(channel) = "Success"
+            Else
+                If reason = "" Then reason = "No answer from the SIP client"
+                cmd = New OleDbCommand("insert into fail values(?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cn)
+                cmd.Parameters.AddWithValue("@autono", FindNextNo("fail"))
+                AddCallValues(cmd, row, calltime, setup)
+                cmd.Parameters.AddWithValue("@reason", reason)
+                cmd.Parameters.AddWithValue("@detail", detail.ToString)
+                cmd.Parameters.AddWithValue("@failreason", reason)
+                cmd.Parameters.AddWithValue("@messageid", row("messageid"))
+                cmd.Parameters.AddWithValue("@attempt", row("attempt"))
+                Status(channel) = "Failed: " & reason
+            End If
+            cmd.ExecuteNonQuery()
+        End SyncLock
         OnRow("delete from outbox where autono=? and mobileno=?", cn, row)
         Return True
     End Function
