@@ -62,6 +62,8 @@ Public Module Ui
     Private Sub NewDatabase()
         ' The test host's folder is not the program's: point the program's paths at this one.
         AppPath = New Uri(Home).AbsoluteUri
+        ' Mono's file dialog opens on the desktop folder and stops on a message box where it is missing.
+        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
         VoiceCallClass.SipClient = Path.Combine(Home, "brasatix-sipua.exe")
         Folder = Path.Combine(Path.GetTempPath(), "vcm-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Folder)
