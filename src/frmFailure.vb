@@ -44,8 +44,8 @@ Public Class frmFailure
 
 
     Private Sub frmFailure_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        ' Runs each time the form is reactivated: the lists are refilled, the page is reset to 1
-        ' and ReadFolder reruns the current query.
+        ' Runs each time the form is reactivated: the lists are refilled and ReadFolder reruns
+        ' the current query on the page it showed.
         Me.WindowState = FormWindowState.Maximized
         Me.Width = ScreenW
         Me.Height = ScreenH
@@ -57,7 +57,6 @@ Public Class frmFailure
         ' Short Date output agreeing with the current culture's date string.
         com = New OleDbCommand("select count(*) from Fail " & " where " & "Format (CallDttm, 'Short Date')" & " ='" & Now.Date & "' ", con)
         totrow = CInt(com.ExecuteScalar)
-        pgnum = 1
         If (totrow Mod FailCount) > 0 Then
             totpg = CInt(Math.Truncate(totrow / FailCount) + 1)
         Else
@@ -70,6 +69,7 @@ Public Class frmFailure
         Me.Width = ScreenW
         Me.Height = ScreenH
         all = False
+        pgnum = 1
         query = "select top  " & FailCount & " * from Fail where " & "Format (CallDttm, 'Short Date')" & " ='" & Now.Date & "' order by AutoNo"
         ' The export query has no date filter, so exporting from the default view writes every row
         ' in Fail.
@@ -173,7 +173,7 @@ Public Class frmFailure
             totrow = count1
             ' The All view is not paged, so the label covers every row.
             If all = True Then
-                lblrec.Text = "1 To & " & count1
+                lblrec.Text = "1 To " & count1
                 Exit Sub
             End If
             ' Ceiling division: 2500 rows give 3 pages, 2000 give 2 and 0 give 0.
@@ -184,17 +184,18 @@ Public Class frmFailure
             End If
             ' Fewer rows than one page means everything is on page 1.
             If count1 < FailCount Then
-                lblrec.Text = "1 To & " & count1
+                lblrec.Text = "1 To " & count1
                 Exit Sub
             End If
             If pgnum = totpg Then
-                lblrec.Text = ((pgnum - 1) * FailCount) + 1 & " To & " & count1
+                lblrec.Text = ((pgnum - 1) * FailCount) + 1 & " To " & count1
                 Exit Sub
             Else
-                lblrec.Text = ((pgnum - 1) * FailCount) + 1 & " To & " & pgnum * FailCount
+                lblrec.Text = ((pgnum - 1) * FailCount) + 1 & " To " & pgnum * FailCount
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message & vbNewLine & ex.StackTrace, , "Error")
         End Try
     End Sub
 
@@ -361,10 +362,10 @@ Public Class frmFailure
     Private Sub exporttool_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles exporttool.Click
         Try
             Try
-                ' Every process named excel is ended, including workbooks open outside this
-                ' program. Failures here are ignored.
+                ' Every excel process with no window, as an earlier export may leave, is ended;
+                ' workbooks open outside this program stay. Failures here are ignored.
                 For Each objProcess As System.Diagnostics.Process In System.Diagnostics.Process.GetProcessesByName("excel")
-                    objProcess.Kill()
+                    If objProcess.MainWindowHandle = IntPtr.Zero Then objProcess.Kill()
                 Next
             Catch ex As Exception
             End Try
@@ -423,7 +424,7 @@ Public Class frmFailure
         While dr.Read
             For i = 0 To dr.FieldCount - 1
                 If dr(i).ToString <> Nothing Then
-                    a(i) = dr(i)
+                    a(i) = CsvField(dr(i))
                 Else
                     a(i) = ""
                 End If
@@ -441,48 +442,55 @@ Public Class frmFailure
         Dim xlWorkbook As Microsoft.Office.Interop.Excel.Workbook
         Dim xlWorksheet As Microsoft.Office.Interop.Excel.Worksheet
         Dim xlApp As New Microsoft.Office.Interop.Excel.Application
-        Dim excel As String
-        ' Strips \bin\debug, ignoring case, so a run from that folder uses the Data folder in the
-        ' project root.
-        excel = Replace(Application.StartupPath, "\bin\debug", "", 1, -1, CompareMethod.Text)
-        ext = filename.Substring(filename.LastIndexOf(".") + 1).ToLower
-        If ext = "xlsx" Then
-            excel = excel & "\Data\DummyFail.xlsx"
-        Else
-            excel = excel & "\Data\DummyFail.xls"
-        End If
-        Dim sourcepath As System.IO.FileInfo
-        sourcepath = New FileInfo(excel)
-        ' The matching template is copied over the chosen file, replacing any existing file, and
-        ' Excel then fills that copy.
-        sourcepath.CopyTo(filename, True)
+        Try
+            Dim excel As String
+            ' Strips \bin\debug, ignoring case, so a run from that folder uses the Data folder in the
+            ' project root.
+            excel = Replace(Application.StartupPath, "\bin\debug", "", 1, -1, CompareMethod.Text)
+            ext = filename.Substring(filename.LastIndexOf(".") + 1).ToLower
+            If ext = "xlsx" Then
+                excel = excel & "\Data\DummyFail.xlsx"
+            Else
+                excel = excel & "\Data\DummyFail.xls"
+            End If
+            Dim sourcepath As System.IO.FileInfo
+            sourcepath = New FileInfo(excel)
+            ' The matching template is copied over the chosen file, replacing any existing file, and
+            ' Excel then fills that copy.
+            sourcepath.CopyTo(filename, True)
 
-        xlWorkbook = xlApp.Workbooks.Open(filename)
-        xlWorksheet = CType(xlWorkbook.ActiveSheet, Microsoft.Office.Interop.Excel.Worksheet)
-        com = New OleDbCommand(expquery, con)
-        dr = com.ExecuteReader
-        ' Data starts at row 2; row 1 is left as the template has it.
-        k = 2
+            xlWorkbook = xlApp.Workbooks.Open(filename)
+            xlWorksheet = CType(xlWorkbook.ActiveSheet, Microsoft.Office.Interop.Excel.Worksheet)
+            com = New OleDbCommand(expquery, con)
+            dr = com.ExecuteReader
+            ' Data starts at row 2; row 1 is left as the template has it.
+            k = 2
 
-        While dr.Read
-            j = Asc("A")
-            ' Columns A to M take the 13 fields of expquery. The Chr arithmetic only works up to
-            ' column Z.
-            For i = 0 To 12
-                xlWorksheet.Range(Chr(j) & k).Value = dr(i)
-                j = j + 1
-            Next
-            k = k + 1
-        End While
-        dr.Close()
+            While dr.Read
+                j = Asc("A")
+                ' Columns A to M take the 13 fields of expquery. The Chr arithmetic only works up to
+                ' column Z.
+                For i = 0 To 12
+                    xlWorksheet.Range(Chr(j) & k).Value = dr(i)
+                    j = j + 1
+                Next
+                k = k + 1
+            End While
+            dr.Close()
 
-        xlWorkbook.Save()
-        xlWorkbook.Close()
-        ' Closes the Excel instance started here before the references are dropped.
-        xlApp.Quit()
-        xlWorksheet = Nothing
-        xlWorkbook = Nothing
-        xlApp = Nothing
+            xlWorkbook.Save()
+            xlWorkbook.Close()
+            ' Closes the Excel instance started here before the references are dropped.
+            xlApp.Quit()
+            xlWorksheet = Nothing
+            xlWorkbook = Nothing
+            xlApp = Nothing
+        Catch ex As Exception
+            ' A failed export still closes its reader and the Excel it started.
+            If dr IsNot Nothing Then dr.Close()
+            xlApp.Quit()
+            Throw
+        End Try
     End Sub
    
     Private Sub chkall_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkall.CheckedChanged
@@ -547,9 +555,15 @@ Public Class frmFailure
         Panel1.Hide()
     End Sub
     Private Sub cmdsearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsearch.Click
-        If txtdtfrom.Text = "" And txtdtto.Text = "" And txtmobile.Text = "" And cmbaudio.Text = "" And cmbpriority.Text = "" _
+        ' Any, the channel list's offered first choice, stands for every channel.
+        If cmbchannel.Text = "Any" Then cmbchannel.Text = ""
+        If (txtdtfrom.Text = "" Or txtdtto.Text = "") And txtmobile.Text = "" And cmbaudio.Text = "" And cmbpriority.Text = "" _
             And cmbchannel.Text = "" And cmbreason.Text = "" Then
             MsgBox("Enter Details for Proper Search.", , "Enter Details")
+            Exit Sub
+        End If
+        If (txtdtfrom.Text <> "" And Not IsDate(txtdtfrom.Text)) Or (txtdtto.Text <> "" And Not IsDate(txtdtto.Text)) Then
+            MsgBox("Enter a valid date.", , "Invalid Date")
             Exit Sub
         End If
         ' Each filter below adds the same clause to query, expquery and cntquery, so the list, the
@@ -565,10 +579,11 @@ Public Class frmFailure
         If txtdtfrom.Text <> "" And txtdtto.Text <> "" Then
             ' One day is added to the To date so that calls created at any time on that day fall
             ' inside the range; a To date of 18 June becomes the bound 19 June. The # date
-            ' literals are always written in M/d/yyyy form, whatever the user's culture.
-            expquery = expquery & " CreateddtTm between #" & Format(CDate(txtdtfrom.Text), "M/d/yyyy") & "# and  #" & Format(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)), "M/d/yyyy") & "# "
-            query = query & " CreateddtTm between #" & Format(CDate(txtdtfrom.Text), "M/d/yyyy") & "# and  #" & Format(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)), "M/d/yyyy") & "# "
-            cntquery = cntquery & " CreateddtTm between #" & Format(CDate(txtdtfrom.Text), "M/d/yyyy") & "# and  #" & Format(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)), "M/d/yyyy") & "# "
+            ' literals are always written in M/d/yyyy form, slashes escaped so that the user's
+            ' culture does not replace them.
+            expquery = expquery & " CreateddtTm between #" & Format(CDate(txtdtfrom.Text), "M\/d\/yyyy") & "# and  #" & Format(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)), "M\/d\/yyyy") & "# "
+            query = query & " CreateddtTm between #" & Format(CDate(txtdtfrom.Text), "M\/d\/yyyy") & "# and  #" & Format(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)), "M\/d\/yyyy") & "# "
+            cntquery = cntquery & " CreateddtTm between #" & Format(CDate(txtdtfrom.Text), "M\/d\/yyyy") & "# and  #" & Format(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)), "M\/d\/yyyy") & "# "
             flag = True
         End If
 
@@ -641,6 +656,7 @@ Public Class frmFailure
         query = query & " order by AutoNo"
         wherepart1 = " order by autono"
         search = True
+        all = False
         pgnum = 1
         Me.ReadFolder()
         Panel1.Hide()
@@ -671,6 +687,7 @@ Public Class frmFailure
         Me.ReadFolder()
     End Sub
     Private Sub cmdfirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdfirst.Click
+        If all Then Exit Sub
         pgnum = 1
         If search = False Then
             ' Paging uses nested TOP queries. The inner query keeps the last totrow - (pgnum - 1)
@@ -688,6 +705,7 @@ Public Class frmFailure
         Me.ReadFolder()
     End Sub
     Private Sub cmdlast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdlast.Click
+        If all Then Exit Sub
         ' On the last page the inner TOP is just the remainder. With 2500 rows, totpg is 3 and the
         ' inner query keeps 2500 - 2000 = 500 rows.
         pgnum = totpg
@@ -702,6 +720,7 @@ Public Class frmFailure
         Me.ReadFolder()
     End Sub
     Private Sub cmdprevious_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdprevious.Click
+        If all Then Exit Sub
         If pgnum > 1 Then
             pgnum = pgnum - 1
         End If
@@ -715,16 +734,17 @@ Public Class frmFailure
         Me.ReadFolder()
     End Sub
     Private Sub cmdnext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdnext.Click
+        If all Then Exit Sub
         If pgnum < totpg Then
             pgnum = pgnum + 1
             If pgnum = totpg Then
                 If search = False Then
-                    lblrec.Text = ((pgnum - 1) * FailCount) + 1 & " To & " & count
+                    lblrec.Text = ((pgnum - 1) * FailCount) + 1 & " To " & count
                 Else
-                    lblrec.Text = ((pgnum - 1) * FailCount) + 1 & " To & " & count1
+                    lblrec.Text = ((pgnum - 1) * FailCount) + 1 & " To " & count1
                 End If
             Else
-                lblrec.Text = ((pgnum - 1) * FailCount) + 1 & " To & " & pgnum * FailCount
+                lblrec.Text = ((pgnum - 1) * FailCount) + 1 & " To " & pgnum * FailCount
             End If
         End If
         If search = False Then

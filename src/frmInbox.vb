@@ -33,7 +33,6 @@ Public Class frmInbox
 
         com = New OleDbCommand("select count(*) from Inbox where Format (createddttm, 'Short Date') ='" & Now.Date & "'", con)
         totrow = com.ExecuteScalar
-        pgnum = 1
         ' The page count rounds up: 2500 rows give 3 pages, 2000 give 2, and 0 give 0.
         If totrow Mod InCount > 0 Then
             totpg = (totrow \ InCount) + 1
@@ -42,7 +41,7 @@ Public Class frmInbox
         End If
 
         ' This runs on every activation, so the combos and the list are refreshed whenever the
-        ' form regains focus, and the page resets to 1.
+        ' form regains focus, on the page it showed.
         FillChannel()
         FillReason()
         ' Mono activates an MDI child before its Load has set the query; Load reads the list then.
@@ -73,6 +72,7 @@ Public Class frmInbox
         Me.Width = ScreenW : Me.Height = ScreenH
 
         all = False
+        pgnum = 1
         ' Today's calls are matched as text, so a row counts only when its Short Date rendering
         ' equals the string form of Now.Date.
         query = "select top " & InCount & " * from Inbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by AutoNo"
@@ -145,7 +145,7 @@ Public Class frmInbox
 
             totrow = count1
             If all = True Then
-                lblrec.Text = "1 To & " & count1
+                lblrec.Text = "1 To " & count1
             Else
                 If totrow Mod InCount > 0 Then
                     totpg = (totrow \ InCount) + 1
@@ -153,14 +153,14 @@ Public Class frmInbox
                     totpg = (totrow \ InCount)
                 End If
                 If count1 < InCount Then
-                    lblrec.Text = "1 To & " & count1
+                    lblrec.Text = "1 To " & count1
                 Else
                     If pgnum = totpg Then
                         ' With 2500 rows, page 3 of 3 shows "2001 To & 2500" and page 2 shows
                         ' "1001 To & 2000".
-                        lblrec.Text = ((pgnum - 1) * InCount + 1) & " To & " & count1
+                        lblrec.Text = ((pgnum - 1) * InCount + 1) & " To " & count1
                     Else
-                        lblrec.Text = ((pgnum - 1) * InCount + 1) & " To & " & pgnum * InCount
+                        lblrec.Text = ((pgnum - 1) * InCount + 1) & " To " & pgnum * InCount
                     End If
                 End If
             End If
@@ -237,11 +237,11 @@ Public Class frmInbox
         Try
             Try
                 Dim p As Object
-                ' Every process named excel is ended before export, including any the user opened.
-                ' Failures here are ignored.
+                ' Every excel process with no window, as an earlier export may leave, is ended
+                ' before export; one the user opened keeps running. Failures here are ignored.
                 p = Process.GetProcessesByName("excel")
                 For Each p1 As Process In p
-                    p1.Kill()
+                    If p1.MainWindowHandle = IntPtr.Zero Then p1.Kill()
                 Next
             Catch ex As Exception
             End Try
@@ -282,14 +282,15 @@ Public Class frmInbox
         Dim sw As New StreamWriter(filename)
         sw.WriteLine("Mobile No,Audio Path,Channel,Create Date Time,Call Duration,Call Complete,Reason,Detail,CallType,DTMFEntry")
 
-        ' The export always covers every Inbox row in AutoNo order, whatever the list currently
-        ' shows.
-        com = New OleDbCommand("select MobileNo,AudioPath,Channel,CreateddtTm,CallDuration,CallComplete,Reason,Detail,CallType,DTMFEntry from Inbox order by AutoNo", con)
+        ' The export covers every row of the current search, or every Inbox row, in AutoNo
+        ' order, whatever the page.
+        com = New OleDbCommand(expquery, con)
+        If search Then searchvalues.ForEach(Sub(v) com.Parameters.AddWithValue("?", v))
         dr = com.ExecuteReader
         While dr.Read
             For i = 0 To dr.FieldCount - 1
                 If dr(i).ToString <> Nothing Then
-                    a(i) = dr(i)
+                    a(i) = CsvField(dr(i))
                 Else
                     a(i) = ""
                 End If
@@ -307,49 +308,57 @@ Public Class frmInbox
     Private Sub WriteExcel()
 
         Dim oXL As New Excel.ApplicationClass
-        Dim oWB As Excel.Workbook
-        Dim oSheet As Excel.Worksheet
+        Try
+            Dim oWB As Excel.Workbook
+            Dim oSheet As Excel.Worksheet
 
-        Dim SrcFile As String
-        Dim ext1 As String
+            Dim SrcFile As String
+            Dim ext1 As String
 
-        SrcFile = Application.StartupPath
-        ' Removes \bin\debug in any letter case, so the Data folder is also found when running
-        ' from a debug build folder.
-        SrcFile = Replace(SrcFile, "\bin\debug", "", 1, -1, CompareMethod.Text)
-        ext1 = filename.Substring(filename.LastIndexOf(".") + 1).ToLower
-        If ext1 = "xlsx" Then
-            SrcFile = SrcFile & "\Data\DummyInbox.xlsx"
-        Else
-            SrcFile = SrcFile & "\Data\DummyInbox.xls"
-        End If
-        Dim fileinfo As FileInfo
-        fileinfo = New FileInfo(SrcFile)
-        ' Overwrites any file already at the chosen path with the template.
-        fileinfo.CopyTo(filename, True)
+            SrcFile = Application.StartupPath
+            ' Removes \bin\debug in any letter case, so the Data folder is also found when running
+            ' from a debug build folder.
+            SrcFile = Replace(SrcFile, "\bin\debug", "", 1, -1, CompareMethod.Text)
+            ext1 = filename.Substring(filename.LastIndexOf(".") + 1).ToLower
+            If ext1 = "xlsx" Then
+                SrcFile = SrcFile & "\Data\DummyInbox.xlsx"
+            Else
+                SrcFile = SrcFile & "\Data\DummyInbox.xls"
+            End If
+            Dim fileinfo As FileInfo
+            fileinfo = New FileInfo(SrcFile)
+            ' Overwrites any file already at the chosen path with the template.
+            fileinfo.CopyTo(filename, True)
 
-        oWB = oXL.Workbooks.Open(filename)
-        oSheet = oWB.ActiveSheet
+            oWB = oXL.Workbooks.Open(filename)
+            oSheet = oWB.ActiveSheet
 
-        com = New OleDbCommand("select MobileNo,AudioPath,Channel,CreateddtTm,CallDuration,CallComplete,Reason,Detail,CallType,DTMFEntry from Inbox order by AutoNo", con)
-        dr = com.ExecuteReader
-        ' Data starts at row 2, and j runs from 65 (A) to 74 (J) for the ten fields. The third
-        ' record lands in A4:J4.
-        k = 2
-        While dr.Read
-            j = 65 : i = 0
-            While i <= 9
-                oSheet.Range(Chr(j) & k).Value = dr(i)
-                j = j + 1 : i = i + 1
+            com = New OleDbCommand(expquery, con)
+            If search Then searchvalues.ForEach(Sub(v) com.Parameters.AddWithValue("?", v))
+            dr = com.ExecuteReader
+            ' Data starts at row 2, and j runs from 65 (A) to 74 (J) for the ten fields. The third
+            ' record lands in A4:J4.
+            k = 2
+            While dr.Read
+                j = 65 : i = 0
+                While i <= 9
+                    oSheet.Range(Chr(j) & k).Value = dr(i)
+                    j = j + 1 : i = i + 1
+                End While
+                k = k + 1
             End While
-            k = k + 1
-        End While
 
-        dr.Close()
-        ' Quitting after the save leaves no Excel instance from this export.
-        oWB.Save() : oWB.Close() : oXL.Quit()
+            dr.Close()
+            ' Quitting after the save leaves no Excel instance from this export.
+            oWB.Save() : oWB.Close() : oXL.Quit()
 
-        oSheet = Nothing : oWB = Nothing : oXL = Nothing
+            oSheet = Nothing : oWB = Nothing : oXL = Nothing
+        Catch ex As Exception
+            ' A failed export still closes its reader and the Excel it started.
+            If dr IsNot Nothing Then dr.Close()
+            oXL.Quit()
+            Throw
+        End Try
     End Sub
 
     Private Sub chkall_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkall.CheckedChanged
@@ -427,6 +436,7 @@ Public Class frmInbox
     End Sub
 
     Private Sub cmdfirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdfirst.Click
+        If all Then Exit Sub
         pgnum = 1
         If search = False Then
             ' Pages are cut with nested TOP queries. The inner query takes the last totrow -
@@ -450,6 +460,7 @@ Public Class frmInbox
     End Sub
 
     Private Sub cmdlast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdlast.Click
+        If all Then Exit Sub
         pgnum = totpg
         If search = False Then
             query = "select top " & InCount & " * from [Select top " & totrow - ((pgnum - 1) * InCount) & " * from Inbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by autono desc; ]. as t1 order by autono"
@@ -464,11 +475,12 @@ Public Class frmInbox
     End Sub
 
     Private Sub cmdprevious_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdprevious.Click
+        If all Then Exit Sub
         ' Previous stops at page 1 and Next stops at totpg. ReadFolder rewrites lblrec afterwards
         ' either way.
         If pgnum > 1 Then
             pgnum = pgnum - 1
-            lblrec.Text = ((pgnum - 1) * InCount + 1) & " To & " & pgnum * InCount
+            lblrec.Text = ((pgnum - 1) * InCount + 1) & " To " & pgnum * InCount
         End If
 
         If search = False Then
@@ -480,6 +492,7 @@ Public Class frmInbox
     End Sub
 
     Private Sub cmdnext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdnext.Click
+        If all Then Exit Sub
         If pgnum < totpg Then
             pgnum = pgnum + 1
         End If
@@ -497,8 +510,11 @@ Public Class frmInbox
     End Sub
 
     Private Sub cmdsearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsearch.Click
-        If txtdtfrom.Text = "" And txtdtto.Text = "" And txtmobile.Text = "" And cmbaudio.Text = "" And cmbchannel.Text = "" And cmbreason.Text = "" Then
+        If (txtdtfrom.Text = "" Or txtdtto.Text = "") And txtmobile.Text = "" And cmbaudio.Text = "" And cmbchannel.Text = "" And cmbreason.Text = "" Then
             MsgBox("Enter Details for Proper Search.", , "Enter Details") : Exit Sub
+        End If
+        If (txtdtfrom.Text <> "" And Not IsDate(txtdtfrom.Text)) Or (txtdtto.Text <> "" And Not IsDate(txtdtto.Text)) Then
+            MsgBox("Enter a valid date.", , "Invalid Date") : Exit Sub
         End If
 
         flag = False : desc1 = False
@@ -509,13 +525,13 @@ Public Class frmInbox
 
         ' The date filter applies only when both From and To are filled.
         If Not txtdtfrom.Text = "" And Not txtdtto.Text = "" Then
-            ' Jet reads #...# literals as month/day/year, hence the M/d/yyyy format. The upper
-            ' bound is the day after To, so calls at any time on the To date are included. For
-            ' example, From 6/1/2011 and To 6/3/2011 give between #6/1/2011# and #6/4/2011#. CDate
-            ' throws on text it cannot read as a date.
-            expquery = expquery & " CreateddtTm between #" & Format(CDate(txtdtfrom.Text), "M/d/yyyy") & "# and  #" & Format(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)), "M/d/yyyy") & "# "
-            query = query & " CreateddtTm between #" & Format(CDate(txtdtfrom.Text), "M/d/yyyy") & "# and  #" & Format(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)), "M/d/yyyy") & "# "
-            cntquery = cntquery & " CreateddtTm between #" & Format(CDate(txtdtfrom.Text), "M/d/yyyy") & "# and  #" & Format(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)), "M/d/yyyy") & "# "
+            ' Jet reads #...# literals as month/day/year, hence the M/d/yyyy format with literal
+            ' slashes whatever the culture. The upper bound is the day after To, so calls at any
+            ' time on the To date are included. For example, From 6/1/2011 and To 6/3/2011 give
+            ' between #6/1/2011# and #6/4/2011#. Both dates were checked above.
+            expquery = expquery & " CreateddtTm between #" & Format(CDate(txtdtfrom.Text), "M\/d\/yyyy") & "# and  #" & Format(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)), "M\/d\/yyyy") & "# "
+            query = query & " CreateddtTm between #" & Format(CDate(txtdtfrom.Text), "M\/d\/yyyy") & "# and  #" & Format(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)), "M\/d\/yyyy") & "# "
+            cntquery = cntquery & " CreateddtTm between #" & Format(CDate(txtdtfrom.Text), "M\/d\/yyyy") & "# and  #" & Format(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)), "M\/d\/yyyy") & "# "
             flag = True
         End If
         If Not txtmobile.Text = "" Then
@@ -568,6 +584,7 @@ Public Class frmInbox
         ' Setting search to True makes ReadFolder bind searchvalues to both the list and count
         ' queries.
         search = True
+        all = False
         pgnum = 1
         ReadFolder() : Panel1.Hide()
     End Sub

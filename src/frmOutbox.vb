@@ -26,7 +26,6 @@ Public Class frmOutbox
         ' Access's Short Date format and the current culture producing the same text.
         com = New OleDbCommand("select count(*) from outbox where Format (createddttm, 'Short Date') ='" & Now.Date & "'", con)
         totrow = com.ExecuteScalar
-        pgnum = 1
         If totrow Mod OutCount > 0 Then
             ' Ceiling division: 2500 rows give 2 + 1 = 3 pages, 3000 rows give exactly 3, and 0
             ' rows give 0.
@@ -68,6 +67,7 @@ Public Class frmOutbox
         Me.Width = ScreenW
         Me.Height = ScreenH
         all = False
+        pgnum = 1
         ' Opens on today's calls only, first page.
         query = "select top " & OutCount & " * from Outbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by AutoNo"
         expquery = "select MobileNo,AudioPath,Channel,CreateddtTm,Priority,Status,MessageID,Attempt from Outbox order by AutoNo"
@@ -130,7 +130,7 @@ Public Class frmOutbox
             ' The All view has no top clause, so every row is on one page and page math is
             ' skipped.
             If all Then
-                lblrec.Text = "1 To & " & count1
+                lblrec.Text = "1 To " & count1
                 Exit Sub
             End If
             If totrow Mod OutCount > 0 Then
@@ -139,17 +139,18 @@ Public Class frmOutbox
                 totpg = Math.Truncate(totrow / OutCount)
             End If
             If count1 < OutCount Then
-                lblrec.Text = "1 To & " & count1
+                lblrec.Text = "1 To " & count1
             Else
                 ' Label example: OutCount 1000, 2500 records: page 2 shows 1001 to 2000, and page
                 ' 3 ends at the count, 2500.
                 If pgnum = totpg Then
-                    lblrec.Text = ((pgnum - 1) * OutCount) + 1 & " To & " & count1
+                    lblrec.Text = ((pgnum - 1) * OutCount) + 1 & " To " & count1
                 Else
-                    lblrec.Text = ((pgnum - 1) * OutCount) + 1 & " To & " & pgnum * OutCount
+                    lblrec.Text = ((pgnum - 1) * OutCount) + 1 & " To " & pgnum * OutCount
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message & vbNewLine & ex.StackTrace, , "Error")
         End Try
     End Sub
 
@@ -289,8 +290,9 @@ Public Class frmOutbox
         Try
             Try
                 Dim oProcess = System.Diagnostics.Process.GetProcessesByName("excel")
+                ' Only an excel process with no window, as an earlier export may leave, is ended.
                 For Each p As System.Diagnostics.Process In oProcess
-                    p.Kill()
+                    If p.MainWindowHandle = IntPtr.Zero Then p.Kill()
                 Next
             Catch ex As Exception
 
@@ -332,15 +334,15 @@ Public Class frmOutbox
     Private Sub WriteText()
         Dim writer As New StreamWriter(filename)
         writer.WriteLine("Mobile No,Audio Path,Channel,Create Date Time,Priority,Status,MessageID,Attempt")
-        ' Always exports the whole Outbox in AutoNo order, regardless of the current filter or
-        ' page.
-        com = New OleDbCommand("select MobileNo,AudioPath,Channel,CreateddtTm,Priority,Status,MessageID,Attempt from Outbox order by AutoNo", con)
+        ' Exports every row of the current search, or the whole Outbox, in AutoNo order, whatever
+        ' the page.
+        com = New OleDbCommand(expquery, con)
         dr = com.ExecuteReader
         While dr.Read
             For i = 0 To dr.FieldCount - 1
                 If Not dr(i).ToString = Nothing Then
                     ' a(15) holds up to 16 fields. The query returns 8.
-                    a(i) = dr(i)
+                    a(i) = CsvField(dr(i))
                 Else
                     a(i) = ""
                 End If
@@ -358,45 +360,52 @@ Public Class frmOutbox
 
     Private Sub WriteExcel()
         Dim oExcel As New Excel.Application
-        Dim oBook As Excel.Workbook
-        Dim oSheet As Excel.Worksheet
-        Dim fpath, ext As String, info As FileInfo
-        ' Drops a \bin\debug suffix, case-insensitively and once, so the template is found beside
-        ' the project when run from the debugger.
-        fpath = Replace(Application.StartupPath, "\bin\debug", "", 1, , CompareMethod.Text)
-        ext = filename.Substring(filename.LastIndexOf(".") + 1).ToLower
-        If ext = "xlsx" Then
-            fpath = fpath & "\Data\DummyOutbox.xlsx"
-        Else
-            fpath = fpath & "\Data\DummyOutbox.xls"
-        End If
-        info = New FileInfo(fpath)
-        ' The chosen file is overwritten with a copy of the template before data is written.
-        info.CopyTo(filename, True)
-        oBook = oExcel.Workbooks.Open(filename)
-        oSheet = oBook.ActiveSheet
-        com = New OleDbCommand("select MobileNo,AudioPath,Channel,CreateddtTm,Priority,Status,MessageID,Attempt from Outbox order by AutoNo", con)
-        dr = com.ExecuteReader
-        ' Data starts at row 2. Row 1 stays as the template has it.
-        k = 2
-        While dr.Read
-            j = 65
-            For i = 0 To 7
-                ' Chr(65 + i) gives the column letter: i = 0 is A and i = 7 is H.
-                oSheet.Range(Chr(j) & k).Value = dr(i)
-                j += 1
-            Next
-            k += 1
-        End While
-        dr.Close()
-        oBook.Save()
-        oBook.Close()
+        Try
+            Dim oBook As Excel.Workbook
+            Dim oSheet As Excel.Worksheet
+            Dim fpath, ext As String, info As FileInfo
+            ' Drops a \bin\debug suffix, case-insensitively and once, so the template is found beside
+            ' the project when run from the debugger.
+            fpath = Replace(Application.StartupPath, "\bin\debug", "", 1, , CompareMethod.Text)
+            ext = filename.Substring(filename.LastIndexOf(".") + 1).ToLower
+            If ext = "xlsx" Then
+                fpath = fpath & "\Data\DummyOutbox.xlsx"
+            Else
+                fpath = fpath & "\Data\DummyOutbox.xls"
+            End If
+            info = New FileInfo(fpath)
+            ' The chosen file is overwritten with a copy of the template before data is written.
+            info.CopyTo(filename, True)
+            oBook = oExcel.Workbooks.Open(filename)
+            oSheet = oBook.ActiveSheet
+            com = New OleDbCommand(expquery, con)
+            dr = com.ExecuteReader
+            ' Data starts at row 2. Row 1 stays as the template has it.
+            k = 2
+            While dr.Read
+                j = 65
+                For i = 0 To 7
+                    ' Chr(65 + i) gives the column letter: i = 0 is A and i = 7 is H.
+                    oSheet.Range(Chr(j) & k).Value = dr(i)
+                    j += 1
+                Next
+                k += 1
+            End While
+            dr.Close()
+            oBook.Save()
+            oBook.Close()
 
-        oExcel.Quit()
+            oExcel.Quit()
 
-        oSheet = Nothing
-        oBook = Nothing
-        oExcel = Nothing
+            oSheet = Nothing
+            oBook = Nothing
+            oExcel = Nothing
+        Catch ex As Exception
+            ' A failed export still closes its reader and the Excel it started.
+            If dr IsNot Nothing Then dr.Close()
+            oExcel.Quit()
+            Throw
+        End Try
     End Sub
 
     Private Sub chkall_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkall.CheckedChanged
@@ -422,8 +431,9 @@ Public Class frmOutbox
     End Sub
 
     Private Sub pendingtool_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pendingtool.Click
-        ' With chkall checked, every row in the table is set to Pending, not only the listed ones.
-        If chkall.Checked Then
+        ' With chkall checked in the All view, which lists every row, the whole table is set to
+        ' Pending; elsewhere only the checked rows are.
+        If chkall.Checked And all Then
             Dim sql As String
             sql = "update outbox set status ='Pending' "
             com = New OleDbCommand(sql, con)
@@ -489,8 +499,12 @@ Public Class frmOutbox
 
     Private Sub cmdsearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdsearch.Click
         ' A search with every field empty is refused here.
-        If txtdtfrom.Text = "" And txtdtto.Text = "" And txtmobile.Text = "" And cmbaudio.Text = "" And cmbchannel.Text = "" And cmbpriority.Text = "" Then
+        If (txtdtfrom.Text = "" Or txtdtto.Text = "") And txtmobile.Text = "" And cmbaudio.Text = "" And cmbchannel.Text = "" And cmbpriority.Text = "" Then
             MsgBox("Enter Details for Proper Search.", , "Enter Details")
+            Exit Sub
+        End If
+        If (txtdtfrom.Text <> "" And Not IsDate(txtdtfrom.Text)) Or (txtdtto.Text <> "" And Not IsDate(txtdtto.Text)) Then
+            MsgBox("Enter a valid date.", , "Invalid Date")
             Exit Sub
         End If
         ' flag records whether a criterion is already present, so each later one is joined with "
@@ -506,10 +520,10 @@ Public Class frmOutbox
             ' Both dates are needed, and one alone adds no date criterion. The upper bound is the
             ' day after txtdtto, so calls at any time on the To day match. From 6/1/2011 to
             ' 6/3/2011 becomes between #6/1/2011# and #6/4/2011#. Jet reads # literals as
-            ' month/day/year, hence the fixed M/d/yyyy format.
-            expquery = expquery & " CreateddtTm between #" & Format(CDate(txtdtfrom.Text), "M/d/yyyy") & "# and  #" & Format(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)), "M/d/yyyy") & "# "
-            query = query & " CreateddtTm between #" & Format(CDate(txtdtfrom.Text), "M/d/yyyy") & "# and  #" & Format(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)), "M/d/yyyy") & "# "
-            cntquery = cntquery & " CreateddtTm between #" & Format(CDate(txtdtfrom.Text), "M/d/yyyy") & "# and  #" & Format(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)), "M/d/yyyy") & "# "
+            ' month/day/year, hence the fixed M/d/yyyy format with literal slashes.
+            expquery = expquery & " CreateddtTm between #" & Format(CDate(txtdtfrom.Text), "M\/d\/yyyy") & "# and  #" & Format(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)), "M\/d\/yyyy") & "# "
+            query = query & " CreateddtTm between #" & Format(CDate(txtdtfrom.Text), "M\/d\/yyyy") & "# and  #" & Format(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)), "M\/d\/yyyy") & "# "
+            cntquery = cntquery & " CreateddtTm between #" & Format(CDate(txtdtfrom.Text), "M\/d\/yyyy") & "# and  #" & Format(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)), "M\/d\/yyyy") & "# "
             flag = True
         End If
         If txtmobile.Text <> "" Then
@@ -567,12 +581,14 @@ Public Class frmOutbox
         query = query & " order by AutoNo"
         wherepart1 = " order by autono"
         search = True
+        all = False
         pgnum = 1
         ReadFolder()
         Panel1.Hide()
     End Sub
 
     Private Sub cmdfirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdfirst.Click
+        If all Then Exit Sub
         pgnum = 1
         If Not search Then
             ' The inner select takes the rows from this page to the end, newest first, and the
@@ -594,6 +610,7 @@ Public Class frmOutbox
     End Sub
 
     Private Sub cmdlast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdlast.Click
+        If all Then Exit Sub
         ' On the last page the inner top is totrow minus the earlier pages, e.g. 2500 - 2000 =
         ' 500, so the outer top 1000 returns just those 500 rows.
         pgnum = totpg
@@ -613,6 +630,7 @@ Public Class frmOutbox
     End Sub
 
     Private Sub cmdprevious_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdprevious.Click
+        If all Then Exit Sub
         ' pgnum never drops below 1, so Previous on the first page reloads that page.
         If pgnum > 1 Then
             pgnum -= 1
@@ -630,6 +648,7 @@ Public Class frmOutbox
     End Sub
 
     Private Sub cmdnext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdnext.Click
+        If all Then Exit Sub
         ' pgnum never passes totpg, so Next on the last page reloads that page.
         If pgnum < totpg Then
             pgnum += 1

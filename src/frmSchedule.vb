@@ -180,54 +180,66 @@ Public Class frmSchedule
     End Sub
 
     Private Sub pausetool_Click(sender As Object, e As EventArgs) Handles pausetool.Click
-        For Each li In lsvschedule.CheckedItems
-            mobile = li.SubItems(2).Text
-            strdt = li.SubItems(6).Text
-            strtime = li.SubItems(7).Text
-            com1 = New OleDbCommand("select status from schedule where mobileno=? and scheduledate like ? and scheduletime like ? ", con)
-            com1.Parameters.AddWithValue("@mobileno", mobile)
-            com1.Parameters.Add("@scheduledate", OleDbType.Date).Value = CDate(strdt)
-            com1.Parameters.Add("@scheduletime", OleDbType.Date).Value = CDate(strtime)
-            dr1 = com1.ExecuteReader
-            dr1.Read()
-            ' Only UnProcessed calls are paused. Any other status is left alone.
-            If dr1("status") = "UnProcessed" Then
-                com = New OleDbCommand("update schedule set status='Pause' where mobileno=? and scheduledate like ? and scheduletime like ? ", con)
-                com.Parameters.AddWithValue("@mobileno", mobile)
-                com.Parameters.Add("@scheduledate", OleDbType.Date).Value = CDate(strdt)
-                com.Parameters.Add("@scheduletime", OleDbType.Date).Value = CDate(strtime)
-                com.ExecuteNonQuery()
-            End If
-            dr1.Close()
-        Next
-        ReadFolder()
-        chkall.Checked = False
+        Try
+            For Each li In lsvschedule.CheckedItems
+                mobile = li.SubItems(2).Text
+                strdt = li.SubItems(6).Text
+                strtime = li.SubItems(7).Text
+                com1 = New OleDbCommand("select status from schedule where mobileno=? and scheduledate like ? and scheduletime like ? ", con)
+                com1.Parameters.AddWithValue("@mobileno", mobile)
+                com1.Parameters.Add("@scheduledate", OleDbType.Date).Value = CDate(strdt)
+                com1.Parameters.Add("@scheduletime", OleDbType.Date).Value = CDate(strtime)
+                dr1 = com1.ExecuteReader
+                dr1.Read()
+                ' Only UnProcessed calls are paused. Any other status is left alone.
+                If dr1("status") = "UnProcessed" Then
+                    com = New OleDbCommand("update schedule set status='Pause' where mobileno=? and scheduledate like ? and scheduletime like ? ", con)
+                    com.Parameters.AddWithValue("@mobileno", mobile)
+                    com.Parameters.Add("@scheduledate", OleDbType.Date).Value = CDate(strdt)
+                    com.Parameters.Add("@scheduletime", OleDbType.Date).Value = CDate(strtime)
+                    com.ExecuteNonQuery()
+                End If
+                dr1.Close()
+            Next
+            ReadFolder()
+            chkall.Checked = False
+        Catch ex As Exception
+            ' The reader is closed so that later commands on the connection still run.
+            If dr1 IsNot Nothing Then dr1.Close()
+            MsgBox(ex.Message & vbCrLf & ex.StackTrace, MsgBoxStyle.OkOnly, "Error")
+        End Try
     End Sub
 
 
     Private Sub resumetool_Click(sender As Object, e As EventArgs) Handles resumetool.Click
-        For Each li In lsvschedule.CheckedItems
-            mobile = li.SubItems(2).Text
-            strdt = li.SubItems(6).Text
-            strtime = li.SubItems(7).Text
-            com1 = New OleDbCommand("select status from schedule where mobileno=? and scheduledate like ? and scheduletime like ? ", con)
-            com1.Parameters.AddWithValue("@mobileno", mobile)
-            com1.Parameters.Add("@scheduledate", OleDbType.Date).Value = CDate(strdt)
-            com1.Parameters.Add("@scheduletime", OleDbType.Date).Value = CDate(strtime)
-            dr1 = com1.ExecuteReader
-            dr1.Read()
-            ' Only paused calls go back to UnProcessed.
-            If dr1("status") = "Pause" Then
-                com = New OleDbCommand("update schedule set status='UnProcessed' where mobileno=? and scheduledate like ? and scheduletime like ? ", con)
-                com.Parameters.AddWithValue("@mobileno", mobile)
-                com.Parameters.Add("@scheduledate", OleDbType.Date).Value = CDate(strdt)
-                com.Parameters.Add("@scheduletime", OleDbType.Date).Value = CDate(strtime)
-                com.ExecuteNonQuery()
-            End If
-            dr1.Close()
-        Next
-        ReadFolder()
-        chkall.Checked = False
+        Try
+            For Each li In lsvschedule.CheckedItems
+                mobile = li.SubItems(2).Text
+                strdt = li.SubItems(6).Text
+                strtime = li.SubItems(7).Text
+                com1 = New OleDbCommand("select status from schedule where mobileno=? and scheduledate like ? and scheduletime like ? ", con)
+                com1.Parameters.AddWithValue("@mobileno", mobile)
+                com1.Parameters.Add("@scheduledate", OleDbType.Date).Value = CDate(strdt)
+                com1.Parameters.Add("@scheduletime", OleDbType.Date).Value = CDate(strtime)
+                dr1 = com1.ExecuteReader
+                dr1.Read()
+                ' Only paused calls go back to UnProcessed.
+                If dr1("status") = "Pause" Then
+                    com = New OleDbCommand("update schedule set status='UnProcessed' where mobileno=? and scheduledate like ? and scheduletime like ? ", con)
+                    com.Parameters.AddWithValue("@mobileno", mobile)
+                    com.Parameters.Add("@scheduledate", OleDbType.Date).Value = CDate(strdt)
+                    com.Parameters.Add("@scheduletime", OleDbType.Date).Value = CDate(strtime)
+                    com.ExecuteNonQuery()
+                End If
+                dr1.Close()
+            Next
+            ReadFolder()
+            chkall.Checked = False
+        Catch ex As Exception
+            ' The reader is closed so that later commands on the connection still run.
+            If dr1 IsNot Nothing Then dr1.Close()
+            MsgBox(ex.Message & vbCrLf & ex.StackTrace, MsgBoxStyle.OkOnly, "Error")
+        End Try
     End Sub
 
     Private Sub exporttool_Click(sender As Object, e As EventArgs) Handles exporttool.Click
@@ -278,7 +290,7 @@ Public Class frmSchedule
                 If dr(i).ToString <> Nothing Then
                     ' a holds seven slots (0 to 6), one per selected column. Selecting more
                     ' columns would overrun it.
-                    a(i) = dr(i)
+                    a(i) = CsvField(dr(i))
                 Else
                     a(i) = ""
                 End If
@@ -295,51 +307,58 @@ Public Class frmSchedule
 
     Private Sub WriteExcel()
         Dim ObjExcel As New Excel.Application
-        Dim objBook As Excel.Workbook
-        Dim objsheet As Excel.Worksheet
-        ' Replace is case-sensitive by default, so only the exact lowercase "\bin\debug" is
-        ' removed.
-        Dim str As String = Replace(Application.StartupPath, "\bin\debug", "")
-        Dim extension As String
+        Try
+            Dim objBook As Excel.Workbook
+            Dim objsheet As Excel.Worksheet
+            ' Replace is case-sensitive by default, so only the exact lowercase "\bin\debug" is
+            ' removed.
+            Dim str As String = Replace(Application.StartupPath, "\bin\debug", "")
+            Dim extension As String
 
-        extension = filename.Substring(filename.LastIndexOf(".") + 1).ToLower
-        If extension = "xlsx" Then
-            str = str & "\Data\DummySchedule.xlsx"
-        Else
-            str = str & "\Data\DummySchedule.xls"
-        End If
-        Dim f As FileInfo
-        f = New FileInfo(str)
-        ' The template is copied over the target, replacing any existing file, and the data is
-        ' then written into that copy.
-        f.CopyTo(filename, True)
-        objBook = ObjExcel.Workbooks.Open(filename)
-        objsheet = objBook.ActiveSheet
-        com = New OleDbCommand("select MobileNo,AudioPath,Channel,Priority,ScheduleDate,ScheduleTime,Status from schedule order by autono", con)
-        dr = com.ExecuteReader
-        ' Data starts on row 2. Row 1 stays as the template has it.
-        k = 2
-        While dr.Read
-            ' 65 is the character code of "A", so fields 0 to 6 go to columns A to G. For example,
-            ' field 3 is Chr(68), which is "D". Chr gives one letter, so this cannot reach past
-            ' column Z.
-            j = 65
-            i = 0
-            Do
-                objsheet.Range(Chr(j) & k).Value = dr(i)
-                j += 1
-                i += 1
-            Loop Until i = 7
-            k += 1
-        End While
-        dr.Close()
-        objBook.Save()
-        objBook.Close()
-        ' Quit closes the Excel instance created at the top of this method.
-        ObjExcel.Quit()
-        objsheet = Nothing
-        objBook = Nothing
-        ObjExcel = Nothing
+            extension = filename.Substring(filename.LastIndexOf(".") + 1).ToLower
+            If extension = "xlsx" Then
+                str = str & "\Data\DummySchedule.xlsx"
+            Else
+                str = str & "\Data\DummySchedule.xls"
+            End If
+            Dim f As FileInfo
+            f = New FileInfo(str)
+            ' The template is copied over the target, replacing any existing file, and the data is
+            ' then written into that copy.
+            f.CopyTo(filename, True)
+            objBook = ObjExcel.Workbooks.Open(filename)
+            objsheet = objBook.ActiveSheet
+            com = New OleDbCommand("select MobileNo,AudioPath,Channel,Priority,ScheduleDate,ScheduleTime,Status from schedule order by autono", con)
+            dr = com.ExecuteReader
+            ' Data starts on row 2. Row 1 stays as the template has it.
+            k = 2
+            While dr.Read
+                ' 65 is the character code of "A", so fields 0 to 6 go to columns A to G. For example,
+                ' field 3 is Chr(68), which is "D". Chr gives one letter, so this cannot reach past
+                ' column Z.
+                j = 65
+                i = 0
+                Do
+                    objsheet.Range(Chr(j) & k).Value = dr(i)
+                    j += 1
+                    i += 1
+                Loop Until i = 7
+                k += 1
+            End While
+            dr.Close()
+            objBook.Save()
+            objBook.Close()
+            ' Quit closes the Excel instance created at the top of this method.
+            ObjExcel.Quit()
+            objsheet = Nothing
+            objBook = Nothing
+            ObjExcel = Nothing
+        Catch ex As Exception
+            ' A failed export still closes its reader and the Excel it started.
+            If dr IsNot Nothing Then dr.Close()
+            ObjExcel.Quit()
+            Throw
+        End Try
     End Sub
 
     Private Sub chkall_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkall.CheckedChanged

@@ -25,8 +25,8 @@ Public Class frmSent
 
 
     ''' <summary>
-    ''' Runs on every activation: it reloads the filter lists, re-counts today's rows and resets
-    ''' pgnum to 1 before reloading the list with the current query.
+    ''' Runs on every activation: it reloads the filter lists, re-counts today's rows and reloads
+    ''' the list with the current query, on the page it showed.
     ''' </summary>
     Private Sub frmSent_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         WindowState = FormWindowState.Maximized
@@ -39,7 +39,6 @@ Public Class frmSent
         'Paging Code
         com = New OleDbCommand("select count(*) from Success where Format (CallDttm, 'Short Date') ='" & Now.Date & "' ", con)
         totrow = com.ExecuteScalar
-        pgnum = 1
         If totrow Mod SentCount > 0 Then
             ' totpg is the page count rounded up: 2500 rows give 3 pages, 2000 give 2, and none
             ' give 0. Truncate is needed because / on integers returns a Double.
@@ -55,6 +54,7 @@ Public Class frmSent
         Width = ScreenW
         Height = ScreenH
         all = False
+        pgnum = 1
         ' Today's rows are matched as text. VB renders Now.Date (midnight) as the short date
         ' alone, and Format(..., 'Short Date') uses the regional short date, so both sides follow
         ' the machine's regional settings.
@@ -171,7 +171,7 @@ Public Class frmSent
             ' The all view loads every row with no TOP, so the label covers the full count and no
             ' page numbers are computed.
             If all = True Then
-                lblrec.Text = "1 To & " & count1
+                lblrec.Text = "1 To " & count1
                 Exit Sub
             End If
 
@@ -187,18 +187,18 @@ Public Class frmSent
             ' When there are fewer rows than one page, the label always shows 1 to the count.
             ' Otherwise page 2 of 2500 shows 1001 to 2000, and the last page ends at the total.
             If count1 < SentCount Then
-                lblrec.Text = "1 To & " & count1
+                lblrec.Text = "1 To " & count1
             Else
                 If pgnum = totpg Then
-                    lblrec.Text = ((pgnum - 1) * SentCount) + 1 & " To & " & count1
+                    lblrec.Text = ((pgnum - 1) * SentCount) + 1 & " To " & count1
                 Else
-                    lblrec.Text = ((pgnum - 1) * SentCount) + 1 & " To & " & (pgnum) * SentCount
+                    lblrec.Text = ((pgnum - 1) * SentCount) + 1 & " To " & (pgnum) * SentCount
                 End If
             End If
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message & vbNewLine & ex.StackTrace, , "Error")
         End Try
     End Sub
 
@@ -382,8 +382,9 @@ Public Class frmSent
         Try
 
             Try
+                ' Only an excel process with no window, as an earlier export may leave, is ended.
                 For Each p As Process In Process.GetProcessesByName("excel")
-                    p.Kill()
+                    If p.MainWindowHandle = IntPtr.Zero Then p.Kill()
                 Next
             Catch ex As Exception
             End Try
@@ -431,8 +432,8 @@ Public Class frmSent
             For i = 0 To dr.FieldCount - 1
                 If (dr(i).ToString <> Nothing) Then
                     ' a holds up to 16 values, and expquery returns 14. Values are joined with
-                    ' commas as they are, without quoting.
-                    a(i) = dr(i)
+                    ' commas, each quoted by CsvField when it needs it.
+                    a(i) = CsvField(dr(i))
                 Else
                     a(i) = ""
                 End If
@@ -449,44 +450,51 @@ Public Class frmSent
     End Sub
     Private Sub WriteExcel()
         Dim xl As New Microsoft.Office.Interop.Excel.Application
-        Dim sh As Microsoft.Office.Interop.Excel.Worksheet
-        Dim npath, s As String
-        ' Removing \bin\debug (case-insensitive) lets a run from the build folder find the Data
-        ' folder beside the project; an installed copy keeps the startup path.
-        npath = Replace(Application.StartupPath, "\bin\debug", "", 1, , CompareMethod.Text)
-        s = filename.Substring(filename.LastIndexOf(".") + 1)
-        s = s.ToLower
-        If s = "xlsx" Then
-            npath = npath & "\Data\DummySuccess.xlsx"
-        Else
-            npath = npath & "\Data\DummySuccess.xls"
-        End If
-        f = New FileInfo(npath)
-        ' The export starts from a copy of the template, overwriting any file already at the
-        ' chosen path. The template's first row is kept, and data starts on row 2.
-        f.CopyTo(filename, True)
-        Dim wb As Microsoft.Office.Interop.Excel.Workbook = xl.Workbooks.Open(filename)
-        sh = wb.ActiveSheet
-        com = New OleDbCommand(expquery, con)
-        dr = com.ExecuteReader
-        k = 2
-        Do While dr.Read
-            j = 65
-            i = 0
-            ' Writes 14 fields per row into columns A to N. i > 13 must match the field count of
-            ' expquery, and Chr(65 + i) covers columns A to Z only.
-            Do
-                sh.Range(Chr(j) & k).Value = dr(i)
-                j = j + 1
-                i = i + 1
-            Loop Until (i > 13)
-            k = k + 1
-        Loop
-        dr.Close()
-        wb.Save()
-        wb.Close()
-        xl.Quit()
-        sh = Nothing : wb = Nothing : xl = Nothing
+        Try
+            Dim sh As Microsoft.Office.Interop.Excel.Worksheet
+            Dim npath, s As String
+            ' Removing \bin\debug (case-insensitive) lets a run from the build folder find the Data
+            ' folder beside the project; an installed copy keeps the startup path.
+            npath = Replace(Application.StartupPath, "\bin\debug", "", 1, , CompareMethod.Text)
+            s = filename.Substring(filename.LastIndexOf(".") + 1)
+            s = s.ToLower
+            If s = "xlsx" Then
+                npath = npath & "\Data\DummySuccess.xlsx"
+            Else
+                npath = npath & "\Data\DummySuccess.xls"
+            End If
+            f = New FileInfo(npath)
+            ' The export starts from a copy of the template, overwriting any file already at the
+            ' chosen path. The template's first row is kept, and data starts on row 2.
+            f.CopyTo(filename, True)
+            Dim wb As Microsoft.Office.Interop.Excel.Workbook = xl.Workbooks.Open(filename)
+            sh = wb.ActiveSheet
+            com = New OleDbCommand(expquery, con)
+            dr = com.ExecuteReader
+            k = 2
+            Do While dr.Read
+                j = 65
+                i = 0
+                ' Writes 14 fields per row into columns A to N. i > 13 must match the field count of
+                ' expquery, and Chr(65 + i) covers columns A to Z only.
+                Do
+                    sh.Range(Chr(j) & k).Value = dr(i)
+                    j = j + 1
+                    i = i + 1
+                Loop Until (i > 13)
+                k = k + 1
+            Loop
+            dr.Close()
+            wb.Save()
+            wb.Close()
+            xl.Quit()
+            sh = Nothing : wb = Nothing : xl = Nothing
+        Catch ex As Exception
+            ' A failed export still closes its reader and the Excel it started.
+            If dr IsNot Nothing Then dr.Close()
+            xl.Quit()
+            Throw
+        End Try
     End Sub
 
     Private Sub chkall_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkall.CheckedChanged
@@ -574,8 +582,10 @@ Public Class frmSent
 
     Private Sub cmdsearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsearch.Click
         ' A search needs at least one filled field.
-        If txtdtfrom.Text = "" And txtdtto.Text = "" And txtmobile.Text = "" And cmbaudio.Text = "" And cmbpriority.Text = "" And cmbchannel.Text = "" And cmbreason.Text = "" And cmbcomplete.Text = "" Then
+        If (txtdtfrom.Text = "" Or txtdtto.Text = "") And txtmobile.Text = "" And cmbaudio.Text = "" And cmbpriority.Text = "" And cmbchannel.Text = "" And cmbreason.Text = "" And cmbcomplete.Text = "" Then
             MsgBox("Enter Details for Proper Search.", , "Enter Details")
+        ElseIf (txtdtfrom.Text <> "" And Not IsDate(txtdtfrom.Text)) Or (txtdtto.Text <> "" And Not IsDate(txtdtto.Text)) Then
+            MsgBox("Enter a valid date.", , "Invalid Date")
         Else
             ' flag records whether a condition has been written yet, so " and " goes only between
             ' conditions.
@@ -589,10 +599,10 @@ Public Class frmSent
             If (txtdtfrom.Text <> "") And (txtdtto.Text <> "") Then
                 ' A date condition is added only when both dates are set. The to-date gets one day
                 ' added so calls made during that day still fall before the upper bound. Dates are
-                ' written M/d/yyyy because Jet reads # literals month first.
-                expquery = expquery & " CreateddtTm between #" & Format(CDate(txtdtfrom.Text), "M/d/yyyy") & "# and  #" & Format(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)), "M/d/yyyy") & "# "
-                query = query & " CreateddtTm between #" & Format(CDate(txtdtfrom.Text), "M/d/yyyy") & "# and  #" & Format(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)), "M/d/yyyy") & "# "
-                cntquery = cntquery & " CreateddtTm between #" & Format(CDate(txtdtfrom.Text), "M/d/yyyy") & "# and  #" & Format(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)), "M/d/yyyy") & "# "
+                ' written M/d/yyyy, with literal slashes, because Jet reads # literals month first.
+                expquery = expquery & " CreateddtTm between #" & Format(CDate(txtdtfrom.Text), "M\/d\/yyyy") & "# and  #" & Format(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)), "M\/d\/yyyy") & "# "
+                query = query & " CreateddtTm between #" & Format(CDate(txtdtfrom.Text), "M\/d\/yyyy") & "# and  #" & Format(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)), "M\/d\/yyyy") & "# "
+                cntquery = cntquery & " CreateddtTm between #" & Format(CDate(txtdtfrom.Text), "M\/d\/yyyy") & "# and  #" & Format(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)), "M\/d\/yyyy") & "# "
                 flag = True
             End If
             If txtmobile.Text <> "" Then
@@ -676,6 +686,7 @@ Public Class frmSent
             ' wherepart1 is the order clause that the paging buttons append to wherepart.
             wherepart1 = " order by autono"
             search = True
+            all = False
             pgnum = 1
             ReadFolder()
             Panel1.Hide()
@@ -704,6 +715,7 @@ Public Class frmSent
 
 
     Private Sub cmdfirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdfirst.Click
+        If all Then Exit Sub
         pgnum = 1
         If search = False Then
             ' Page query for the default day view. The inner select keeps the last (totrow -
@@ -728,6 +740,7 @@ Public Class frmSent
 
 
     Private Sub cmdlast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdlast.Click
+        If all Then Exit Sub
         ' On the last page the inner select keeps only the remainder, for example 500 of 2500.
         pgnum = totpg
         If search = False Then
@@ -743,6 +756,7 @@ Public Class frmSent
     End Sub
 
     Private Sub cmdprevious_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdprevious.Click
+        If all Then Exit Sub
         If pgnum > 1 Then
             ' Stays on page 1 when already there; the page is still reloaded.
             pgnum = pgnum - 1
@@ -760,6 +774,7 @@ Public Class frmSent
     End Sub
 
     Private Sub cmdnext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdnext.Click
+        If all Then Exit Sub
         If pgnum < totpg Then
             ' Stays on the last page when already there; the page is still reloaded.
             pgnum = pgnum + 1

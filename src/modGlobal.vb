@@ -68,6 +68,12 @@ Module modGlobal
         Return text.Replace("'", "''")
     End Function
 
+    ''' <summary>One field of an exported comma-separated line, quoted when it holds a comma, a quote or a line break.</summary>
+    Public Function CsvField(ByVal text As String) As String
+        If text.IndexOfAny({","c, """"c, ControlChars.Cr, ControlChars.Lf}) < 0 Then Return text
+        Return """" & text.Replace("""", """""") & """"
+    End Function
+
     ''' <summary>The highest AutoNo of the table plus one; 1 for an empty table.</summary>
     Public Function FindNextNo(ByVal table As String) As Integer
         Using cn As New OleDbConnection(con.ConnectionString)

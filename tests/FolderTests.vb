@@ -6,6 +6,33 @@ Public Class FolderTests
         Return TryCast(form.Controls.OfType(Of ToolStrip)().SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Name = name), T)
     End Function
 
+    ''' <summary>The screen gets the focus back, as after switching windows.</summary>
+    Private Sub Reactivate(ByVal form As Form)
+        form.GetType().GetMethods(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).First(Function(m) m.Name.EndsWith("_Activated")).Invoke(form, {form, EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Searches with the given date texts in From and To and nothing else.</summary>
+    Private Sub SearchDates(ByVal form As Form, ByVal from As String, ByVal until As String)
+        Click(form, "serachtool")
+        Find(Of TextBox)(form, "txtdtfrom").Text = from
+        Find(Of TextBox)(form, "txtdtto").Text = until
+        Click(form, "cmdsearch")
+    End Sub
+
+    ''' <summary>Exports the listed search to a CSV file and returns its lines.</summary>
+    Private Function ExportCsv(ByVal form As Form) As String()
+        FileName = Path.Combine(Folder, "export.csv")
+        Click(form, "exporttool")
+        Return File.ReadAllLines(FileName)
+    End Function
+
+    ''' <summary>A list that cannot be read says so.</summary>
+    Private Sub BrokenListIsReported(ByVal form As Form, ByVal table As String)
+        Execute("alter table " & table & " rename to gone")
+        Click(form, "cmdfirst")
+        Assert.StartsWith("Error: ", Boxes.Last)
+    End Sub
+
     Private Sub Click(ByVal form As Form, ByVal name As String)
         Dim button = Find(Of Object)(form, name)
         button.PerformClick()
@@ -15,8 +42,9 @@ Public Class FolderTests
     ''' <summary>
     ''' 1500 rows of today (mobile 90001 to 91500, Channel1 and Channel2) and one of ten days ago
     ''' (5550000 on Channel7): today's first page, the four paging buttons, a search made from the
-    ''' last page that starts on its own first page, then a search by date range, by mobile number
-    ''' and by channel. Returns the folder's screen.
+    ''' last page that starts on its own first page, the all view that paging leaves alone, then a
+    ''' search by date range, by mobile number and
+    ''' by channel; a lone date or a text that is no date is refused. Returns the folder's screen.
     ''' </summary>
     Private Function CheckFolder(ByVal tool As Func(Of MDIParent, ToolStripItem), ByVal list As String, ByVal row As Func(Of Integer, String, String, String, String))
         Execute("begin")
@@ -40,32 +68,44 @@ Public Class FolderTests
         Assert.Equal("90001", first())
         Click(form, "cmdnext")
         Assert.Equal("91001", first())
+        Reactivate(form)
+        Assert.Equal("91001", first())
+        Assert.Equal("1001 To 1500", Find(Of Label)(form, "lblrec").Text)
         Click(form, "cmdfirst")
         Assert.Equal("90001", first())
 
         Click(form, "cmdlast")
-        Click(form, "serachtool")
-        Find(Of TextBox)(form, "txtdtfrom").Text = Today.ToShortDateString
-        Find(Of TextBox)(form, "txtdtto").Text = Today.ToShortDateString
-        Click(form, "cmdsearch")
+        SearchDates(form, Today.ToShortDateString, Today.ToShortDateString)
         Assert.Equal(1000, lsv.Items.Count)
         Assert.Equal("90001", first())
-        Assert.Equal("1 To & 1000", Find(Of Label)(form, "lblrec").Text)
+        Assert.Equal("1 To 1000", Find(Of Label)(form, "lblrec").Text)
         Click(form, "cmdnext")
         Assert.Equal(500, lsv.Items.Count)
         Assert.Equal("91001", first())
-        Assert.Equal("1001 To & 1500", Find(Of Label)(form, "lblrec").Text)
+        Assert.Equal("1001 To 1500", Find(Of Label)(form, "lblrec").Text)
         Click(form, "cmdfirst")
         Click(form, "cmdlast")
         Assert.Equal("91001", first())
 
-        Click(form, "serachtool")
+        Click(form, "alltool")
+        Click(form, "cmdnext")
+        Assert.Equal(1501, lsv.Items.Count)
+        Assert.Equal("1 To 1501", Find(Of Label)(form, "lblrec").Text)
+        SearchDates(form, Today.ToShortDateString, Today.ToShortDateString)
+        Assert.Equal("1 To 1000", Find(Of Label)(form, "lblrec").Text)
+
         Dim day = Today.AddDays(-10).ToShortDateString
-        Find(Of TextBox)(form, "txtdtfrom").Text = day
-        Find(Of TextBox)(form, "txtdtto").Text = day
-        Click(form, "cmdsearch")
+        SearchDates(form, day, day)
         Assert.Equal(1, lsv.Items.Count)
         Assert.Equal("5550000", first())
+        SearchDates(form, Today.ToShortDateString, "")
+        Assert.Equal("Enter Details: Enter Details for Proper Search.", Boxes.Last)
+        Find(Of TextBox)(form, "txtdtfrom").Text = "soon"
+        Find(Of TextBox)(form, "txtdtto").Text = "later"
+        Click(form, "cmdsearch")
+        Assert.Equal("Invalid Date: Enter a valid date.", Boxes.Last)
+        Boxes.Clear()
+        Click(form, "cmdcancel")
         Click(form, "serachtool")
         Find(Of TextBox)(form, "txtmobile").Text = "1499"
         Click(form, "cmdsearch")
@@ -90,22 +130,41 @@ Public Class FolderTests
                    Dim lsv = Find(Of ListView)(form, "lsvinbox")
                    Assert.Equal(1, lsv.Items.Count)
                    Assert.Equal("5559999", lsv.Items(0).SubItems(2).Text)
+                   Assert.Equal(2, ExportCsv(form).Length)
                    Assert.Equal("", String.Join(" | ", Boxes))
                End Sub)
     End Sub
 
     <Fact>
     Public Sub OutboxShowsSearchesAndPages()
-        Ui.Run(Sub() CheckFolder(Function(m) m.outboxtool, "lsvoutbox", Function(i, mobile, channel, time) String.Format("insert into outbox values({0},'{1}','a.wav','{2}',#{3}#,1,'Pending','{0}',0)", i, mobile, channel, time)))
+        Ui.Run(Sub()
+                   Dim form = CheckFolder(Function(m) m.outboxtool, "lsvoutbox", Function(i, mobile, channel, time) String.Format("insert into outbox values({0},'{1}','a.wav','{2}',#{3}#,1,'Pending','{0}',0)", i, mobile, channel, time))
+                   Assert.Equal(2, ExportCsv(form).Length)
+                   Execute("update outbox set status='Processing'")
+                   Click(form, "canceltool")
+                   Find(Of CheckBox)(form, "chkall").Checked = True
+                   Click(form, "pendingtool")
+                   Assert.Equal(1000, CInt(Scalar("select count(*) from outbox where status='Pending'")))
+                   Assert.Equal("Processing", Scalar("select status from outbox where mobileno='5550000'"))
+                   BrokenListIsReported(form, "outbox")
+               End Sub)
     End Sub
 
     <Fact>
     Public Sub SuccessShowsSearchesAndPages()
-        Ui.Run(Sub() CheckFolder(Function(m) m.senttool, "lsvsend", Function(i, mobile, channel, time) String.Format("insert into success values({0},'{1}','a.wav','{2}','{2}',#{3}#,1,#{3}#,1,5,True,'Answered','','{0}','')", i, mobile, channel, time)))
+        Ui.Run(Sub() BrokenListIsReported(CheckFolder(Function(m) m.senttool, "lsvsend", Function(i, mobile, channel, time) String.Format("insert into success values({0},'{1}','a.wav','{2}','{2}',#{3}#,1,#{3}#,1,5,True,'Answered','','{0}','')", i, mobile, channel, time)), "success"))
     End Sub
 
     <Fact>
     Public Sub FailShowsSearchesAndPages()
-        Ui.Run(Sub() CheckFolder(Function(m) m.failuretool, "lsvfailure", Function(i, mobile, channel, time) String.Format("insert into fail values({0},'{1}','a.wav','{2}','{2}',#{3}#,1,#{3}#,0,'Busy','','Busy','{0}',0)", i, mobile, channel, time)))
+        Ui.Run(Sub()
+                   Dim form = CheckFolder(Function(m) m.failuretool, "lsvfailure", Function(i, mobile, channel, time) String.Format("insert into fail values({0},'{1}','a.wav','{2}','{2}',#{3}#,1,#{3}#,0,'Busy','','Busy','{0}',0)", i, mobile, channel, time))
+                   Click(form, "serachtool")
+                   Find(Of ComboBox)(form, "cmbchannel").Text = "Any"
+                   Find(Of TextBox)(form, "txtmobile").Text = "1499"
+                   Click(form, "cmdsearch")
+                   Assert.Equal(1, Find(Of ListView)(form, "lsvfailure").Items.Count)
+                   BrokenListIsReported(form, "fail")
+               End Sub)
     End Sub
 End Class
