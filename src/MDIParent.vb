@@ -397,8 +397,8 @@ Public Class MDIParent
             WebReadFlag = True
             VoiceWebReadFlag = True
             objSchThr = Nothing
-            ' Only slots 1 to 10 of Voiceflag and objVoiceCallClass are reset here.
-            For i = 1 To 10
+            ' Every channel, 1 to 32, is stopped here.
+            For i = 1 To 32
                 Voiceflag(i) = True
                 objVoiceCallClass(i) = Nothing
             Next

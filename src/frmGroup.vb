@@ -295,9 +295,9 @@ Public Class frmGroup
             While Not sr.EndOfStream
                 str = sr.ReadLine()
                 ' Splits on every comma. The first three fields are first name, last name and
-                ' mobile number, and a line with fewer fields throws. The catch stops the import,
-                ' but rows already inserted stay.
-                a = str.Split(",")
+                ' mobile number, and a line with fewer fields throws. The import stops and the
+                ' caller reports it, but rows already inserted stay.
+                Dim a() As String = str.Split(",")
                 ' Column order is first name, last name, mobile, group, active. Imported contacts
                 ' are always active.
                 com = New OleDb.OleDbCommand("insert into contactmaster values(?,?,?,?,True)", con)
@@ -307,9 +307,8 @@ Public Class frmGroup
                 com.Parameters.AddWithValue("@groupname", group)
                 com.ExecuteNonQuery()
             End While
+        Finally
             sr.Close()
-        Catch ex As Exception
-            MsgBox(ex.ToString() & vbCrLf & ex.Message)
         End Try
     End Sub
 

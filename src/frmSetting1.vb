@@ -250,8 +250,8 @@ Public Class frmSetting1
         OpenFileDialog1.FileName = ""
         OpenFileDialog1.ShowDialog()
         str = OpenFileDialog1.FileName
-        txtfiled.Text = str
         If str <> "" Then
+            txtfiled.Text = str
             Try
                 ' With no dot, LastIndexOf gives -1 and the whole name is compared with "wav".
                 If str.Substring(str.LastIndexOf(".") + 1).ToLower = "wav" Then
@@ -314,21 +314,21 @@ Public Class frmSetting1
                 com.Parameters.AddWithValue("?", channel)
                 dr = com.ExecuteReader
                 If dr.Read Then
-                    cmbchannel.Text = dr("channel")
-                    txtdelayd.Text = dr("dialdelay")
-                    txtfiled.Text = dr("defaultfile")
-                    cmbtyped.Text = dr("playtype")
-                    txtmaxd.Text = dr("playdelay")
-                    txtindelayd.Text = dr("indelay")
-                    cmbvold.Text = dr("volume")
-                    txtcdelayd.Text = dr("connectdelay")
-                    txtstartd.Text = dr("starttime")
-                    txtstopd.Text = dr("endtime")
-                    cmbfailtryd.Text = dr("failattempt")
-                    cmbfailpriod.Text = dr("failpriority")
-                    chkdtmfd.Checked = dr("enabledtmf")
-                    txtdtmfthrd.Text = dr("dtmfthresold")
-                    txtdtmfinvd.Text = dr("DTMFInterval")
+                    cmbchannel.Text = dr("channel").ToString
+                    txtdelayd.Text = dr("dialdelay").ToString
+                    txtfiled.Text = dr("defaultfile").ToString
+                    cmbtyped.Text = dr("playtype").ToString
+                    txtmaxd.Text = dr("playdelay").ToString
+                    txtindelayd.Text = dr("indelay").ToString
+                    cmbvold.Text = dr("volume").ToString
+                    txtcdelayd.Text = dr("connectdelay").ToString
+                    txtstartd.Text = dr("starttime").ToString
+                    txtstopd.Text = dr("endtime").ToString
+                    cmbfailtryd.Text = dr("failattempt").ToString
+                    cmbfailpriod.Text = dr("failpriority").ToString
+                    chkdtmfd.Checked = Not IsDBNull(dr("enabledtmf")) AndAlso dr("enabledtmf")
+                    txtdtmfthrd.Text = dr("dtmfthresold").ToString
+                    txtdtmfinvd.Text = dr("DTMFInterval").ToString
                 End If
                 dr.Close()
             Else
@@ -339,7 +339,7 @@ Public Class frmSetting1
     End Sub
 
     Private Sub lsvsetting_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs) Handles lsvsetting.KeyUp
-        If e.KeyCode = Keys.Delete Then
+        If e.KeyCode = Keys.Delete And deletetool1.Enabled Then
             DeleteRecords()
         End If
     End Sub
@@ -409,7 +409,7 @@ Public Class frmSetting1
                 End If
             Else
                 ' OLE DB binds "?" parameters by position, not by name, so the values below must
-                ' keep this SET order, with channel last for the WHERE.
+                ' keep this SET order, with the channel the edit started on last for the WHERE.
                 com = New OleDbCommand("update settings set dialdelay=?,defaultfile=?,playtype=?,playdelay=?,indelay=?,volume=?,connectdelay=?,starttime=?,endtime=?,failattempt=?,failpriority=?,enabledtmf=?,dtmfthresold=?,dtmfinterval=? where channel=? ", con)
                 com.Parameters.AddWithValue("?", Val(txtdelayd.Text))
                 com.Parameters.AddWithValue("?", txtfiled.Text)
@@ -425,7 +425,7 @@ Public Class frmSetting1
                 com.Parameters.AddWithValue("?", chkdtmfd.Checked)
                 com.Parameters.AddWithValue("?", txtdtmfthrd.Text)
                 com.Parameters.AddWithValue("?", txtdtmfinvd.Text)
-                com.Parameters.AddWithValue("?", cmbchannel.Text)
+                com.Parameters.AddWithValue("?", channel)
                 com.ExecuteNonQuery()
             End If
             context = ""

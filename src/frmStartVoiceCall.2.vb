@@ -463,7 +463,8 @@ Partial Public Class frmStartVoiceCall
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' One Try covers all ten lines, so an exception on line k skips the lines after k for this
-        ' tick. The empty Catch discards it, and the next tick tries every line again.
+        ' tick. The empty Catch discards it, and the next tick tries every line again. An icon
+        ' that cannot be read raises nothing: LoadAsync shows the error image in its place.
         Try
             If cmdstart1.Enabled = False Then
                 ' The shared arrays are copied into the controls on each tick, so the display can
@@ -478,7 +479,7 @@ Partial Public Class frmStartVoiceCall
                 ' An empty ObjPBSignal(1) skips the load, so the icon keeps whatever image it last
                 ' had instead of clearing.
                 If ObjPBSignal(1) <> "" Then
-                    PBSignal1.Load(ObjPBSignal(1))
+                    PBSignal1.LoadAsync(ObjPBSignal(1))
                 End If
             End If
             If cmdstart2.Enabled = False Then
@@ -488,7 +489,7 @@ Partial Public Class frmStartVoiceCall
                 lblstatus2.Text = Status(2)
                 txtlog2.Text = VoiceLog(2)
                 If ObjPBSignal(2) <> "" Then
-                    PBSignal2.Load(ObjPBSignal(2))
+                    PBSignal2.LoadAsync(ObjPBSignal(2))
                 End If
             End If
             If cmdstart3.Enabled = False Then
@@ -498,7 +499,7 @@ Partial Public Class frmStartVoiceCall
                 lblstatus3.Text = Status(3)
                 txtlog3.Text = VoiceLog(3)
                 If ObjPBSignal(3) <> "" Then
-                    PBSignal3.Load(ObjPBSignal(3))
+                    PBSignal3.LoadAsync(ObjPBSignal(3))
                 End If
             End If
             If cmdstart4.Enabled = False Then
@@ -508,7 +509,7 @@ Partial Public Class frmStartVoiceCall
                 lblstatus4.Text = Status(4)
                 txtlog4.Text = VoiceLog(4)
                 If ObjPBSignal(4) <> "" Then
-                    PBSignal4.Load(ObjPBSignal(4))
+                    PBSignal4.LoadAsync(ObjPBSignal(4))
                 End If
             End If
             If cmdstart5.Enabled = False Then
@@ -518,7 +519,7 @@ Partial Public Class frmStartVoiceCall
                 lblstatus5.Text = Status(5)
                 txtlog5.Text = VoiceLog(5)
                 If ObjPBSignal(5) <> "" Then
-                    PBSignal5.Load(ObjPBSignal(5))
+                    PBSignal5.LoadAsync(ObjPBSignal(5))
                 End If
             End If
             If cmdstart6.Enabled = False Then
@@ -528,7 +529,7 @@ Partial Public Class frmStartVoiceCall
                 lblstatus6.Text = Status(6)
                 txtlog6.Text = VoiceLog(6)
                 If ObjPBSignal(6) <> "" Then
-                    PBSignal6.Load(ObjPBSignal(6))
+                    PBSignal6.LoadAsync(ObjPBSignal(6))
                 End If
             End If
 
@@ -542,7 +543,7 @@ Partial Public Class frmStartVoiceCall
                 lblstatus7.Text = Status(7)
                 txtlog7.Text = VoiceLog(7)
                 If ObjPBSignal(7) <> "" Then
-                    PBSignal7.Load(ObjPBSignal(7))
+                    PBSignal7.LoadAsync(ObjPBSignal(7))
                 End If
             End If
 
@@ -553,7 +554,7 @@ Partial Public Class frmStartVoiceCall
                 lblstatus8.Text = Status(8)
                 txtlog8.Text = VoiceLog(8)
                 If ObjPBSignal(8) <> "" Then
-                    PBSignal8.Load(ObjPBSignal(8))
+                    PBSignal8.LoadAsync(ObjPBSignal(8))
                 End If
             End If
 
@@ -564,7 +565,7 @@ Partial Public Class frmStartVoiceCall
                 lblstatus9.Text = Status(9)
                 txtlog9.Text = VoiceLog(9)
                 If ObjPBSignal(9) <> "" Then
-                    PBSignal9.Load(ObjPBSignal(9))
+                    PBSignal9.LoadAsync(ObjPBSignal(9))
                 End If
             End If
             If cmdstart10.Enabled = False Then
@@ -574,7 +575,7 @@ Partial Public Class frmStartVoiceCall
                 lblstatus10.Text = Status(10)
                 txtlog10.Text = VoiceLog(10)
                 If ObjPBSignal(10) <> "" Then
-                    PBSignal10.Load(ObjPBSignal(10))
+                    PBSignal10.LoadAsync(ObjPBSignal(10))
                 End If
             End If
 

@@ -15,10 +15,11 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog1.Text = VoiceLog(1)
 
                 ' The image is reloaded only when a path is set. An empty string leaves the
-                ' previous icon in place. When a path is set, PictureBox.Load reads it again on
-                ' every tick, synchronously, before the next line is drawn.
+                ' previous icon in place. When a path is set, PictureBox.LoadAsync reads it again
+                ' on every tick; a path it cannot read shows the error image and does not stop
+                ' the other lines.
                 If ObjPBSignal(1) <> "" Then
-                    PBSignal1.Load(ObjPBSignal(1))
+                    PBSignal1.LoadAsync(ObjPBSignal(1))
                 End If
                 ' If ObjMobNo holds a String, VB treats Nothing in this comparison as an empty
                 ' string. An empty value then also shows "Not Mapped".
@@ -41,7 +42,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog2.Text = VoiceLog(2)
 
                 If ObjPBSignal(2) <> "" Then
-                    PBSignal2.Load(ObjPBSignal(2))
+                    PBSignal2.LoadAsync(ObjPBSignal(2))
                 End If
                 If ObjMobNo(2) <> Nothing Then
                     lblmob2.Text = "(" & ObjMobNo(2) & ")"
@@ -62,7 +63,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog3.Text = VoiceLog(3)
 
                 If ObjPBSignal(3) <> "" Then
-                    PBSignal3.Load(ObjPBSignal(3))
+                    PBSignal3.LoadAsync(ObjPBSignal(3))
                 End If
                 If ObjMobNo(3) <> Nothing Then
                     lblmob3.Text = "(" & ObjMobNo(3) & ")"
@@ -83,7 +84,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog4.Text = VoiceLog(4)
 
                 If ObjPBSignal(4) <> "" Then
-                    PBSignal4.Load(ObjPBSignal(4))
+                    PBSignal4.LoadAsync(ObjPBSignal(4))
                 End If
                 If ObjMobNo(4) <> Nothing Then
                     lblmob4.Text = "(" & ObjMobNo(4) & ")"
@@ -103,7 +104,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog5.Text = VoiceLog(5)
 
                 If ObjPBSignal(5) <> "" Then
-                    PBSignal5.Load(ObjPBSignal(5))
+                    PBSignal5.LoadAsync(ObjPBSignal(5))
                 End If
                 If ObjMobNo(5) <> Nothing Then
                     lblmob5.Text = "(" & ObjMobNo(5) & ")"
@@ -124,7 +125,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog6.Text = VoiceLog(6)
 
                 If ObjPBSignal(6) <> "" Then
-                    PBSignal6.Load(ObjPBSignal(6))
+                    PBSignal6.LoadAsync(ObjPBSignal(6))
                 End If
                 If ObjMobNo(6) <> Nothing Then
                     lblmob6.Text = "(" & ObjMobNo(6) & ")"
@@ -145,7 +146,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog7.Text = VoiceLog(7)
 
                 If ObjPBSignal(7) <> "" Then
-                    PBSignal7.Load(ObjPBSignal(7))
+                    PBSignal7.LoadAsync(ObjPBSignal(7))
                 End If
                 If ObjMobNo(7) <> Nothing Then
                     lblmob7.Text = "(" & ObjMobNo(7) & ")"
@@ -166,7 +167,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog8.Text = VoiceLog(8)
 
                 If ObjPBSignal(8) <> "" Then
-                    PBSignal8.Load(ObjPBSignal(8))
+                    PBSignal8.LoadAsync(ObjPBSignal(8))
                 End If
                 If ObjMobNo(8) <> Nothing Then
                     lblmob8.Text = "(" & ObjMobNo(8) & ")"
@@ -187,7 +188,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog9.Text = VoiceLog(9)
 
                 If ObjPBSignal(9) <> "" Then
-                    PBSignal9.Load(ObjPBSignal(9))
+                    PBSignal9.LoadAsync(ObjPBSignal(9))
                 End If
                 If ObjMobNo(9) <> Nothing Then
                     lblmob9.Text = "(" & ObjMobNo(9) & ")"
@@ -207,7 +208,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog10.Text = VoiceLog(10)
 
                 If ObjPBSignal(10) <> "" Then
-                    PBSignal10.Load(ObjPBSignal(10))
+                    PBSignal10.LoadAsync(ObjPBSignal(10))
                 End If
                 If ObjMobNo(10) <> Nothing Then
                     lblmob10.Text = "(" & ObjMobNo(10) & ")"
@@ -228,7 +229,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog11.Text = VoiceLog(11)
 
                 If ObjPBSignal(11) <> "" Then
-                    PBSignal11.Load(ObjPBSignal(11))
+                    PBSignal11.LoadAsync(ObjPBSignal(11))
                 End If
                 If ObjMobNo(11) <> Nothing Then
                     lblmob11.Text = "(" & ObjMobNo(11) & ")"
@@ -248,7 +249,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog12.Text = VoiceLog(12)
 
                 If ObjPBSignal(12) <> "" Then
-                    PBSignal12.Load(ObjPBSignal(12))
+                    PBSignal12.LoadAsync(ObjPBSignal(12))
                 End If
                 If ObjMobNo(12) <> Nothing Then
                     lblmob12.Text = "(" & ObjMobNo(12) & ")"
@@ -268,7 +269,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog13.Text = VoiceLog(13)
 
                 If ObjPBSignal(13) <> "" Then
-                    PBSignal13.Load(ObjPBSignal(13))
+                    PBSignal13.LoadAsync(ObjPBSignal(13))
                 End If
                 If ObjMobNo(13) <> Nothing Then
                     lblmob13.Text = "(" & ObjMobNo(13) & ")"
@@ -288,7 +289,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog14.Text = VoiceLog(14)
 
                 If ObjPBSignal(14) <> "" Then
-                    PBSignal14.Load(ObjPBSignal(14))
+                    PBSignal14.LoadAsync(ObjPBSignal(14))
                 End If
                 If ObjMobNo(14) <> Nothing Then
                     lblmob14.Text = "(" & ObjMobNo(14) & ")"
@@ -308,7 +309,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog15.Text = VoiceLog(15)
 
                 If ObjPBSignal(15) <> "" Then
-                    PBSignal15.Load(ObjPBSignal(15))
+                    PBSignal15.LoadAsync(ObjPBSignal(15))
                 End If
                 If ObjMobNo(15) <> Nothing Then
                     lblmob15.Text = "(" & ObjMobNo(15) & ")"
@@ -328,7 +329,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog16.Text = VoiceLog(16)
 
                 If ObjPBSignal(16) <> "" Then
-                    PBSignal16.Load(ObjPBSignal(16))
+                    PBSignal16.LoadAsync(ObjPBSignal(16))
                 End If
                 If ObjMobNo(16) <> Nothing Then
                     lblmob16.Text = "(" & ObjMobNo(16) & ")"
@@ -347,7 +348,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog17.Text = VoiceLog(17)
 
                 If ObjPBSignal(17) <> "" Then
-                    PBSignal17.Load(ObjPBSignal(17))
+                    PBSignal17.LoadAsync(ObjPBSignal(17))
                 End If
                 If ObjMobNo(17) <> Nothing Then
                     lblmob17.Text = "(" & ObjMobNo(17) & ")"
@@ -366,7 +367,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog18.Text = VoiceLog(18)
 
                 If ObjPBSignal(18) <> "" Then
-                    PBSignal18.Load(ObjPBSignal(18))
+                    PBSignal18.LoadAsync(ObjPBSignal(18))
                 End If
                 If ObjMobNo(18) <> Nothing Then
                     lblmob18.Text = "(" & ObjMobNo(18) & ")"
@@ -385,7 +386,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog19.Text = VoiceLog(19)
 
                 If ObjPBSignal(19) <> "" Then
-                    PBSignal19.Load(ObjPBSignal(19))
+                    PBSignal19.LoadAsync(ObjPBSignal(19))
                 End If
                 If ObjMobNo(19) <> Nothing Then
                     lblmob19.Text = "(" & ObjMobNo(19) & ")"
@@ -404,7 +405,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog20.Text = VoiceLog(20)
 
                 If ObjPBSignal(20) <> "" Then
-                    PBSignal20.Load(ObjPBSignal(20))
+                    PBSignal20.LoadAsync(ObjPBSignal(20))
                 End If
                 If ObjMobNo(20) <> Nothing Then
                     lblmob20.Text = "(" & ObjMobNo(20) & ")"
@@ -424,7 +425,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog21.Text = VoiceLog(21)
 
                 If ObjPBSignal(21) <> "" Then
-                    PBSignal21.Load(ObjPBSignal(21))
+                    PBSignal21.LoadAsync(ObjPBSignal(21))
                 End If
                 If ObjMobNo(21) <> Nothing Then
                     lblmob21.Text = "(" & ObjMobNo(21) & ")"
@@ -445,7 +446,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog22.Text = VoiceLog(22)
 
                 If ObjPBSignal(22) <> "" Then
-                    PBSignal22.Load(ObjPBSignal(22))
+                    PBSignal22.LoadAsync(ObjPBSignal(22))
                 End If
                 If ObjMobNo(22) <> Nothing Then
                     lblmob22.Text = "(" & ObjMobNo(22) & ")"
@@ -465,7 +466,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog23.Text = VoiceLog(23)
 
                 If ObjPBSignal(23) <> "" Then
-                    PBSignal23.Load(ObjPBSignal(23))
+                    PBSignal23.LoadAsync(ObjPBSignal(23))
                 End If
                 If ObjMobNo(23) <> Nothing Then
                     lblmob23.Text = "(" & ObjMobNo(23) & ")"
@@ -485,7 +486,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog24.Text = VoiceLog(24)
 
                 If ObjPBSignal(24) <> "" Then
-                    PBSignal24.Load(ObjPBSignal(24))
+                    PBSignal24.LoadAsync(ObjPBSignal(24))
                 End If
                 If ObjMobNo(24) <> Nothing Then
                     lblmob24.Text = "(" & ObjMobNo(24) & ")"
@@ -504,7 +505,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog25.Text = VoiceLog(25)
 
                 If ObjPBSignal(25) <> "" Then
-                    PBSignal25.Load(ObjPBSignal(25))
+                    PBSignal25.LoadAsync(ObjPBSignal(25))
                 End If
                 If ObjMobNo(25) <> Nothing Then
                     lblmob25.Text = "(" & ObjMobNo(25) & ")"
@@ -523,7 +524,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog26.Text = VoiceLog(26)
 
                 If ObjPBSignal(26) <> "" Then
-                    PBSignal26.Load(ObjPBSignal(26))
+                    PBSignal26.LoadAsync(ObjPBSignal(26))
                 End If
                 If ObjMobNo(26) <> Nothing Then
                     lblmob26.Text = "(" & ObjMobNo(26) & ")"
@@ -542,7 +543,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog27.Text = VoiceLog(27)
 
                 If ObjPBSignal(27) <> "" Then
-                    PBSignal27.Load(ObjPBSignal(27))
+                    PBSignal27.LoadAsync(ObjPBSignal(27))
                 End If
                 If ObjMobNo(27) <> Nothing Then
                     lblmob27.Text = "(" & ObjMobNo(27) & ")"
@@ -561,7 +562,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog28.Text = VoiceLog(28)
 
                 If ObjPBSignal(28) <> "" Then
-                    PBSignal28.Load(ObjPBSignal(28))
+                    PBSignal28.LoadAsync(ObjPBSignal(28))
                 End If
                 If ObjMobNo(28) <> Nothing Then
                     lblmob28.Text = "(" & ObjMobNo(28) & ")"
@@ -580,7 +581,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog29.Text = VoiceLog(29)
 
                 If ObjPBSignal(29) <> "" Then
-                    PBSignal29.Load(ObjPBSignal(29))
+                    PBSignal29.LoadAsync(ObjPBSignal(29))
                 End If
                 If ObjMobNo(29) <> Nothing Then
                     lblmob29.Text = "(" & ObjMobNo(29) & ")"
@@ -599,7 +600,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog30.Text = VoiceLog(30)
 
                 If ObjPBSignal(30) <> "" Then
-                    PBSignal30.Load(ObjPBSignal(30))
+                    PBSignal30.LoadAsync(ObjPBSignal(30))
                 End If
                 If ObjMobNo(30) <> Nothing Then
                     lblmob30.Text = "(" & ObjMobNo(30) & ")"
@@ -618,7 +619,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog31.Text = VoiceLog(31)
 
                 If ObjPBSignal(31) <> "" Then
-                    PBSignal31.Load(ObjPBSignal(31))
+                    PBSignal31.LoadAsync(ObjPBSignal(31))
                 End If
                 If ObjMobNo(31) <> Nothing Then
                     lblmob31.Text = "(" & ObjMobNo(31) & ")"
@@ -637,7 +638,7 @@ Partial Public Class frmStartVoiceCallNew
                 txtlog32.Text = VoiceLog(32)
 
                 If ObjPBSignal(32) <> "" Then
-                    PBSignal32.Load(ObjPBSignal(32))
+                    PBSignal32.LoadAsync(ObjPBSignal(32))
                 End If
                 If ObjMobNo(32) <> Nothing Then
                     lblmob32.Text = "(" & ObjMobNo(32) & ")"

@@ -161,11 +161,13 @@ Public Class frmUserManagement
             End If
         Catch ex As Exception
             MsgBox(ex.Message + vbCrLf + ex.StackTrace, MsgBoxStyle.OkOnly, "Error")
+        Finally
+            If dr22 IsNot Nothing Then dr22.Close()
         End Try
     End Sub
     Private Sub frmUserManagement_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         WindowState = FormWindowState.Maximized
-        FillList()
+        If query <> "" Then FillListSearch() Else FillList()
     End Sub
 #Region "Command Delec Control"
     Private Sub txtcredit_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtcredit.KeyPress
@@ -234,6 +236,8 @@ Public Class frmUserManagement
     End Sub
     Private Sub FillList()
         Try
+            ' The full list ends any search, so reactivation shows it again.
+            query = ""
             first = True
             lsvsearch.View = View.Details
             lsvsearch.Clear()
@@ -328,19 +332,26 @@ Public Class frmUserManagement
                 msgk = MessageBox.Show("Really  want to Delete Checked Records?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
                 If msgk = 6 Then
-                    com22 = New OleDbCommand("delete from UserManagement ", con)
-                    com22.ExecuteNonQuery()
+                    ' Only the listed rows are checked, so a filtered list keeps the other users.
+                    For Each li In lsvsearch.CheckedItems
+                        com22 = New OleDbCommand("delete from UserManagement where UserName=? ", con)
+                        com22.Parameters.AddWithValue("@UserName", li.SubItems(1).Text)
+                        com22.ExecuteNonQuery()
+                    Next
                     MsgBox("Record Deleted Successfully", , "Deleted")
 
                 End If
             End If
-            If Not txtuname.Text = "" Then
+            ' Several checked rows leave the fields empty, so the checked rows are read, not the name.
+            If Not chkall.Checked And lsvsearch.CheckedItems.Count > 0 Then
                 Dim em As Windows.Forms.ListView.CheckedListViewItemCollection = lsvsearch.CheckedItems
                 msgk = MessageBox.Show("Really  want to Delete Checked Records?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If msgk = 6 Then
-                    com22 = New OleDbCommand("delete from UserManagement  where UserName=? ", con)
-                    com22.Parameters.AddWithValue("@UserName", txtuname.Text)
-                    com22.ExecuteNonQuery()
+                    For Each li In em
+                        com22 = New OleDbCommand("delete from UserManagement  where UserName=? ", con)
+                        com22.Parameters.AddWithValue("@UserName", li.SubItems(1).Text)
+                        com22.ExecuteNonQuery()
+                    Next
                     MsgBox("Record Deleted Successfully", , "Deleted")
                 End If
             End If
@@ -440,6 +451,9 @@ Public Class frmUserManagement
                 flag = True
             End If
 
+            If (txtFromDate.Text <> "" And Not IsDate(txtFromDate.Text)) Or (txtToDate.Text <> "" And Not IsDate(txtToDate.Text)) Then
+                MsgBox("Enter a valid date.", , "Invalid Date") : Exit Sub
+            End If
             If Not txtFromDate.Text = "" And Not txtToDate.Text = "" Then
 
                 If flag Then
@@ -450,8 +464,8 @@ Public Class frmUserManagement
                 searchValues.Add(CDate(txtFromDate.Text))
                 searchValues.Add(DateAdd(DateInterval.Day, 1, CDate(txtToDate.Text)))
                 flag = True
-            Else
-                MsgBox("Please Select From and To Date", MsgBoxStyle.Information, "Information")
+            ElseIf txtFromDate.Text <> "" Or txtToDate.Text <> "" Then
+                MsgBox("Please Select From and To Date", MsgBoxStyle.Information, "Information") : Exit Sub
             End If
 
             query = query & " order by UserName"

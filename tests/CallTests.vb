@@ -133,6 +133,14 @@ Public Class CallTests
         Ui.Run(Sub()
                    Dim main = StartProgram()
                    Dim calls = ObjVoiceCallNew
+                   Dim interval = calls.Timer1.Interval
+                   calls.Timer1.Interval = 200
+                   calls.cmdstart1.Enabled = False : calls.cmdstart32.Enabled = False
+                   ObjPBSignal(1) = Path.Combine(Folder, "missing.png")
+                   MobNo(32) = "7777"
+                   Assert.True(WaitFor(Function() calls.lblmobile32.Text = "7777", 5))
+                   ObjPBSignal(1) = ""
+                   calls.Timer1.Interval = interval
                    main.mnuStartAllChannel.PerformClick()
                    Assert.True(Enumerable.Range(1, 32).All(Function(n) Not Voiceflag(n)))
                    Assert.False(calls.cmdstart32.Enabled)
@@ -155,6 +163,9 @@ Public Class CallTests
                    Next
                    Assert.True(Enumerable.Range(1, 32).All(Function(n) VoiceLog(n) = " "))
                    Assert.Equal("", String.Join(" | ", Boxes))
+                   main.mnuStartAllChannel.PerformClick()
+                   main.Close()
+                   Assert.True(Enumerable.Range(1, 32).All(Function(n) Voiceflag(n) And objVoiceCallClass(n) Is Nothing))
                End Sub)
     End Sub
 
