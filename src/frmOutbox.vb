@@ -498,7 +498,7 @@ Public Class frmOutbox
     End Sub
 
     Private Sub cmdsearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdsearch.Click
-        ' A search with every field empty is refused here.
+        ' A search with every field empty, or with a lone date as its only field, is refused here.
         If (txtdtfrom.Text = "" Or txtdtto.Text = "") And txtmobile.Text = "" And cmbaudio.Text = "" And cmbchannel.Text = "" And cmbpriority.Text = "" Then
             MsgBox("Enter Details for Proper Search.", , "Enter Details")
             Exit Sub

@@ -434,6 +434,10 @@ Public Class frmUserManagement
     Private Sub cmdsearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsearch.Click
         If txtsearchname.Text = "" And txtFromDate.Text = "" And txtToDate.Text = "" Then
             MsgBox("Enter Details for Proper Search.", , "Enter Details")
+        ElseIf (txtFromDate.Text = "") <> (txtToDate.Text = "") Then
+            MsgBox("Please Select From and To Date", MsgBoxStyle.Information, "Information")
+        ElseIf (txtFromDate.Text <> "" And Not IsDate(txtFromDate.Text)) Or (txtToDate.Text <> "" And Not IsDate(txtToDate.Text)) Then
+            MsgBox("Enter a valid date.", , "Invalid Date")
         Else
             flag = False
             searchValues.Clear()
@@ -451,9 +455,6 @@ Public Class frmUserManagement
                 flag = True
             End If
 
-            If (txtFromDate.Text <> "" And Not IsDate(txtFromDate.Text)) Or (txtToDate.Text <> "" And Not IsDate(txtToDate.Text)) Then
-                MsgBox("Enter a valid date.", , "Invalid Date") : Exit Sub
-            End If
             If Not txtFromDate.Text = "" And Not txtToDate.Text = "" Then
 
                 If flag Then
@@ -464,8 +465,6 @@ Public Class frmUserManagement
                 searchValues.Add(CDate(txtFromDate.Text))
                 searchValues.Add(DateAdd(DateInterval.Day, 1, CDate(txtToDate.Text)))
                 flag = True
-            ElseIf txtFromDate.Text <> "" Or txtToDate.Text <> "" Then
-                MsgBox("Please Select From and To Date", MsgBoxStyle.Information, "Information") : Exit Sub
             End If
 
             query = query & " order by UserName"

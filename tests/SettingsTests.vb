@@ -52,10 +52,12 @@ Public Class SettingsTests
                    users.cmdsearch.PerformClick()
                    Assert.Equal("Information: Please Select From and To Date", Boxes.Last)
                    users.txtFromDate.Text = "soon"
+                   users.txtToDate.Text = Today.ToShortDateString
                    users.cmdsearch.PerformClick()
                    Assert.Equal("Invalid Date: Enter a valid date.", Boxes.Last)
 
                    users.txtFromDate.Text = ""
+                   users.txtToDate.Text = ""
                    users.txtsearchname.Text = "ALI"
                    users.cmdsearch.PerformClick()
                    users.GetType().GetMethod("frmUserManagement_Activated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(users, {users, EventArgs.Empty})
