@@ -1131,9 +1131,7 @@ Public Class MDIParent
     ''' </summary>
     Private Sub mnuDeleteOutbox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDeleteOutbox.Click
         Try
-            Dim str As String
-            str = MessageBox.Show("Are You Sure Want To Delete All Records From Outbox?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If str = vbYes Then
+            If MessageBox.Show("Are You Sure Want To Delete All Records From Outbox?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 com = New OleDb.OleDbCommand("delete from outbox", con)
                 com.ExecuteNonQuery()
             End If
@@ -1150,9 +1148,7 @@ Public Class MDIParent
     ''' </summary>
     Private Sub mnuDeleteSuccess_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDeleteSuccess.Click
         Try
-            Dim str As String
-            str = MessageBox.Show("Are You Sure Want To Delete All Records From Success?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If str = vbYes Then
+            If MessageBox.Show("Are You Sure Want To Delete All Records From Success?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 com = New OleDb.OleDbCommand("delete from success", con)
                 com.ExecuteNonQuery()
             End If
@@ -1168,9 +1164,7 @@ Public Class MDIParent
     ''' requeue them. This handler has no Try, so a database error propagates from the click.
     ''' </summary>
     Private Sub mnuDeleteFail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDeleteFail.Click
-        Dim str As String
-        str = MessageBox.Show("Are You Sure Want To Delete All Records From Failure?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-        If str = vbYes Then
+        If MessageBox.Show("Are You Sure Want To Delete All Records From Failure?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             com = New OleDb.OleDbCommand("delete from fail", con)
             com.ExecuteNonQuery()
         End If

@@ -6,7 +6,7 @@ Public Class frmFailure
     ''' <summary>
     ''' Page size, used as the TOP in every paging query.
     ''' </summary>
-    Dim FailCount As Integer = 1000
+    Dim PageSize As Integer = 1000
     Dim str As String
     Dim filename As String
     Dim files As String()
@@ -57,10 +57,10 @@ Public Class frmFailure
         ' Short Date output agreeing with the current culture's date string.
         com = New OleDbCommand("select count(*) from Fail " & " where " & "Format (CallDttm, 'Short Date')" & " ='" & Now.Date & "' ", con)
         totrow = CInt(com.ExecuteScalar)
-        If (totrow Mod FailCount) > 0 Then
-            totpg = CInt(Math.Truncate(totrow / FailCount) + 1)
+        If (totrow Mod PageSize) > 0 Then
+            totpg = CInt(Math.Truncate(totrow / PageSize) + 1)
         Else
-            totpg = CInt(Math.Truncate(totrow / FailCount))
+            totpg = CInt(Math.Truncate(totrow / PageSize))
         End If
         ' Mono activates an MDI child before its Load has set the query; Load reads the list then.
         If query <> "" Then ReadFolder()
@@ -70,7 +70,7 @@ Public Class frmFailure
         Me.Height = ScreenH
         all = False
         pgnum = 1
-        query = "select top  " & FailCount & " * from Fail where " & "Format (CallDttm, 'Short Date')" & " ='" & Now.Date & "' order by AutoNo"
+        query = "select top  " & PageSize & " * from Fail where " & "Format (CallDttm, 'Short Date')" & " ='" & Now.Date & "' order by AutoNo"
         ' The export query has no date filter, so exporting from the default view writes every row
         ' in Fail.
         expquery = "select MobileNo,AudioPath,Channel,ProcessByChannel,CreateddtTm,Priority,CallDttm,CallSetupDuration,Reason,Detail,FailReason,MessageID,Attempt from Fail order by AutoNo"
@@ -177,21 +177,21 @@ Public Class frmFailure
                 Exit Sub
             End If
             ' Ceiling division: 2500 rows give 3 pages, 2000 give 2 and 0 give 0.
-            If (totrow Mod FailCount) > 0 Then
-                totpg = CInt(Math.Truncate(totrow / FailCount) + 1)
+            If (totrow Mod PageSize) > 0 Then
+                totpg = CInt(Math.Truncate(totrow / PageSize) + 1)
             Else
-                totpg = CInt(Math.Truncate(totrow / FailCount))
+                totpg = CInt(Math.Truncate(totrow / PageSize))
             End If
             ' Fewer rows than one page means everything is on page 1.
-            If count1 < FailCount Then
+            If count1 < PageSize Then
                 lblrec.Text = "1 To " & count1
                 Exit Sub
             End If
             If pgnum = totpg Then
-                lblrec.Text = ((pgnum - 1) * FailCount) + 1 & " To " & count1
+                lblrec.Text = ((pgnum - 1) * PageSize) + 1 & " To " & count1
                 Exit Sub
             Else
-                lblrec.Text = ((pgnum - 1) * FailCount) + 1 & " To " & pgnum * FailCount
+                lblrec.Text = ((pgnum - 1) * PageSize) + 1 & " To " & pgnum * PageSize
             End If
 
         Catch ex As Exception
@@ -245,10 +245,8 @@ Public Class frmFailure
         DeleteRecords()
     End Sub
     Private Sub DeleteRecords()
-        Dim r As String
         Try
-            r = MessageBox.Show("Really  want to Delete Checked Records?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If r = vbYes Then
+            If MessageBox.Show("Really  want to Delete Checked Records?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 checkedItems = lsvfailure.CheckedItems
                 For Each li In checkedItems
                     no = CInt(li.SubItems(1).Text)
@@ -534,7 +532,7 @@ Public Class frmFailure
         ' Returns to the default view of today's failures, on page 1.
         search = False
         pgnum = 1
-        query = "select top " & FailCount & " * from Fail where " & "Format (CallDttm, 'Short Date')" & " ='" & Now.Date & "' order by AutoNo"
+        query = "select top " & PageSize & " * from Fail where " & "Format (CallDttm, 'Short Date')" & " ='" & Now.Date & "' order by AutoNo"
         expquery = "select MobileNo,AudioPath,Channel,ProcessByChannel,CreateddtTm,Priority,CallDttm,callsetupDuration,Reason,Detail,FailReason,MessageID,Attempt from Fail order by AutoNo"
         cntquery = "select count(*) from Fail" & " where " & "Format (CallDttm, 'Short Date')" & " ='" & Now.Date & "' "
 
@@ -546,7 +544,7 @@ Public Class frmFailure
         all = False
         search = False
         pgnum = 1
-        query = "select top " & FailCount & " * from Fail where " & "Format (CallDttm, 'Short Date')" & " ='" & Now.Date & "' order by AutoNo"
+        query = "select top " & PageSize & " * from Fail where " & "Format (CallDttm, 'Short Date')" & " ='" & Now.Date & "' order by AutoNo"
         expquery = "select MobileNo,AudioPath,Channel,ProcessByChannel,CreateddtTm,Priority,CallDttm,callsetupDuration,Reason,Detail,FailReason,MessageID,Attempt from Fail order by AutoNo"
         cntquery = "select count(*) from Fail" & " where " & "Format (CallDttm, 'Short Date')" & " ='" & Now.Date & "' "
 
@@ -572,7 +570,7 @@ Public Class frmFailure
         flag = False
         desc1 = False
         expquery = "select MobileNo,AudioPath,Channel,ProcessByChannel,CreateddtTm,Priority,CallDttm,callsetupDuration,Reason,Detail,FailReason,MessageID,Attempt from Fail where"
-        query = "select top " & FailCount & " * from Fail where"
+        query = "select top " & PageSize & " * from Fail where"
         cntquery = "select count(*) from Fail where"
         ' The date filter applies only when both From and To are filled; one of them alone is
         ' ignored.
@@ -691,15 +689,15 @@ Public Class frmFailure
         pgnum = 1
         If search = False Then
             ' Paging uses nested TOP queries. The inner query keeps the last totrow - (pgnum - 1)
-            ' * FailCount rows in descending AutoNo order, which drops the earlier pages. The
-            ' outer query then takes the first FailCount of those in ascending order. With 2500
+            ' * PageSize rows in descending AutoNo order, which drops the earlier pages. The
+            ' outer query then takes the first PageSize of those in ascending order. With 2500
             ' rows on page 2, the inner query keeps 1500 rows (AutoNo ranks 1001 to 2500) and the
             ' outer one returns ranks 1001 to 2000.
-            Me.query = "select top " & FailCount & " * from " & "[Select top " & totrow - ((pgnum - 1) * FailCount) & " * from Fail where " & "Format (CallDttm, 'Short Date')" & " ='" & Now.Date & "' order by autono desc; ]." & " as t1 order by autono"
+            Me.query = "select top " & PageSize & " * from " & "[Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Fail where " & "Format (CallDttm, 'Short Date')" & " ='" & Now.Date & "' order by autono desc; ]." & " as t1 order by autono"
         ElseIf desc1 = False Then
-            Me.query = "select top " & FailCount & " * from " & "[Select top " & totrow - ((pgnum - 1) * FailCount) & " * from Fail where " & wherepart & wherepart1 & " desc; ]." & " as t1 " & wherepart1
+            Me.query = "select top " & PageSize & " * from " & "[Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Fail where " & wherepart & wherepart1 & " desc; ]." & " as t1 " & wherepart1
         Else
-            Me.query = "select top " & FailCount & " * from " & "[Select top " & totrow - ((pgnum - 1) * FailCount) & " * from Fail where " & wherepart & wherepart1 & "; ]." & " as t1 " & wherepart1 & " desc"
+            Me.query = "select top " & PageSize & " * from " & "[Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Fail where " & wherepart & wherepart1 & "; ]." & " as t1 " & wherepart1 & " desc"
         End If
 
         Me.ReadFolder()
@@ -710,11 +708,11 @@ Public Class frmFailure
         ' inner query keeps 2500 - 2000 = 500 rows.
         pgnum = totpg
         If search = False Then
-            Me.query = "select top " & FailCount & " * from " & "[Select top " & totrow - ((pgnum - 1) * FailCount) & " * from Fail where " & "Format (CallDttm, 'Short Date')" & " ='" & Now.Date & "' order by autono desc; ]." & " as t1 order by autono"
+            Me.query = "select top " & PageSize & " * from " & "[Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Fail where " & "Format (CallDttm, 'Short Date')" & " ='" & Now.Date & "' order by autono desc; ]." & " as t1 order by autono"
         ElseIf desc1 = False Then
-            Me.query = "select top " & FailCount & " * from " & "[Select top " & totrow - ((pgnum - 1) * FailCount) & " * from Fail where " & wherepart & wherepart1 & " desc; ]." & " as t1 " & wherepart1
+            Me.query = "select top " & PageSize & " * from " & "[Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Fail where " & wherepart & wherepart1 & " desc; ]." & " as t1 " & wherepart1
         Else
-            Me.query = "select top " & FailCount & " * from " & "[Select top " & totrow - ((pgnum - 1) * FailCount) & " * from Fail where " & wherepart & wherepart1 & "; ]." & " as t1 " & wherepart1 & " desc"
+            Me.query = "select top " & PageSize & " * from " & "[Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Fail where " & wherepart & wherepart1 & "; ]." & " as t1 " & wherepart1 & " desc"
         End If
 
         Me.ReadFolder()
@@ -725,11 +723,11 @@ Public Class frmFailure
             pgnum = pgnum - 1
         End If
         If search = False Then
-            Me.query = "select top " & FailCount & " * from " & "[Select top " & totrow - ((pgnum - 1) * FailCount) & " * from Fail where " & "Format (CallDttm, 'Short Date')" & " ='" & Now.Date & "' order by autono desc; ]." & " as t1 order by autono"
+            Me.query = "select top " & PageSize & " * from " & "[Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Fail where " & "Format (CallDttm, 'Short Date')" & " ='" & Now.Date & "' order by autono desc; ]." & " as t1 order by autono"
         ElseIf desc1 = False Then
-            Me.query = "select top " & FailCount & " * from " & "[Select top " & totrow - ((pgnum - 1) * FailCount) & " * from Fail where " & wherepart & wherepart1 & " desc; ]." & " as t1 " & wherepart1
+            Me.query = "select top " & PageSize & " * from " & "[Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Fail where " & wherepart & wherepart1 & " desc; ]." & " as t1 " & wherepart1
         Else
-            Me.query = "select top " & FailCount & " * from " & "[Select top " & totrow - ((pgnum - 1) * FailCount) & " * from Fail where " & wherepart & wherepart1 & "; ]." & " as t1 " & wherepart1 & " desc"
+            Me.query = "select top " & PageSize & " * from " & "[Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Fail where " & wherepart & wherepart1 & "; ]." & " as t1 " & wherepart1 & " desc"
         End If
         Me.ReadFolder()
     End Sub
@@ -739,19 +737,19 @@ Public Class frmFailure
             pgnum = pgnum + 1
             If pgnum = totpg Then
                 If search = False Then
-                    lblrec.Text = ((pgnum - 1) * FailCount) + 1 & " To " & count
+                    lblrec.Text = ((pgnum - 1) * PageSize) + 1 & " To " & count
                 Else
-                    lblrec.Text = ((pgnum - 1) * FailCount) + 1 & " To " & count1
+                    lblrec.Text = ((pgnum - 1) * PageSize) + 1 & " To " & count1
                 End If
             Else
-                lblrec.Text = ((pgnum - 1) * FailCount) + 1 & " To " & pgnum * FailCount
+                lblrec.Text = ((pgnum - 1) * PageSize) + 1 & " To " & pgnum * PageSize
             End If
         End If
         If search = False Then
-            Me.query = "select top " & FailCount & " * from " & "[Select top " & totrow - ((pgnum - 1) * FailCount) & " * from Fail where " & "Format (CallDttm, 'Short Date')" & " ='" & Now.Date & "' order by autono desc; ]." & " as t1 order by autono"
+            Me.query = "select top " & PageSize & " * from " & "[Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Fail where " & "Format (CallDttm, 'Short Date')" & " ='" & Now.Date & "' order by autono desc; ]." & " as t1 order by autono"
         Else
             ' For a search, Next always shows the page in ascending AutoNo order.
-            Me.query = "select top " & FailCount & " * from " & "[Select top " & totrow - ((pgnum - 1) * FailCount) & " * from Fail where " & wherepart & " order by autono desc; ]." & " as t1 order by autono"
+            Me.query = "select top " & PageSize & " * from " & "[Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Fail where " & wherepart & " order by autono desc; ]." & " as t1 order by autono"
         End If
         Me.ReadFolder()
     End Sub

@@ -201,10 +201,8 @@ Public Class frmGroup
 
     Private Sub deletetool1_Click(sender As System.Object, e As System.EventArgs) Handles deletetool1.Click
         Try
-            Dim ans As String
             If txtgroup.Text <> "" Then
-                ans = MessageBox.Show("Really  want to Delete This Record?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-                If ans = vbYes Then
+                If MessageBox.Show("Really  want to Delete This Record?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                     com = New OleDb.OleDbCommand("delete from groupmaster where groupname=?  ", con)
                     com.Parameters.AddWithValue("@groupname", txtgroup.Text)
                     com.ExecuteNonQuery()

@@ -5,7 +5,7 @@ Public Class frmInbox
     ''' <summary>
     ''' Rows per page, also used as the TOP value in the list queries.
     ''' </summary>
-    Dim InCount As Integer = 1000
+    Dim PageSize As Integer = 1000
     Dim str As String
     Dim filename As String
     Dim query, expquery, cntquery, nquery, reply, ext, wherepart, wherepart1 As String
@@ -34,10 +34,10 @@ Public Class frmInbox
         com = New OleDbCommand("select count(*) from Inbox where Format (createddttm, 'Short Date') ='" & Now.Date & "'", con)
         totrow = com.ExecuteScalar
         ' The page count rounds up: 2500 rows give 3 pages, 2000 give 2, and 0 give 0.
-        If totrow Mod InCount > 0 Then
-            totpg = (totrow \ InCount) + 1
+        If totrow Mod PageSize > 0 Then
+            totpg = (totrow \ PageSize) + 1
         Else
-            totpg = (totrow \ InCount)
+            totpg = (totrow \ PageSize)
         End If
 
         ' This runs on every activation, so the combos and the list are refreshed whenever the
@@ -75,7 +75,7 @@ Public Class frmInbox
         pgnum = 1
         ' Today's calls are matched as text, so a row counts only when its Short Date rendering
         ' equals the string form of Now.Date.
-        query = "select top " & InCount & " * from Inbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by AutoNo"
+        query = "select top " & PageSize & " * from Inbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by AutoNo"
         expquery = "select MobileNo,AudioPath,Channel,CreateddtTm,CallDuration,CallComplete,Reason,Detail,CallType,DTMFEntry from Inbox order by AutoNo"
 
         cntquery = "select count(*) from Inbox where Format (createddttm, 'Short Date') ='" & Now.Date & "'"
@@ -147,20 +147,20 @@ Public Class frmInbox
             If all = True Then
                 lblrec.Text = "1 To " & count1
             Else
-                If totrow Mod InCount > 0 Then
-                    totpg = (totrow \ InCount) + 1
+                If totrow Mod PageSize > 0 Then
+                    totpg = (totrow \ PageSize) + 1
                 Else
-                    totpg = (totrow \ InCount)
+                    totpg = (totrow \ PageSize)
                 End If
-                If count1 < InCount Then
+                If count1 < PageSize Then
                     lblrec.Text = "1 To " & count1
                 Else
                     If pgnum = totpg Then
                         ' With 2500 rows, page 3 of 3 shows "2001 To & 2500" and page 2 shows
                         ' "1001 To & 2000".
-                        lblrec.Text = ((pgnum - 1) * InCount + 1) & " To " & count1
+                        lblrec.Text = ((pgnum - 1) * PageSize + 1) & " To " & count1
                     Else
-                        lblrec.Text = ((pgnum - 1) * InCount + 1) & " To " & pgnum * InCount
+                        lblrec.Text = ((pgnum - 1) * PageSize + 1) & " To " & pgnum * PageSize
                     End If
                 End If
             End If
@@ -208,9 +208,7 @@ Public Class frmInbox
 
     Private Sub DeleteRecords()
         Try
-            Dim x As String = MessageBox.Show("Really  want to Delete Checked Records?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            ' DialogResult.Yes has the value 6.
-            If x = 6 Then
+            If MessageBox.Show("Really  want to Delete Checked Records?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 checkedItems = lsvinbox.CheckedItems
                 For Each li In checkedItems
                     no = li.SubItems(1).Text
@@ -391,7 +389,7 @@ Public Class frmInbox
 
     Private Sub canceltool_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles canceltool.Click
         all = False : search = False : pgnum = 1
-        query = "select top " & InCount & " * from Inbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by AutoNo"
+        query = "select top " & PageSize & " * from Inbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by AutoNo"
         expquery = "select MobileNo,AudioPath,Channel,CreateddtTm,CallDuration,CallComplete,Reason,Detail,CallType,DTMFEntry from Inbox order by AutoNo"
 
         cntquery = "select count(*) from Inbox where Format (createddttm, 'Short Date') ='" & Now.Date & "'"
@@ -411,7 +409,7 @@ Public Class frmInbox
 
     Private Sub cmdcancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdcancel.Click
         all = False : search = False : pgnum = 1
-        query = "select top " & InCount & " * from Inbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by AutoNo"
+        query = "select top " & PageSize & " * from Inbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by AutoNo"
         expquery = "select MobileNo,AudioPath,Channel,CreateddtTm,CallDuration,CallComplete,Reason,Detail,CallType,DTMFEntry from Inbox order by AutoNo"
 
         cntquery = "select count(*) from Inbox where Format (createddttm, 'Short Date') ='" & Now.Date & "'"
@@ -440,19 +438,19 @@ Public Class frmInbox
         pgnum = 1
         If search = False Then
             ' Pages are cut with nested TOP queries. The inner query takes the last totrow -
-            ' (pgnum-1)*InCount rows by descending AutoNo, and the outer query keeps the first
-            ' InCount of those in ascending order. With 2500 rows, page 2 takes the top 1500
+            ' (pgnum-1)*PageSize rows by descending AutoNo, and the outer query keeps the first
+            ' PageSize of those in ascending order. With 2500 rows, page 2 takes the top 1500
             ' descending (rows 1001 to 2500) and keeps rows 1001 to 2000; page 3 takes only 500.
-            query = "select top " & InCount & " * from [Select top " & totrow - ((pgnum - 1) * InCount) & " * from Inbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by autono desc; ]. as t1 order by autono"
+            query = "select top " & PageSize & " * from [Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Inbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by autono desc; ]. as t1 order by autono"
         Else
             If desc1 = False Then
                 ' The search paging queries still hold the ? markers copied in wherepart. They
                 ' only work while search stays True, because that is when ReadFolder binds
                 ' searchvalues. With desc1 False the inner order gets desc and the outer order
                 ' stays ascending.
-                query = "select top " & InCount & " * from [Select top " & totrow - ((pgnum - 1) * InCount) & " * from Inbox where " & wherepart & wherepart1 & " desc; ]. as t1 " & wherepart1
+                query = "select top " & PageSize & " * from [Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Inbox where " & wherepart & wherepart1 & " desc; ]. as t1 " & wherepart1
             Else
-                query = "select top " & InCount & " * from [Select top " & totrow - ((pgnum - 1) * InCount) & " * from Inbox where " & wherepart & wherepart1 & "; ]. as t1 " & wherepart1 & " desc"
+                query = "select top " & PageSize & " * from [Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Inbox where " & wherepart & wherepart1 & "; ]. as t1 " & wherepart1 & " desc"
             End If
         End If
         ReadFolder()
@@ -463,12 +461,12 @@ Public Class frmInbox
         If all Then Exit Sub
         pgnum = totpg
         If search = False Then
-            query = "select top " & InCount & " * from [Select top " & totrow - ((pgnum - 1) * InCount) & " * from Inbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by autono desc; ]. as t1 order by autono"
+            query = "select top " & PageSize & " * from [Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Inbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by autono desc; ]. as t1 order by autono"
         Else
             If desc1 = False Then
-                query = "select top " & InCount & " * from [Select top " & totrow - ((pgnum - 1) * InCount) & " * from Inbox where " & wherepart & wherepart1 & " desc; ]. as t1 " & wherepart1
+                query = "select top " & PageSize & " * from [Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Inbox where " & wherepart & wherepart1 & " desc; ]. as t1 " & wherepart1
             Else
-                query = "select top " & InCount & " * from [Select top " & totrow - ((pgnum - 1) * InCount) & " * from Inbox where " & wherepart & wherepart1 & "; ]. as t1 " & wherepart1 & " desc"
+                query = "select top " & PageSize & " * from [Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Inbox where " & wherepart & wherepart1 & "; ]. as t1 " & wherepart1 & " desc"
             End If
         End If
         ReadFolder()
@@ -480,13 +478,13 @@ Public Class frmInbox
         ' either way.
         If pgnum > 1 Then
             pgnum = pgnum - 1
-            lblrec.Text = ((pgnum - 1) * InCount + 1) & " To " & pgnum * InCount
+            lblrec.Text = ((pgnum - 1) * PageSize + 1) & " To " & pgnum * PageSize
         End If
 
         If search = False Then
-            query = "select top " & InCount & " * from [Select top " & totrow - ((pgnum - 1) * InCount) & " * from Inbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by autono desc; ]. as t1 order by autono"
+            query = "select top " & PageSize & " * from [Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Inbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by autono desc; ]. as t1 order by autono"
         Else
-            query = "select top " & InCount & " * from [Select top " & totrow - ((pgnum - 1) * InCount) & " * from Inbox where " & wherepart & " order by autono desc; ]. as t1 order by autono"
+            query = "select top " & PageSize & " * from [Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Inbox where " & wherepart & " order by autono desc; ]. as t1 order by autono"
         End If
         ReadFolder()
     End Sub
@@ -498,12 +496,12 @@ Public Class frmInbox
         End If
 
         If search = False Then
-            query = "select top " & InCount & " * from [Select top " & totrow - ((pgnum - 1) * InCount) & " * from Inbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by autono desc; ]. as t1 order by autono"
+            query = "select top " & PageSize & " * from [Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Inbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by autono desc; ]. as t1 order by autono"
         Else
             If desc1 = False Then
-                query = "select top " & InCount & " * from [Select top " & totrow - ((pgnum - 1) * InCount) & " * from Inbox where " & wherepart & wherepart1 & " desc; ]. as t1 " & wherepart1
+                query = "select top " & PageSize & " * from [Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Inbox where " & wherepart & wherepart1 & " desc; ]. as t1 " & wherepart1
             Else
-                query = "select top " & InCount & " * from [Select top " & totrow - ((pgnum - 1) * InCount) & " * from Inbox where " & wherepart & wherepart1 & "; ]. as t1 " & wherepart1 & " desc"
+                query = "select top " & PageSize & " * from [Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Inbox where " & wherepart & wherepart1 & "; ]. as t1 " & wherepart1 & " desc"
             End If
         End If
         ReadFolder()
@@ -520,7 +518,7 @@ Public Class frmInbox
         flag = False : desc1 = False
         searchvalues.Clear()
         expquery = "select MobileNo,AudioPath,Channel,CreateddtTm,CallDuration,CallComplete,Reason,Detail,CallType,DTMFEntry from Inbox where"
-        query = "select top " & InCount & " * from inbox where"
+        query = "select top " & PageSize & " * from inbox where"
         cntquery = "select count(*) from Inbox WHERE"
 
         ' The date filter applies only when both From and To are filled.

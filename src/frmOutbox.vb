@@ -7,10 +7,10 @@ Imports Microsoft.Office.Interop
 ''' </summary>
 Public Class frmOutbox
     ''' <summary>
-    ''' OutCount is the page size used in every top clause and all page math. Most other fields are
+    ''' PageSize is the page size used in every top clause and all page math. Most other fields are
     ''' scratch values shared across handlers.
     ''' </summary>
-    Dim OutCount As Integer = 1000, str, filename, query, expquery, cntquery, nquery As String, a(15) As String, reply, ext As String, f As FileInfo
+    Dim PageSize As Integer = 1000, str, filename, query, expquery, cntquery, nquery As String, a(15) As String, reply, ext As String, f As FileInfo
     Dim wherepart, wherepart1 As String
     Dim files(), mobile, mes, strdttime, stat As String
     Dim sr As StreamReader
@@ -26,12 +26,12 @@ Public Class frmOutbox
         ' Access's Short Date format and the current culture producing the same text.
         com = New OleDbCommand("select count(*) from outbox where Format (createddttm, 'Short Date') ='" & Now.Date & "'", con)
         totrow = com.ExecuteScalar
-        If totrow Mod OutCount > 0 Then
+        If totrow Mod PageSize > 0 Then
             ' Ceiling division: 2500 rows give 2 + 1 = 3 pages, 3000 rows give exactly 3, and 0
             ' rows give 0.
-            totpg = Math.Truncate(totrow / OutCount) + 1
+            totpg = Math.Truncate(totrow / PageSize) + 1
         Else
-            totpg = Math.Truncate(totrow / OutCount)
+            totpg = Math.Truncate(totrow / PageSize)
         End If
         FillChannel()
         FillAudioPath()
@@ -69,7 +69,7 @@ Public Class frmOutbox
         all = False
         pgnum = 1
         ' Opens on today's calls only, first page.
-        query = "select top " & OutCount & " * from Outbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by AutoNo"
+        query = "select top " & PageSize & " * from Outbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by AutoNo"
         expquery = "select MobileNo,AudioPath,Channel,CreateddtTm,Priority,Status,MessageID,Attempt from Outbox order by AutoNo"
         cntquery = "select count(*) from Outbox where Format (createddttm, 'Short Date') ='" & Now.Date & "'"
         FillChannel()
@@ -133,20 +133,20 @@ Public Class frmOutbox
                 lblrec.Text = "1 To " & count1
                 Exit Sub
             End If
-            If totrow Mod OutCount > 0 Then
-                totpg = Math.Truncate(totrow / OutCount) + 1
+            If totrow Mod PageSize > 0 Then
+                totpg = Math.Truncate(totrow / PageSize) + 1
             Else
-                totpg = Math.Truncate(totrow / OutCount)
+                totpg = Math.Truncate(totrow / PageSize)
             End If
-            If count1 < OutCount Then
+            If count1 < PageSize Then
                 lblrec.Text = "1 To " & count1
             Else
-                ' Label example: OutCount 1000, 2500 records: page 2 shows 1001 to 2000, and page
+                ' Label example: PageSize 1000, 2500 records: page 2 shows 1001 to 2000, and page
                 ' 3 ends at the count, 2500.
                 If pgnum = totpg Then
-                    lblrec.Text = ((pgnum - 1) * OutCount) + 1 & " To " & count1
+                    lblrec.Text = ((pgnum - 1) * PageSize) + 1 & " To " & count1
                 Else
-                    lblrec.Text = ((pgnum - 1) * OutCount) + 1 & " To " & pgnum * OutCount
+                    lblrec.Text = ((pgnum - 1) * PageSize) + 1 & " To " & pgnum * PageSize
                 End If
             End If
         Catch ex As Exception
@@ -205,8 +205,7 @@ Public Class frmOutbox
 
     Private Sub DeleteRecords()
         Try
-            Dim stransfer As String = MessageBox.Show("Really  want to Delete Checked Records?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If stransfer = Windows.Forms.DialogResult.Yes Then
+            If MessageBox.Show("Really  want to Delete Checked Records?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 checkedItems = lsvoutbox.CheckedItems
                 For Each li In checkedItems
                     ' A row is matched by both AutoNo and MobileNo. Only checked rows of the
@@ -457,7 +456,7 @@ Public Class frmOutbox
         search = False
         pgnum = 1
         ' Returns to today's first page and drops any search.
-        query = "select top " & OutCount & " * from Outbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by AutoNo"
+        query = "select top " & PageSize & " * from Outbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by AutoNo"
         expquery = "select MobileNo,AudioPath,Channel,CreateddtTm,Priority,Status,MessageID,Attempt from Outbox order by AutoNo"
         cntquery = "select count(*) from Outbox where Format (createddttm, 'Short Date') ='" & Now.Date & "'"
         ReadFolder()
@@ -478,7 +477,7 @@ Public Class frmOutbox
         all = False
         search = False
         pgnum = 1
-        query = "select top " & OutCount & " * from Outbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by AutoNo"
+        query = "select top " & PageSize & " * from Outbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by AutoNo"
         expquery = "select MobileNo,AudioPath,Channel,CreateddtTm,Priority,Status,MessageID,Attempt from Outbox order by AutoNo"
         cntquery = "select count(*) from Outbox where Format (createddttm, 'Short Date') ='" & Now.Date & "'"
         ReadFolder()
@@ -514,7 +513,7 @@ Public Class frmOutbox
         ' All three queries get identical criteria so the list, the export query and the record
         ' count agree.
         expquery = "select MobileNo,AudioPath,Channel,CreateddtTm,Priority,Status,MessageID,Attempt from outbox where"
-        query = "select top " & OutCount & " * from outbox where"
+        query = "select top " & PageSize & " * from outbox where"
         cntquery = "select count(*) from Outbox where"
         If txtdtfrom.Text <> "" And txtdtto.Text <> "" Then
             ' Both dates are needed, and one alone adds no date criterion. The upper bound is the
@@ -592,18 +591,18 @@ Public Class frmOutbox
         pgnum = 1
         If Not search Then
             ' The inner select takes the rows from this page to the end, newest first, and the
-            ' outer select keeps the oldest OutCount of them in AutoNo order. With totrow 2500 and
+            ' outer select keeps the oldest PageSize of them in AutoNo order. With totrow 2500 and
             ' pgnum 2, the inner top 1500 holds rows 1001 to 2500 and the outer top 1000 returns
             ' rows 1001 to 2000.
-            query = "select top " & OutCount & " * from [Select top " & totrow - ((pgnum - 1) * OutCount) & " * from Outbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by autono desc; ]. as t1 order by autono"
+            query = "select top " & PageSize & " * from [Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Outbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by autono desc; ]. as t1 order by autono"
         Else
             If Not desc1 Then
                 ' Same scheme over the search criteria. wherepart holds only the criteria, and
                 ' wherepart1 supplies the order by clause that the desc keyword follows.
-                query = "select top " & OutCount & " * from [Select top " & totrow - ((pgnum - 1) * OutCount) & " * from Outbox where " & wherepart & wherepart1 & " desc; ]. as t1 " & wherepart1
+                query = "select top " & PageSize & " * from [Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Outbox where " & wherepart & wherepart1 & " desc; ]. as t1 " & wherepart1
             Else
                 ' With desc1 set, the two sort directions are swapped.
-                query = "select top " & OutCount & " * from [Select top " & totrow - ((pgnum - 1) * OutCount) & " * from Outbox where " & wherepart & wherepart1 & "; ]. as t1 " & wherepart1 & " desc"
+                query = "select top " & PageSize & " * from [Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Outbox where " & wherepart & wherepart1 & "; ]. as t1 " & wherepart1 & " desc"
             End If
         End If
         ReadFolder()
@@ -617,12 +616,12 @@ Public Class frmOutbox
         If Not search Then
             ' totrow must be the count for the same filter, which ReadFolder takes from cntquery
             ' on every load.
-            query = "select top " & OutCount & " * from [Select top " & totrow - ((pgnum - 1) * OutCount) & " * from Outbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by autono desc; ]. as t1 order by autono"
+            query = "select top " & PageSize & " * from [Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Outbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by autono desc; ]. as t1 order by autono"
         Else
             If Not desc1 Then
-                query = "select top " & OutCount & " * from [Select top " & totrow - ((pgnum - 1) * OutCount) & " * from Outbox where " & wherepart & wherepart1 & " desc; ]. as t1 " & wherepart1
+                query = "select top " & PageSize & " * from [Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Outbox where " & wherepart & wherepart1 & " desc; ]. as t1 " & wherepart1
             Else
-                query = "select top " & OutCount & " * from [Select top " & totrow - ((pgnum - 1) * OutCount) & " * from Outbox where " & wherepart & wherepart1 & "; ]. as t1 " & wherepart1 & " desc"
+                query = "select top " & PageSize & " * from [Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Outbox where " & wherepart & wherepart1 & "; ]. as t1 " & wherepart1 & " desc"
 
             End If
         End If
@@ -636,12 +635,12 @@ Public Class frmOutbox
             pgnum -= 1
         End If
         If Not search Then
-            query = "select top " & OutCount & " * from [Select top " & totrow - ((pgnum - 1) * OutCount) & " * from Outbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by autono desc; ]. as t1 order by autono"
+            query = "select top " & PageSize & " * from [Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Outbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by autono desc; ]. as t1 order by autono"
         Else
             If Not desc1 Then
-                query = "select top " & OutCount & " * from [Select top " & totrow - ((pgnum - 1) * OutCount) & " * from Outbox where " & wherepart & wherepart1 & " desc; ]. as t1 " & wherepart1
+                query = "select top " & PageSize & " * from [Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Outbox where " & wherepart & wherepart1 & " desc; ]. as t1 " & wherepart1
             Else
-                query = "select top " & OutCount & " * from [Select top " & totrow - ((pgnum - 1) * OutCount) & " * from Outbox where " & wherepart & wherepart1 & "; ]. as t1 " & wherepart1 & " desc"
+                query = "select top " & PageSize & " * from [Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Outbox where " & wherepart & wherepart1 & "; ]. as t1 " & wherepart1 & " desc"
             End If
         End If
         ReadFolder()
@@ -654,12 +653,12 @@ Public Class frmOutbox
             pgnum += 1
         End If
         If Not search Then
-            query = "select top " & OutCount & " * from [Select top " & totrow - ((pgnum - 1) * OutCount) & " * from Outbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by autono desc; ]. as t1 order by autono"
+            query = "select top " & PageSize & " * from [Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Outbox where Format (createddttm, 'Short Date') ='" & Now.Date & "' order by autono desc; ]. as t1 order by autono"
         Else
             If Not desc1 Then
-                query = "select top " & OutCount & " * from [Select top " & totrow - ((pgnum - 1) * OutCount) & " * from Outbox where " & wherepart & wherepart1 & " desc; ]. as t1 " & wherepart1
+                query = "select top " & PageSize & " * from [Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Outbox where " & wherepart & wherepart1 & " desc; ]. as t1 " & wherepart1
             Else
-                query = "select top " & OutCount & " * from [Select top " & totrow - ((pgnum - 1) * OutCount) & " * from Outbox where " & wherepart & wherepart1 & "; ]. as t1 " & wherepart1 & " desc"
+                query = "select top " & PageSize & " * from [Select top " & totrow - ((pgnum - 1) * PageSize) & " * from Outbox where " & wherepart & wherepart1 & "; ]. as t1 " & wherepart1 & " desc"
             End If
         End If
         ReadFolder()

@@ -149,11 +149,9 @@ Public Class frmSMSSetting
     End Sub
     Private Sub DeleteRecords()
         Try
-            Dim str As String
             Dim sel As ListView.CheckedListViewItemCollection
             sel = lsvsetting.CheckedItems
-            str = MessageBox.Show("Really  want to Delete Checked Records?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If str = vbYes Then
+            If MessageBox.Show("Really  want to Delete Checked Records?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 ' Each checked row is deleted by its own command. If one fails, the earlier
                 ' deletes remain, and the refresh below is skipped.
                 For Each li In sel

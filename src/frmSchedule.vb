@@ -149,9 +149,7 @@ Public Class frmSchedule
     End Sub
     Private Sub DeleteRecords()
         Try
-            ' This works because DialogResult.Yes and vbYes both have the value 6.
-            Dim a As String = MessageBox.Show("Really  want to Delete Checked Records?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If a = vbYes Then
+            If MessageBox.Show("Really  want to Delete Checked Records?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 Dim autono As String
                 checkedItems = lsvschedule.CheckedItems
                 ' The list is rebuilt only after the loop, so CheckedItems does not change while
@@ -381,8 +379,7 @@ Public Class frmSchedule
 
     Private Sub deleteprocesstool_Click(sender As Object, e As EventArgs) Handles deleteprocesstool.Click
         Try
-            Dim a As String = MessageBox.Show("Really  want to Delete Processed Calls?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If a = vbYes Then
+            If MessageBox.Show("Really  want to Delete Processed Calls?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 ' Only rows whose status is exactly 'Processed' are removed.
                 com = New OleDbCommand("delete from schedule where status='Processed' ", con)
                 com.ExecuteNonQuery()

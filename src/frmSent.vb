@@ -5,7 +5,7 @@ Public Class frmSent
     ''' <summary>
     ''' Rows per page. It is the TOP of each page query and the divisor for totpg.
     ''' </summary>
-    Dim SentCount As Integer = 1000
+    Dim PageSize As Integer = 1000
     Dim str, filename As String
     Dim files(), a(15), fls(50) As String
     Dim mobile, mes, strdttime As String
@@ -39,12 +39,12 @@ Public Class frmSent
         'Paging Code
         com = New OleDbCommand("select count(*) from Success where Format (CallDttm, 'Short Date') ='" & Now.Date & "' ", con)
         totrow = com.ExecuteScalar
-        If totrow Mod SentCount > 0 Then
+        If totrow Mod PageSize > 0 Then
             ' totpg is the page count rounded up: 2500 rows give 3 pages, 2000 give 2, and none
             ' give 0. Truncate is needed because / on integers returns a Double.
-            totpg = CInt(System.Math.Truncate(totrow / SentCount) + 1)
+            totpg = CInt(System.Math.Truncate(totrow / PageSize) + 1)
         Else
-            totpg = CInt(System.Math.Truncate(totrow / SentCount))
+            totpg = CInt(System.Math.Truncate(totrow / PageSize))
         End If
         ' Mono activates an MDI child before its Load has set the query; Load reads the list then.
         If query <> "" Then ReadFolder()
@@ -58,7 +58,7 @@ Public Class frmSent
         ' Today's rows are matched as text. VB renders Now.Date (midnight) as the short date
         ' alone, and Format(..., 'Short Date') uses the regional short date, so both sides follow
         ' the machine's regional settings.
-        query = "select top " & SentCount & " * from Success where Format (CallDttm, 'Short Date') ='" & Now.Date & "' order by AutoNo"
+        query = "select top " & PageSize & " * from Success where Format (CallDttm, 'Short Date') ='" & Now.Date & "' order by AutoNo"
         ' The default export query has no date condition, so export covers every Success row, not
         ' only the listed day.
         expquery = "select MobileNo,AudioPath,Channel,ProcessByChannel,CreateddtTm,Priority,CallDttm,CallSetupDuration,CallDuration,CallComplete,Reason,Detail,MessageID,DTMFEntry from Success order by AutoNo"
@@ -177,22 +177,22 @@ Public Class frmSent
 
 
             'Paging Code
-            If totrow Mod SentCount > 0 Then
-                totpg = CInt(System.Math.Truncate(totrow / SentCount) + 1)
+            If totrow Mod PageSize > 0 Then
+                totpg = CInt(System.Math.Truncate(totrow / PageSize) + 1)
             Else
-                totpg = CInt(System.Math.Truncate(totrow / SentCount))
+                totpg = CInt(System.Math.Truncate(totrow / PageSize))
             End If
 
 
             ' When there are fewer rows than one page, the label always shows 1 to the count.
             ' Otherwise page 2 of 2500 shows 1001 to 2000, and the last page ends at the total.
-            If count1 < SentCount Then
+            If count1 < PageSize Then
                 lblrec.Text = "1 To " & count1
             Else
                 If pgnum = totpg Then
-                    lblrec.Text = ((pgnum - 1) * SentCount) + 1 & " To " & count1
+                    lblrec.Text = ((pgnum - 1) * PageSize) + 1 & " To " & count1
                 Else
-                    lblrec.Text = ((pgnum - 1) * SentCount) + 1 & " To " & (pgnum) * SentCount
+                    lblrec.Text = ((pgnum - 1) * PageSize) + 1 & " To " & (pgnum) * PageSize
                 End If
             End If
 
@@ -261,10 +261,8 @@ Public Class frmSent
         DeleteRecords()
     End Sub
     Private Sub DeleteRecords()
-        Dim ans As String
         Try
-            ans = MessageBox.Show("Really  want to Delete Checked Records?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If ans = vbYes Then
+            If MessageBox.Show("Really  want to Delete Checked Records?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 checkedItems = lsvsend.CheckedItems
                 For Each li In checkedItems
                     no = li.SubItems(1).Text
@@ -545,7 +543,7 @@ Public Class frmSent
         pgnum = 1
         ' These three strings repeat the ones in frmSent_Load and canceltool_Click; the default
         ' view is changed in all three places.
-        query = "select top " & SentCount & " * from Success where Format (CallDttm, 'Short Date') ='" & Now.Date & "' order by AutoNo"
+        query = "select top " & PageSize & " * from Success where Format (CallDttm, 'Short Date') ='" & Now.Date & "' order by AutoNo"
         expquery = "select MobileNo,AudioPath,Channel,ProcessByChannel,CreateddtTm,Priority,CallDttm,CallSetupDuration,CallDuration,CallComplete,Reason,Detail,MessageID,DTMFEntry from Success order by AutoNo"
         cntquery = "select count(*) from success where Format (CallDttm, 'Short Date') ='" & Now.Date & "' "
         ReadFolder()
@@ -556,7 +554,7 @@ Public Class frmSent
         all = False
         search = False
         pgnum = 1
-        query = "select top " & SentCount & " * from Success where Format (CallDttm, 'Short Date') ='" & Now.Date & "' order by AutoNo"
+        query = "select top " & PageSize & " * from Success where Format (CallDttm, 'Short Date') ='" & Now.Date & "' order by AutoNo"
         expquery = "select MobileNo,AudioPath,Channel,ProcessByChannel,CreateddtTm,Priority,CallDttm,CallSetupDuration,CallDuration,CallComplete,Reason,Detail,MessageID,DTMFEntry from Success order by AutoNo"
         cntquery = "select count(*) from success where Format (CallDttm, 'Short Date') ='" & Now.Date & "' "
         ReadFolder()
@@ -594,7 +592,7 @@ Public Class frmSent
             expquery = "select MobileNo,AudioPath,Channel,ProcessByChannel,CreateddtTm,Priority,CallDttm,CallSetupDuration,CallDuration,CallComplete,Reason,Detail,MessageID,DTMFEntry from Success where "
             ' query, expquery and cntquery are built side by side and must carry the same
             ' conditions, so the list, the export and the count agree.
-            query = "select top " & SentCount & " * from Success where"
+            query = "select top " & PageSize & " * from Success where"
             cntquery = "select count(*) from success where"
             If (txtdtfrom.Text <> "") And (txtdtto.Text <> "") Then
                 ' A date condition is added only when both dates are set. The to-date gets one day
@@ -719,20 +717,20 @@ Public Class frmSent
         pgnum = 1
         If search = False Then
             ' Page query for the default day view. The inner select keeps the last (totrow -
-            ' (pgnum-1)*SentCount) rows by autono descending, and the outer select takes the first
-            ' SentCount of those in ascending order. With 2500 rows, page 1 keeps all 2500 and
+            ' (pgnum-1)*PageSize) rows by autono descending, and the outer select takes the first
+            ' PageSize of those in ascending order. With 2500 rows, page 1 keeps all 2500 and
             ' yields rows 1 to 1000. Page 2 keeps 1500 and yields rows 1001 to 2000. Page 3 keeps
             ' 500 and yields those 500.
-            query = "select top " & SentCount & " * from [Select top " & ((totrow - (pgnum - 1) * SentCount)) & " * from Success where Format (CallDttm, 'Short Date') ='" & Now.Date & "' order by autono desc; ]. as t1 order by autono"
+            query = "select top " & PageSize & " * from [Select top " & ((totrow - (pgnum - 1) * PageSize)) & " * from Success where Format (CallDttm, 'Short Date') ='" & Now.Date & "' order by autono desc; ]. as t1 order by autono"
         Else
             If desc1 = False Then
                 ' Search paging uses the same two-step select over the saved search conditions.
                 ' wherepart1 supplies the order by clause, so the inner select sorts by autono
                 ' descending and the outer by autono. When desc1 is set, the two directions are
                 ' swapped.
-                query = "select top " & SentCount & " * from [Select top " & ((totrow - (pgnum - 1) * SentCount)) & " * from Success where " & wherepart & wherepart1 & " desc; ]. as t1 " & wherepart1
+                query = "select top " & PageSize & " * from [Select top " & ((totrow - (pgnum - 1) * PageSize)) & " * from Success where " & wherepart & wherepart1 & " desc; ]. as t1 " & wherepart1
             Else
-                query = "select top " & SentCount & " * from [Select top " & ((totrow - (pgnum - 1) * SentCount)) & " * from Success where " & wherepart & wherepart1 & "; ]. as t1 " & wherepart1 & " desc"
+                query = "select top " & PageSize & " * from [Select top " & ((totrow - (pgnum - 1) * PageSize)) & " * from Success where " & wherepart & wherepart1 & "; ]. as t1 " & wherepart1 & " desc"
             End If
         End If
         ReadFolder()
@@ -744,12 +742,12 @@ Public Class frmSent
         ' On the last page the inner select keeps only the remainder, for example 500 of 2500.
         pgnum = totpg
         If search = False Then
-            query = "select top " & SentCount & " * from [Select top " & ((totrow - (pgnum - 1) * SentCount)) & " * from Success where Format (CallDttm, 'Short Date') ='" & Now.Date & "' order by autono desc; ]. as t1 order by autono"
+            query = "select top " & PageSize & " * from [Select top " & ((totrow - (pgnum - 1) * PageSize)) & " * from Success where Format (CallDttm, 'Short Date') ='" & Now.Date & "' order by autono desc; ]. as t1 order by autono"
         Else
             If desc1 = False Then
-                query = "select top " & SentCount & " * from [Select top " & ((totrow - (pgnum - 1) * SentCount)) & " * from Success where " & wherepart & wherepart1 & " desc; ]. as t1 " & wherepart1
+                query = "select top " & PageSize & " * from [Select top " & ((totrow - (pgnum - 1) * PageSize)) & " * from Success where " & wherepart & wherepart1 & " desc; ]. as t1 " & wherepart1
             Else
-                query = "select top " & SentCount & " * from [Select top " & ((totrow - (pgnum - 1) * SentCount)) & " * from Success where " & wherepart & wherepart1 & "; ]. as t1 " & wherepart1 & " desc"
+                query = "select top " & PageSize & " * from [Select top " & ((totrow - (pgnum - 1) * PageSize)) & " * from Success where " & wherepart & wherepart1 & "; ]. as t1 " & wherepart1 & " desc"
             End If
         End If
         ReadFolder()
@@ -762,12 +760,12 @@ Public Class frmSent
             pgnum = pgnum - 1
         End If
         If search = False Then
-            query = "select top " & SentCount & " * from [Select top " & ((totrow - (pgnum - 1) * SentCount)) & " * from Success where Format (CallDttm, 'Short Date') ='" & Now.Date & "' order by autono desc; ]. as t1 order by autono"
+            query = "select top " & PageSize & " * from [Select top " & ((totrow - (pgnum - 1) * PageSize)) & " * from Success where Format (CallDttm, 'Short Date') ='" & Now.Date & "' order by autono desc; ]. as t1 order by autono"
         Else
             If desc1 = False Then
-                query = "select top " & SentCount & " * from [Select top " & ((totrow - (pgnum - 1) * SentCount)) & " * from Success where " & wherepart & wherepart1 & " desc; ]. as t1 " & wherepart1
+                query = "select top " & PageSize & " * from [Select top " & ((totrow - (pgnum - 1) * PageSize)) & " * from Success where " & wherepart & wherepart1 & " desc; ]. as t1 " & wherepart1
             Else
-                query = "select top " & SentCount & " * from [Select top " & ((totrow - (pgnum - 1) * SentCount)) & " * from Success where " & wherepart & wherepart1 & "; ]. as t1 " & wherepart1 & " desc"
+                query = "select top " & PageSize & " * from [Select top " & ((totrow - (pgnum - 1) * PageSize)) & " * from Success where " & wherepart & wherepart1 & "; ]. as t1 " & wherepart1 & " desc"
             End If
         End If
         ReadFolder()
@@ -780,12 +778,12 @@ Public Class frmSent
             pgnum = pgnum + 1
         End If
         If search = False Then
-            query = "select top " & SentCount & " * from [Select top " & ((totrow - (pgnum - 1) * SentCount)) & " * from Success where Format (CallDttm, 'Short Date') ='" & Now.Date & "' order by autono desc; ]. as t1 order by autono"
+            query = "select top " & PageSize & " * from [Select top " & ((totrow - (pgnum - 1) * PageSize)) & " * from Success where Format (CallDttm, 'Short Date') ='" & Now.Date & "' order by autono desc; ]. as t1 order by autono"
         Else
             If desc1 = False Then
-                query = "select top " & SentCount & " * from [Select top " & ((totrow - (pgnum - 1) * SentCount)) & " * from Success where " & wherepart & wherepart1 & " desc; ]. as t1 " & wherepart1
+                query = "select top " & PageSize & " * from [Select top " & ((totrow - (pgnum - 1) * PageSize)) & " * from Success where " & wherepart & wherepart1 & " desc; ]. as t1 " & wherepart1
             Else
-                query = "select top " & SentCount & " * from [Select top " & ((totrow - (pgnum - 1) * SentCount)) & " * from Success where " & wherepart & wherepart1 & "; ]. as t1 " & wherepart1 & " desc"
+                query = "select top " & PageSize & " * from [Select top " & ((totrow - (pgnum - 1) * PageSize)) & " * from Success where " & wherepart & wherepart1 & "; ]. as t1 " & wherepart1 & " desc"
             End If
         End If
         ReadFolder()

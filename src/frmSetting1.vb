@@ -211,12 +211,10 @@ Public Class frmSetting1
     End Sub
 
     Private Sub DeleteRecords()
-        Dim ans As String
         Try
             Dim ITEMS As Windows.Forms.ListView.CheckedListViewItemCollection = lsvsetting.CheckedItems
-            ans = MessageBox.Show("Really  want to Delete Checked Records?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             ' The list reloads whether or not the answer is Yes, which also clears the checks.
-            If ans = vbYes Then
+            If MessageBox.Show("Really  want to Delete Checked Records?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 For Each li In ITEMS
                     channel = li.SubItems(1).Text
                     ' The "Default" row is never deleted; any other checked rows are still deleted

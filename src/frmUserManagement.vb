@@ -327,11 +327,9 @@ Public Class frmUserManagement
     End Sub
     Private Sub deletetool1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles deletetool1.Click
         Try
-            Dim msgk As String
             If chkall.Checked = True Then
-                msgk = MessageBox.Show("Really  want to Delete Checked Records?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
-                If msgk = 6 Then
+                If MessageBox.Show("Really  want to Delete Checked Records?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                     ' Only the listed rows are checked, so a filtered list keeps the other users.
                     For Each li In lsvsearch.CheckedItems
                         com22 = New OleDbCommand("delete from UserManagement where UserName=? ", con)
@@ -345,8 +343,7 @@ Public Class frmUserManagement
             ' Several checked rows leave the fields empty, so the checked rows are read, not the name.
             If Not chkall.Checked And lsvsearch.CheckedItems.Count > 0 Then
                 Dim em As Windows.Forms.ListView.CheckedListViewItemCollection = lsvsearch.CheckedItems
-                msgk = MessageBox.Show("Really  want to Delete Checked Records?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-                If msgk = 6 Then
+                If MessageBox.Show("Really  want to Delete Checked Records?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                     For Each li In em
                         com22 = New OleDbCommand("delete from UserManagement  where UserName=? ", con)
                         com22.Parameters.AddWithValue("@UserName", li.SubItems(1).Text)
