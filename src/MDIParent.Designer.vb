@@ -73,7 +73,7 @@ Partial Class MDIParent
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator
         Me.mnuStartAllChannel = New System.Windows.Forms.ToolStripButton
-        Me.mnuStopAllChannle = New System.Windows.Forms.ToolStripButton
+        Me.mnuStopAllChannel = New System.Windows.Forms.ToolStripButton
         Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator
         Me.ToolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
@@ -421,7 +421,7 @@ Partial Class MDIParent
         'ToolStrip
         '
         Me.ToolStrip.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.startschtool, Me.stopschtool, Me.startresendtool, Me.stopresendtool, Me.ToolStripSeparator3, Me.ToolStripSeparator4, Me.mnuStartAllChannel, Me.mnuStopAllChannle, Me.ToolStripSeparator5, Me.ToolStripSeparator6})
+        Me.ToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.startschtool, Me.stopschtool, Me.startresendtool, Me.stopresendtool, Me.ToolStripSeparator3, Me.ToolStripSeparator4, Me.mnuStartAllChannel, Me.mnuStopAllChannel, Me.ToolStripSeparator5, Me.ToolStripSeparator6})
         Me.ToolStrip.Location = New System.Drawing.Point(0, 24)
         Me.ToolStrip.Name = "ToolStrip"
         Me.ToolStrip.Size = New System.Drawing.Size(1028, 25)
@@ -478,13 +478,13 @@ Partial Class MDIParent
         Me.mnuStartAllChannel.Size = New System.Drawing.Size(70, 22)
         Me.mnuStartAllChannel.Text = "Start All"
         '
-        'mnuStopAllChannle
+        'mnuStopAllChannel
         '
-        Me.mnuStopAllChannle.Image = My.Resources.Resources.StopAll
-        Me.mnuStopAllChannle.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.mnuStopAllChannle.Name = "mnuStopAllChannle"
-        Me.mnuStopAllChannle.Size = New System.Drawing.Size(69, 22)
-        Me.mnuStopAllChannle.Text = "Stop All"
+        Me.mnuStopAllChannel.Image = My.Resources.Resources.StopAll
+        Me.mnuStopAllChannel.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.mnuStopAllChannel.Name = "mnuStopAllChannel"
+        Me.mnuStopAllChannel.Size = New System.Drawing.Size(69, 22)
+        Me.mnuStopAllChannel.Text = "Stop All"
         '
         'ToolStripSeparator5
         '
@@ -867,7 +867,7 @@ Partial Class MDIParent
     Friend WithEvents mnusmssettings As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuvoipsettings As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuStartAllChannel As System.Windows.Forms.ToolStripButton
-    Friend WithEvents mnuStopAllChannle As System.Windows.Forms.ToolStripButton
+    Friend WithEvents mnuStopAllChannel As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator

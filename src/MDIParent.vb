@@ -45,7 +45,7 @@ Public Class MDIParent
         startresendtool.Enabled = True
         stopresendtool.Enabled = False
         mnuStartAllChannel.Enabled = True
-        mnuStopAllChannle.Enabled = False
+        mnuStopAllChannel.Enabled = False
         ' The primary screen size is stored in shared variables for other forms.
         ScreenW = Screen.PrimaryScreen.Bounds.Width
         ScreenH = Screen.PrimaryScreen.Bounds.Height
@@ -665,20 +665,20 @@ Public Class MDIParent
     End Sub
 
     Private Sub mnuforwarddir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuforwarddir.Click
-        If IsNothing(ObjForwordDirectory) = False Then
-            If ObjForwordDirectory.IsDisposed = False Then
-                ObjForwordDirectory.Show()
-                ObjForwordDirectory.BringToFront()
+        If IsNothing(ObjForwardDirectory) = False Then
+            If ObjForwardDirectory.IsDisposed = False Then
+                ObjForwardDirectory.Show()
+                ObjForwardDirectory.BringToFront()
             Else
-                ObjForwordDirectory = New frmForwardFromDir
-                ObjForwordDirectory.MdiParent = Me
-                ObjForwordDirectory.Show()
+                ObjForwardDirectory = New frmForwardFromDir
+                ObjForwardDirectory.MdiParent = Me
+                ObjForwardDirectory.Show()
 
             End If
         Else
-            ObjForwordDirectory = New frmForwardFromDir
-            ObjForwordDirectory.MdiParent = Me
-            ObjForwordDirectory.Show()
+            ObjForwardDirectory = New frmForwardFromDir
+            ObjForwardDirectory.MdiParent = Me
+            ObjForwardDirectory.Show()
 
         End If
     End Sub
@@ -864,7 +864,7 @@ Public Class MDIParent
     ''' back into the outbox with priority FPrior, then deleted from fail.
     ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
-        Dim ool As Integer = -1
+        Dim outboxNo As Integer = -1
         ' This is a strict less-than test. With FTry = 3, rows with attempt 0, 1 and 2 are
         ' requeued as attempts 1, 2 and 3. A row at attempt 3 is never picked up here.
         com6 = New OleDb.OleDbCommand("select * from fail where attempt < ? ", con)
@@ -875,14 +875,14 @@ Public Class MDIParent
             Application.DoEvents()
             ' FindNextNo is called once per tick, and the rest are counted up locally. If it
             ' returns 57 and three rows match, the new outbox rows get 57, 58 and 59.
-            If ool = -1 Then
-                ool = FindNextNo("outbox")
+            If outboxNo = -1 Then
+                outboxNo = FindNextNo("outbox")
             Else
-                ool = ool + 1
+                outboxNo = outboxNo + 1
             End If
             ' The attempt count is carried forward plus one, and the priority is replaced by
             ' FPrior, not the row's own.
-            CreateOutBoxEntry(ool, dr6.Item("mobileno"), dr6.Item("audiopath"), dr6.Item("channel"), FPrior, dr6.Item("attempt") + 1)
+            CreateOutBoxEntry(outboxNo, dr6.Item("mobileno"), dr6.Item("audiopath"), dr6.Item("channel"), FPrior, dr6.Item("attempt") + 1)
             ' Each row is deleted by its autono right after its outbox entry is written. A row is
             ' moved at most once per tick.
             com2 = New OleDb.OleDbCommand("delete from fail where autono=? ", con)
@@ -1035,7 +1035,7 @@ Public Class MDIParent
         ' The toolbar pair is switched only after all 32 handlers return. An exception on one of
         ' them leaves Start All enabled.
         mnuStartAllChannel.Enabled = False
-        mnuStopAllChannle.Enabled = True
+        mnuStopAllChannel.Enabled = True
 
     End Sub
 
@@ -1043,7 +1043,7 @@ Public Class MDIParent
     ''' Mirrors Start All. It re-enables the four Start All buttons on the call form and stops
     ''' channels 1 to 32 in order, with the same 100 ms pauses.
     ''' </summary>
-    Private Sub mnuStopAllChannle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuStopAllChannle.Click
+    Private Sub mnuStopAllChannel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuStopAllChannel.Click
         ObjVoiceCallNew.cmdstartall.Enabled = True
         ObjVoiceCallNew.cmdstopall.Enabled = False
 
@@ -1121,7 +1121,7 @@ Public Class MDIParent
         ObjVoiceCallNew.cmdstop32_Click(sender, e)
         ' As with Start All, the toolbar pair is switched only after channel 32 has stopped.
         mnuStartAllChannel.Enabled = True
-        mnuStopAllChannle.Enabled = False
+        mnuStopAllChannel.Enabled = False
 
     End Sub
 

@@ -29,7 +29,7 @@ Partial Class frmFailure
         Me.replytool = New System.Windows.Forms.ToolStripButton()
         Me.forwardtool = New System.Windows.Forms.ToolStripButton()
         Me.exporttool = New System.Windows.Forms.ToolStripButton()
-        Me.serachtool = New System.Windows.Forms.ToolStripButton()
+        Me.searchtool = New System.Windows.Forms.ToolStripButton()
         Me.canceltool = New System.Windows.Forms.ToolStripButton()
         Me.alltool = New System.Windows.Forms.ToolStripButton()
         Me.closetool1 = New System.Windows.Forms.ToolStripButton()
@@ -87,7 +87,7 @@ Partial Class frmFailure
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.deletetool, Me.resendtool, Me.replytool, Me.forwardtool, Me.exporttool, Me.serachtool, Me.canceltool, Me.alltool, Me.closetool1})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.deletetool, Me.resendtool, Me.replytool, Me.forwardtool, Me.exporttool, Me.searchtool, Me.canceltool, Me.alltool, Me.closetool1})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.Size = New System.Drawing.Size(1028, 25)
@@ -136,13 +136,13 @@ Partial Class frmFailure
         Me.exporttool.Size = New System.Drawing.Size(59, 22)
         Me.exporttool.Text = "Export"
         '
-        'serachtool
+        'searchtool
         '
-        Me.serachtool.Image = CType(resources.GetObject("serachtool.Image"), System.Drawing.Image)
-        Me.serachtool.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.serachtool.Name = "serachtool"
-        Me.serachtool.Size = New System.Drawing.Size(60, 22)
-        Me.serachtool.Text = "Search"
+        Me.searchtool.Image = CType(resources.GetObject("searchtool.Image"), System.Drawing.Image)
+        Me.searchtool.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.searchtool.Name = "searchtool"
+        Me.searchtool.Size = New System.Drawing.Size(60, 22)
+        Me.searchtool.Text = "Search"
         '
         'canceltool
         '
@@ -519,7 +519,7 @@ Partial Class frmFailure
     Friend WithEvents chkall As System.Windows.Forms.CheckBox
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
     Friend WithEvents cmdclose As System.Windows.Forms.Button
-    Friend WithEvents serachtool As System.Windows.Forms.ToolStripButton
+    Friend WithEvents searchtool As System.Windows.Forms.ToolStripButton
     Friend WithEvents canceltool As System.Windows.Forms.ToolStripButton
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents cmbaudio As System.Windows.Forms.ComboBox

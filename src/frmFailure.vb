@@ -27,7 +27,7 @@ Public Class frmFailure
     Dim l As Integer
     Dim count As Integer
     Dim no As Integer
-    Dim ono As Integer
+    Dim outboxNo As Integer
     Dim cnt As Integer
     Dim count1 As Integer
     Dim col As ColumnHeader
@@ -82,7 +82,7 @@ Public Class frmFailure
         FillReason()
         ' -1 means no outbox number has been taken yet. The first resend gets one from FindNextNo,
         ' and later resends add 1 to it.
-        ono = -1
+        outboxNo = -1
     End Sub
     Private Sub FillChannel()
         Me.cmbchannel.Items.Clear()
@@ -332,10 +332,10 @@ Public Class frmFailure
                 com = New OleDbCommand("select * from fail where autono=" & no, con)
                 dr = com.ExecuteReader
                 If dr.Read = True Then
-                    If ono = -1 Then
-                        ono = FindNextNo("outbox")
+                    If outboxNo = -1 Then
+                        outboxNo = FindNextNo("outbox")
                     Else
-                        ono = ono + 1
+                        outboxNo = outboxNo + 1
                     End If
                     ' Rows that have reached FTry attempts stay in Fail with no outbox entry. The
                     ' others get an outbox entry with the attempt count raised by one and are
@@ -343,7 +343,7 @@ Public Class frmFailure
                     If dr("attempt") < FTry Then
                         ' Lets the form repaint during a long resend.
                         Application.DoEvents()
-                        CreateOutBoxEntry(ono, dr("mobileno"), dr("audiopath"), dr("channel"), dr("priority"), dr("attempt") + 1)
+                        CreateOutBoxEntry(outboxNo, dr("mobileno"), dr("audiopath"), dr("channel"), dr("priority"), dr("attempt") + 1)
                         com2 = New OleDbCommand("delete from fail where autono=" & no, con)
                         com2.ExecuteNonQuery()
                     End If
@@ -510,7 +510,7 @@ Public Class frmFailure
     Private Sub cmdclose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdclose.Click
         Me.Close()
     End Sub
-    Private Sub serachtool_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles serachtool.Click
+    Private Sub searchtool_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles searchtool.Click
         ' Does nothing while the panel is open, so criteria already typed are not cleared.
         If Panel1.Visible = True Then
             Exit Sub

@@ -397,7 +397,7 @@ Public Class frmInbox
         ReadFolder()
     End Sub
 
-    Private Sub serachtool_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles serachtool.Click
+    Private Sub searchtool_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles searchtool.Click
         If Panel1.Visible = False Then
             dtpfrom.Value = Now : dtpto.Value = Now
             txtdtfrom.Clear() : txtdtto.Clear()

@@ -29,7 +29,7 @@ Partial Class frmOutbox
         Me.forwardtool = New System.Windows.Forms.ToolStripButton
         Me.exporttool = New System.Windows.Forms.ToolStripButton
         Me.pendingtool = New System.Windows.Forms.ToolStripButton
-        Me.serachtool = New System.Windows.Forms.ToolStripButton
+        Me.searchtool = New System.Windows.Forms.ToolStripButton
         Me.canceltool = New System.Windows.Forms.ToolStripButton
         Me.alltool = New System.Windows.Forms.ToolStripButton
         Me.closetool1 = New System.Windows.Forms.ToolStripButton
@@ -85,7 +85,7 @@ Partial Class frmOutbox
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.deletetool, Me.replytool, Me.forwardtool, Me.exporttool, Me.pendingtool, Me.serachtool, Me.canceltool, Me.alltool, Me.closetool1})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.deletetool, Me.replytool, Me.forwardtool, Me.exporttool, Me.pendingtool, Me.searchtool, Me.canceltool, Me.alltool, Me.closetool1})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.Size = New System.Drawing.Size(1028, 25)
@@ -134,13 +134,13 @@ Partial Class frmOutbox
         Me.pendingtool.Size = New System.Drawing.Size(105, 22)
         Me.pendingtool.Text = "Mark as Pending"
         '
-        'serachtool
+        'searchtool
         '
-        Me.serachtool.Image = CType(resources.GetObject("serachtool.Image"), System.Drawing.Image)
-        Me.serachtool.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.serachtool.Name = "serachtool"
-        Me.serachtool.Size = New System.Drawing.Size(60, 22)
-        Me.serachtool.Text = "Search"
+        Me.searchtool.Image = CType(resources.GetObject("searchtool.Image"), System.Drawing.Image)
+        Me.searchtool.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.searchtool.Name = "searchtool"
+        Me.searchtool.Size = New System.Drawing.Size(60, 22)
+        Me.searchtool.Text = "Search"
         '
         'canceltool
         '
@@ -504,7 +504,7 @@ Partial Class frmOutbox
     Friend WithEvents cmdprevious As System.Windows.Forms.Button
     Friend WithEvents cmdfirst As System.Windows.Forms.Button
     Friend WithEvents lblcnt As System.Windows.Forms.Label
-    Friend WithEvents serachtool As System.Windows.Forms.ToolStripButton
+    Friend WithEvents searchtool As System.Windows.Forms.ToolStripButton
     Friend WithEvents canceltool As System.Windows.Forms.ToolStripButton
     Friend WithEvents alltool As System.Windows.Forms.ToolStripButton
     Friend WithEvents closetool1 As System.Windows.Forms.ToolStripButton

@@ -668,7 +668,7 @@ Public Class frmOutbox
         cmdclose_Click(sender, e)
     End Sub
 
-    Private Sub serachtool_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles serachtool.Click
+    Private Sub searchtool_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles searchtool.Click
         ' An open panel keeps its entries. Fields are reset only when it is shown again.
         If Panel1.Visible = False Then
             dtpfrom.Value = Now

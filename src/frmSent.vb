@@ -14,7 +14,7 @@ Public Class frmSent
     Dim wherepart, wherepart1 As String
     Dim f As FileInfo
     Dim sr As StreamReader
-    Dim i, j, k, l, count, no, ono, cnt As Integer
+    Dim i, j, k, l, count, no, outboxNo, cnt As Integer
     Dim count1 As Integer
     Dim col As ColumnHeader
     Dim li As ListViewItem
@@ -69,7 +69,7 @@ Public Class frmSent
         FillAudioPath()
         FillReason()
         ' -1 tells resendtool_Click to fetch the next outbox number before its first entry.
-        ono = -1
+        outboxNo = -1
     End Sub
     Private Sub FillChannel()
         cmbchannel.Items.Clear()
@@ -352,19 +352,19 @@ Public Class frmSent
                 com = New OleDbCommand("select * from success where autono=" & no, con)
                 dr = com.ExecuteReader
                 If dr.Read Then
-                    ' An ono of -1 means no outbox number has been fetched yet. The first resend
+                    ' An outboxNo of -1 means no outbox number has been fetched yet. The first resend
                     ' asks FindNextNo("outbox"), and later ones count up from it for the life of
                     ' the form.
-                    If ono = -1 Then
-                        ono = FindNextNo("outbox")
+                    If outboxNo = -1 Then
+                        outboxNo = FindNextNo("outbox")
                     Else
-                        ono = ono + 1
+                        outboxNo = outboxNo + 1
                     End If
                     ' Lets the window repaint between entries when many rows are checked.
                     Application.DoEvents()
 
 
-                    CreateOutBoxEntry(ono, dr("mobileno"), dr("audiopath"), dr("channel"), dr("priority"), 1)
+                    CreateOutBoxEntry(outboxNo, dr("mobileno"), dr("audiopath"), dr("channel"), dr("priority"), 1)
                 End If
                 dr.Close()
             Next
@@ -518,7 +518,7 @@ Public Class frmSent
         Me.Close()
     End Sub
 
-    Private Sub serachtool_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles serachtool.Click
+    Private Sub searchtool_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles searchtool.Click
         ' Fields are reset only when the panel is hidden, so reopening it while shown keeps the
         ' entries.
         If Panel1.Visible = False Then

@@ -70,18 +70,16 @@ Public Class frmUserManagement
     End Sub
     Private Sub savetool1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles savetool1.Click
         Try
-            Dim k3 As String
             Dim cm As OleDbCommand
             Dim check As Boolean
-            k3 = DateTimePicker1.Text
-            Dim h = txtuname.Text
+            Dim userName = txtuname.Text
             com22 = New OleDbCommand("select * from UserManagement where UserName=?", con)
-            com22.Parameters.AddWithValue("@UserName", h)
+            com22.Parameters.AddWithValue("@UserName", userName)
             dr22 = com22.ExecuteReader
             If Not edittool1.Enabled = True Then
 
                 If dr22.Read Then
-                    If dr22.GetValue(0) = h Then
+                    If dr22.GetValue(0) = userName Then
                         MsgBox(" UserName Already Exits")
                     Else
                         If chkcheck.Checked = True Then
@@ -342,9 +340,8 @@ Public Class frmUserManagement
             End If
             ' Several checked rows leave the fields empty, so the checked rows are read, not the name.
             If Not chkall.Checked And lsvsearch.CheckedItems.Count > 0 Then
-                Dim em As Windows.Forms.ListView.CheckedListViewItemCollection = lsvsearch.CheckedItems
                 If MessageBox.Show("Really  want to Delete Checked Records?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
-                    For Each li In em
+                    For Each li In lsvsearch.CheckedItems
                         com22 = New OleDbCommand("delete from UserManagement  where UserName=? ", con)
                         com22.Parameters.AddWithValue("@UserName", li.SubItems(1).Text)
                         com22.ExecuteNonQuery()

@@ -45,7 +45,7 @@ Module modGlobal
     Public ObjVoiceCallNew As frmStartVoiceCallNew
     Public ObjAboutUs As frmAboutUs1
     Public ObjDirOutbox As frmForwardFromDir
-    Public ObjForwordDirectory As frmForwardFromDir
+    Public ObjForwardDirectory As frmForwardFromDir
     Public ObjWebOutbox As frmOutboxWeb
     Public ObjVoiceWebOutbox As frmOutboxWebVoice
     Public ObjVoicePrfl As frmVoiceProfile

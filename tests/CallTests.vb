@@ -44,7 +44,7 @@ Public Class CallTests
                    Assert.True(calls.cmdstart1.Enabled)
                    main.senttool.PerformClick()
                    Pump(0.3)
-                   ObjSent.serachtool.PerformClick()
+                   ObjSent.searchtool.PerformClick()
                    ObjSent.cmbcomplete.Text = "True"
                    ObjSent.cmdsearch.PerformClick()
                    Assert.Equal("5550001", ObjSent.lsvsend.Items.Cast(Of ListViewItem).Single().SubItems(2).Text)
@@ -144,7 +144,7 @@ Public Class CallTests
                    main.mnuStartAllChannel.PerformClick()
                    Assert.True(Enumerable.Range(1, 32).All(Function(n) Not Voiceflag(n)))
                    Assert.False(calls.cmdstart32.Enabled)
-                   main.mnuStopAllChannle.PerformClick()
+                   main.mnuStopAllChannel.PerformClick()
                    Assert.True(Enumerable.Range(1, 32).All(Function(n) Voiceflag(n)))
                    Assert.True(calls.cmdstart32.Enabled And Not calls.cmdstop32.Enabled And calls.cmbvol32.Enabled)
                    For Each part In {(calls.cmdstartall, calls.cmdstopall, 1, 10), (calls.cmdstartall2, calls.cmdstopall2, 11, 20), (calls.cmdstartall3, calls.cmdstopall3, 21, 30), (calls.cmdstartall4, calls.cmdstopall4, 31, 32)}

@@ -13,7 +13,7 @@ Public Class FolderTests
 
     ''' <summary>Searches with the given date texts in From and To and nothing else.</summary>
     Private Sub SearchDates(ByVal form As Form, ByVal from As String, ByVal until As String)
-        Click(form, "serachtool")
+        Click(form, "searchtool")
         Find(Of TextBox)(form, "txtdtfrom").Text = from
         Find(Of TextBox)(form, "txtdtto").Text = until
         Click(form, "cmdsearch")
@@ -106,12 +106,12 @@ Public Class FolderTests
         Assert.Equal("Invalid Date: Enter a valid date.", Boxes.Last)
         Boxes.Clear()
         Click(form, "cmdcancel")
-        Click(form, "serachtool")
+        Click(form, "searchtool")
         Find(Of TextBox)(form, "txtmobile").Text = "1499"
         Click(form, "cmdsearch")
         Assert.Equal(1, lsv.Items.Count)
         Assert.Equal("91499", first())
-        Click(form, "serachtool")
+        Click(form, "searchtool")
         Find(Of ComboBox)(form, "cmbchannel").Text = "Channel7"
         Click(form, "cmdsearch")
         Assert.Equal(1, lsv.Items.Count)
@@ -124,7 +124,7 @@ Public Class FolderTests
         Ui.Run(Sub()
                    Dim form = CheckFolder(Function(m) m.inboxtool, "lsvinbox", Function(i, mobile, channel, time) String.Format("insert into inbox values({0},'{1}','a.wav','{2}',#{3}#,5,True,'Answered','',  'In','')", i, mobile, channel, time))
                    Execute("insert into inbox values(1502,'5559999','b.wav','Channel1',#1/2/2030#,5,True,'Answered','','In','')")
-                   Click(form, "serachtool")
+                   Click(form, "searchtool")
                    Find(Of ComboBox)(form, "cmbaudio").Text = "b.wav"
                    Click(form, "cmdsearch")
                    Dim lsv = Find(Of ListView)(form, "lsvinbox")
@@ -159,7 +159,7 @@ Public Class FolderTests
     Public Sub FailShowsSearchesAndPages()
         Ui.Run(Sub()
                    Dim form = CheckFolder(Function(m) m.failuretool, "lsvfailure", Function(i, mobile, channel, time) String.Format("insert into fail values({0},'{1}','a.wav','{2}','{2}',#{3}#,1,#{3}#,0,'Busy','','Busy','{0}',0)", i, mobile, channel, time))
-                   Click(form, "serachtool")
+                   Click(form, "searchtool")
                    Find(Of ComboBox)(form, "cmbchannel").Text = "Any"
                    Find(Of TextBox)(form, "txtmobile").Text = "1499"
                    Click(form, "cmdsearch")
