@@ -9,26 +9,20 @@ Public Class frmFailure
     Dim PageSize As Integer = 1000
     Dim str As String
     Dim filename As String
-    Dim files As String()
     ''' <summary>
     ''' Holds one export row: 16 slots for the 13 columns of expquery.
     ''' </summary>
     Dim a(15) As String
-    Dim fls(50) As String
-    Dim mobile, mes, strdttime, query, expquery, cntquery, reply, nquery As String
+    Dim mobile, query, expquery, cntquery, reply As String
     Dim ext As String
     Dim wherepart, wherepart1 As String
 
-    Dim f As FileInfo
-    Dim sr As StreamReader
     Dim i As Integer
     Dim j As Integer
     Dim k As Integer
-    Dim l As Integer
     Dim count As Integer
     Dim no As Integer
     Dim outboxNo As Integer
-    Dim cnt As Integer
     Dim count1 As Integer
     Dim col As ColumnHeader
     Dim li As ListViewItem

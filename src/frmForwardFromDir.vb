@@ -6,8 +6,6 @@ Imports System.Data.OleDb
 Imports Microsoft.Office.Interop
 
 Public Class frmForwardFromDir
-    Dim i As Integer
-    Dim f(50) As String
 
     Private Sub FillProfile()
         ' Clearing replaces the designer's preset items and avoids duplicates on reload.

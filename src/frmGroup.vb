@@ -11,7 +11,7 @@ Public Class frmGroup
     Dim exist As Boolean
     Dim gr, group, query As String
     Dim a(10) As String
-    Dim str, filename, ans As String
+    Dim str, filename As String
 
     ''' <summary>
     ''' Browse mode. savetool1.Enabled being False is the signal lsvgroup_SelectedIndexChanged uses

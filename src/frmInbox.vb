@@ -8,18 +8,14 @@ Public Class frmInbox
     Dim PageSize As Integer = 1000
     Dim str As String
     Dim filename As String
-    Dim query, expquery, cntquery, nquery, reply, ext, wherepart, wherepart1 As String
-    Dim files(), a(15), mobile, mes, strdttime, stat As String
-    Dim f As FileInfo
-    Dim sr As StreamReader
+    Dim query, expquery, cntquery, reply, wherepart, wherepart1 As String
+    Dim a(15), mobile As String
 
-    Dim i, j, k, l, count, no, cnt, count1 As Integer
+    Dim i, j, k, no, count1 As Integer
     Dim col As ColumnHeader
     Dim li As ListViewItem
     Dim checkedItems As ListView.CheckedListViewItemCollection
-    Dim lsvItems As ListView.ListViewItemCollection
     Dim first, flag, search, all, desc1 As Boolean
-    Dim o As Object
     Dim totrow, pgnum, totpg As Integer
     Dim searchvalues As New List(Of String)
 

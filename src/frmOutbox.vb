@@ -10,13 +10,12 @@ Public Class frmOutbox
     ''' PageSize is the page size used in every top clause and all page math. Most other fields are
     ''' scratch values shared across handlers.
     ''' </summary>
-    Dim PageSize As Integer = 1000, str, filename, query, expquery, cntquery, nquery As String, a(15) As String, reply, ext As String, f As FileInfo
+    Dim PageSize As Integer = 1000, str, filename, query, expquery, cntquery As String, a(15) As String, reply, ext As String
     Dim wherepart, wherepart1 As String
-    Dim files(), mobile, mes, strdttime, stat As String
-    Dim sr As StreamReader
-    Dim i, j, k, l, count, no, cnt, count1 As Integer
-    Dim col As ColumnHeader, li As ListViewItem, checkedItems As ListView.CheckedListViewItemCollection, lsvItems As ListView.ListViewItemCollection
-    Dim first, flag, search, all, desc1 As Boolean, o As Object
+    Dim mobile As String
+    Dim i, j, k, count, no, count1 As Integer
+    Dim col As ColumnHeader, li As ListViewItem, checkedItems As ListView.CheckedListViewItemCollection
+    Dim first, flag, search, all, desc1 As Boolean
     Dim totrow, pgnum, totpg As Integer
     Private Sub frmOutbox_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Me.WindowState = FormWindowState.Maximized

@@ -1,8 +1,8 @@
 Imports System.Data.OleDb
 
 Public Class frmSMSSetting
-    Dim str, channel As String
-    Dim i, j, k, p As Integer
+    Dim channel As String
+    Dim i As Integer
     ''' <summary>
     ''' Shared by FillList, which builds the headers with it, and SortRecord, which uses it as the
     ''' currently sorted header. After FillList it holds the last data header.
@@ -10,7 +10,7 @@ Public Class frmSMSSetting
     Dim col As ColumnHeader
     Dim li As ListViewItem
     Dim context As String
-    Dim exist, active, first As Boolean
+    Dim exist, first As Boolean
     Private Sub EnableButton()
         addtool1.Enabled = True
         savetool1.Enabled = False

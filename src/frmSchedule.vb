@@ -11,11 +11,9 @@ Imports System.IO
 ''' </summary>
 Public Class frmSchedule
     Dim str, filename As String
-    Dim files As String()
-    Dim a(6), mobile, mes, strdt, strtime As String
+    Dim a(6), mobile, strdt, strtime As String
     Dim f As FileInfo
-    Dim sr As StreamReader
-    Dim i, j, k, l, count As Integer
+    Dim i, j, k, count As Integer
     Dim col As ColumnHeader
     Dim li As ListViewItem
     Dim checkedItems As ListView.CheckedListViewItemCollection

@@ -7,20 +7,17 @@ Public Class frmSent
     ''' </summary>
     Dim PageSize As Integer = 1000
     Dim str, filename As String
-    Dim files(), a(15), fls(50) As String
-    Dim mobile, mes, strdttime As String
-    Dim query, expquery, cntquery, nquery, reply As String
-    Dim ext As String
+    Dim a(15) As String
+    Dim mobile As String
+    Dim query, expquery, cntquery, reply As String
     Dim wherepart, wherepart1 As String
     Dim f As FileInfo
-    Dim sr As StreamReader
-    Dim i, j, k, l, count, no, outboxNo, cnt As Integer
+    Dim i, j, k, count, no, outboxNo As Integer
     Dim count1 As Integer
     Dim col As ColumnHeader
     Dim li As ListViewItem
     Dim checkedItems As ListView.CheckedListViewItemCollection
     Dim first, flag, search, all, desc1 As Boolean
-    Dim o As Object
     Dim totrow, pgnum, totpg As Integer
 
 

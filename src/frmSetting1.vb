@@ -5,11 +5,11 @@ Imports System.Data.OleDb
 ''' </summary>
 Public Class frmSetting1
     Dim str, channel As String
-    Dim i, j, k, p As Integer
+    Dim i As Integer
     Dim col As ColumnHeader
     Dim li As ListViewItem
     Dim context As String
-    Dim exist, active As Boolean
+    Dim exist As Boolean
     Dim first As Boolean
 #Region "Functions"
 

@@ -1,4 +1,3 @@
-Imports System.IO.Ports
 Imports System.Timers
 Imports System.Threading
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
@@ -216,21 +215,4 @@ Partial Public Class frmStartVoiceCallNew
     Friend WithEvents cmdstart10 As System.Windows.Forms.Button
     Friend WithEvents cmdstop9 As System.Windows.Forms.Button
     Friend WithEvents cmdstart9 As System.Windows.Forms.Button
-
-    ''' <summary>
-    ''' One SerialPort reference serves the whole form, not one per line, so assigning a port for
-    ''' another line replaces the one held here. It is not declared WithEvents, so its events cannot
-    ''' be bound with Handles and need AddHandler instead. A class-level Dim makes it Private.
-    ''' </summary>
-    Dim comSerial As SerialPort
-    ''' <summary>
-    ''' These strings are form-wide state shared by all 32 lines, so a value written while handling
-    ''' one line is what any other line reads next. Each starts as Nothing. VB's &amp; operator and
-    ''' Len treat that as empty, but calling a String method such as Length or Trim on it throws
-    ''' NullReferenceException.
-    ''' </summary>
-    Dim str As String
-    Dim s1 As String
-    Dim atccommand As String
-    Dim IMEINO As String
 End Class

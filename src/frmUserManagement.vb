@@ -2,18 +2,12 @@ Imports System.Data.OleDb
 Public Class frmUserManagement
     Inherits System.Windows.Forms.Form
 
-    Dim i, j, k, count, rec, credit As Integer
+    Dim i, count, credit As Integer
     Dim priority, profile As String
     Dim col As ColumnHeader
     Dim li As ListViewItem
-    Dim context As String
-    Dim o As Object
-    Dim exist, active, check, first, flag As Boolean
+    Dim check, first, flag As Boolean
     Dim uname, pword, validity As String
-    Dim a(10) As String
-    Dim str As String
-    Dim filename, ans As String
-    Dim excelf, group As String
     Dim query, cntquery As String
     Dim searchValues As New System.Collections.Generic.List(Of Object)
     Dim com22 As OleDbCommand
