@@ -278,9 +278,7 @@ Public Class MDIParent
     ''' saved registry pair reads (True, False) and Load stops the scheduler again.
     ''' </summary>
     Public Sub StopSchedule()
-        ' Items(1) is Schedulelabel, the second item added to StatusStrip. Reordering the status
-        ' items would write this text to another label.
-        StatusStrip.Items(1).Text = "Schedule Stopped....."
+        Schedulelabel.Text = "Schedule Stopped....."
         scheduleflag = True
         startschtool.Enabled = True
         mnustartsch.Enabled = True
@@ -294,7 +292,7 @@ Public Class MDIParent
     ''' UnProcessed schedule row into the outbox until scheduleflag is set.
     ''' </summary>
     Public Sub StartSchedule()
-        StatusStrip.Items(1).Text = "Schedule Started....."
+        Schedulelabel.Text = "Schedule Started....."
         scheduleflag = False
         startschtool.Enabled = False
         mnustartsch.Enabled = False

@@ -76,9 +76,9 @@ Public Class frmCompose
                 End If
             Next
             If chkschedule.Checked Then
-                ObjMDI.StatusStrip.Items(0).Text = numbers.Count & " Calls Scheduled."
+                ObjMDI.messagelabel.Text = numbers.Count & " Calls Scheduled."
             Else
-                ObjMDI.StatusStrip.Items(0).Text = numbers.Count & " Calls Queued in Outbox."
+                ObjMDI.messagelabel.Text = numbers.Count & " Calls Queued in Outbox."
             End If
             ObjMDI.RefreshCaption()
         Catch ex As Exception

@@ -107,7 +107,7 @@ Public Class frmContact
                 com.Parameters.AddWithValue("@oldgroupname", group)
             End If
             com.ExecuteNonQuery()
-            ObjMDI.StatusStrip.Items(0).Text = "Contact Saved."
+            ObjMDI.messagelabel.Text = "Contact Saved."
             CountContacts()
             RefreshForm()
         Catch ex As Exception
@@ -124,7 +124,7 @@ Public Class frmContact
                 com.Parameters.AddWithValue("@groupname", li.SubItems(4).Text)
                 com.ExecuteNonQuery()
             Next
-            ObjMDI.StatusStrip.Items(0).Text = "Checked Records Deleted Successfully."
+            ObjMDI.messagelabel.Text = "Checked Records Deleted Successfully."
             CountContacts()
             RefreshForm()
         End If

@@ -252,7 +252,7 @@ Public Class frmFailure
                     com.Parameters.AddWithValue("@autono", no)
                     com.ExecuteNonQuery()
                 Next
-                ObjMDI.StatusStrip.Items(0).Text = "Checked Records Deleted Successfully."
+                ObjMDI.messagelabel.Text = "Checked Records Deleted Successfully."
                 ReadFolder()
                 Me.chkall.Checked = False
             End If
@@ -376,19 +376,19 @@ Public Class frmFailure
                 ' the whole name and ends at Invalid File Type.
                 If str.Substring(str.LastIndexOf(".") + 1).ToLower = "xls" Or str.Substring(str.LastIndexOf(".") + 1).ToLower = "xlsx" Then
                     WriteExcel()
-                    ObjMDI.StatusStrip.Items(0).Text = "Fail Calls Exported to Excel File."
+                    ObjMDI.messagelabel.Text = "Fail Calls Exported to Excel File."
                     Exit Sub
                 End If
                 If str.Substring(str.LastIndexOf(".") + 1).ToLower = "txt" Then
                     WriteText()
-                    ObjMDI.StatusStrip.Items(0).Text = "Fail Calls Exported to Text File."
+                    ObjMDI.messagelabel.Text = "Fail Calls Exported to Text File."
                     Exit Sub
                 End If
                 ' CSV and text exports share WriteText, so both produce the same comma-separated
                 ' output.
                 If str.Substring(str.LastIndexOf(".") + 1).ToLower = "csv" Then
                     WriteText()
-                    ObjMDI.StatusStrip.Items(0).Text = "Fail Calls Exported to CSV File."
+                    ObjMDI.messagelabel.Text = "Fail Calls Exported to CSV File."
                     Exit Sub
 
                 End If

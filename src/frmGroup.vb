@@ -213,7 +213,7 @@ Public Class frmGroup
                     com.ExecuteNonQuery()
                     FillList(lsvgroup, "select * from groupmaster order by groupname")
                     ClearFields()
-                    ObjMDI.StatusStrip.Items(0).Text = "Record Deleted Successfully."
+                    ObjMDI.messagelabel.Text = "Record Deleted Successfully."
                 End If
             End If
         Catch ex As Exception
@@ -246,13 +246,13 @@ Public Class frmGroup
                     ' handled as xlsx.
                     If (str.Substring(str.LastIndexOf(".") + 1).ToLower() = "xls") Or (str.Substring(str.LastIndexOf(".") + 1).ToLower() = "xlsx") Then
                         ReadExcel()
-                        ObjMDI.StatusStrip.Items(0).Text = "Contacts Imported from Excel File of Selected Group."              'Excel File
+                        ObjMDI.messagelabel.Text = "Contacts Imported from Excel File of Selected Group."              'Excel File
                     ElseIf str.Substring(str.LastIndexOf(".") + 1).ToLower() = "txt" Then
                         ReadText()
-                        ObjMDI.StatusStrip.Items(0).Text = "Contacts Imported from Text File of Selected Group."
+                        ObjMDI.messagelabel.Text = "Contacts Imported from Text File of Selected Group."
                     ElseIf str.Substring(str.LastIndexOf(".") + 1).ToLower() = "csv" Then
                         ReadText()
-                        ObjMDI.StatusStrip.Items(0).Text = "Contacts Imported from CSV File of Selected Group."
+                        ObjMDI.messagelabel.Text = "Contacts Imported from CSV File of Selected Group."
                     Else
                         MsgBox("Invalid File Type", MsgBoxStyle.OkOnly, "Invalid Type")
                     End If
@@ -362,15 +362,15 @@ Public Class frmGroup
                 Try
                     If (str.Substring(str.LastIndexOf(".") + 1).ToLower() = "xls") Or (str.Substring(str.LastIndexOf(".") + 1).ToLower() = "xlsx") Then
                         WriteExcel()
-                        ObjMDI.StatusStrip.Items(0).Text = "Contacts Exported to Excel File of Selected Group."
+                        ObjMDI.messagelabel.Text = "Contacts Exported to Excel File of Selected Group."
                         RefreshForm()
                     ElseIf str.Substring(str.LastIndexOf(".") + 1).ToLower() = "txt" Then
                         WriteText()
-                        ObjMDI.StatusStrip.Items(0).Text = "Contacts Exported to Text File of Selected Group."
+                        ObjMDI.messagelabel.Text = "Contacts Exported to Text File of Selected Group."
                         RefreshForm()
                     ElseIf str.Substring(str.LastIndexOf(".") + 1).ToLower() = "csv" Then
                         WriteText()
-                        ObjMDI.StatusStrip.Items(0).Text = "Contacts Exported to CSV File of Selected Group."
+                        ObjMDI.messagelabel.Text = "Contacts Exported to CSV File of Selected Group."
                         RefreshForm()
                     Else
                         MsgBox("Invalid File Type", MsgBoxStyle.OkOnly, "Invalid Type")

@@ -215,7 +215,7 @@ Public Class frmInbox
                     com.Parameters.AddWithValue("?", no)
                     com.ExecuteNonQuery()
                 Next
-                ObjMDI.StatusStrip.Items(0).Text = "Checked Records Deleted Successfully."
+                ObjMDI.messagelabel.Text = "Checked Records Deleted Successfully."
                 ' Reloading after the deletes refreshes the list, the counts and the page label
                 ' from the database.
                 ReadFolder()
@@ -251,15 +251,15 @@ Public Class frmInbox
                     ' with no dot is compared whole and falls through to Invalid File Type.
                     If (str.Substring(str.LastIndexOf(".") + 1).ToLower = "xls" Or str.Substring(str.LastIndexOf(".") + 1).ToLower = "xlsx") Then
                         WriteExcel()
-                        ObjMDI.StatusStrip.Items(0).Text = "Inbox Exported to Excel File."
+                        ObjMDI.messagelabel.Text = "Inbox Exported to Excel File."
                     ElseIf str.Substring(str.LastIndexOf(".") + 1).ToLower = "txt" Then
                         WriteText()
-                        ObjMDI.StatusStrip.Items(0).Text = "Inbox Exported to Text File."
+                        ObjMDI.messagelabel.Text = "Inbox Exported to Text File."
                     ElseIf str.Substring(str.LastIndexOf(".") + 1).ToLower = "csv" Then
                         ' CSV and text share one writer, as both are written as comma-separated
                         ' lines.
                         WriteText()
-                        ObjMDI.StatusStrip.Items(0).Text = "Inbox Exported to CSV File."
+                        ObjMDI.messagelabel.Text = "Inbox Exported to CSV File."
                     Else
                         MsgBox("Invalid File Type", , "Invalid Type")
                     End If

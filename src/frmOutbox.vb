@@ -216,7 +216,7 @@ Public Class frmOutbox
                     com.Parameters.AddWithValue("@autono", no)
                     com.ExecuteNonQuery()
                 Next
-                ObjMDI.StatusStrip.Items(0).Text = "Checked Records Deleted Successfully."
+                ObjMDI.messagelabel.Text = "Checked Records Deleted Successfully."
                 ' Reloads with the same query, so the current filter and page are kept.
                 ReadFolder()
                 ' Unchecking chkall also fires its handler, which unchecks every listed item.
@@ -308,14 +308,14 @@ Public Class frmOutbox
                     ' empty and nothing is written.
                     If str.Substring(str.LastIndexOf(".") + 1).ToLower = "xls" Or str.Substring(str.LastIndexOf(".") + 1).ToLower = "xlsx" Then
                         WriteExcel()
-                        ObjMDI.StatusStrip.Items(0).Text = "Outbox Exported to Excel File."
+                        ObjMDI.messagelabel.Text = "Outbox Exported to Excel File."
                     ElseIf str.Substring(str.LastIndexOf(".") + 1).ToLower = "txt" Then
                         WriteText()
-                        ObjMDI.StatusStrip.Items(0).Text = "Outbox Exported to Text File."
+                        ObjMDI.messagelabel.Text = "Outbox Exported to Text File."
                     ElseIf str.Substring(str.LastIndexOf(".") + 1).ToLower = "csv" Then
                         ' CSV and text exports produce the same comma-separated content.
                         WriteText()
-                        ObjMDI.StatusStrip.Items(0).Text = "Outbox Exported to CSV File."
+                        ObjMDI.messagelabel.Text = "Outbox Exported to CSV File."
                     Else
                         MsgBox("Invalid File Type", , "Invalid Type")
                     End If

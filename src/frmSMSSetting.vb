@@ -160,7 +160,7 @@ Public Class frmSMSSetting
                     com = New OleDbCommand("delete from smssettings where channel='" & Rep(channel) & "' ", con)
                     com.ExecuteNonQuery()
                 Next
-                ObjMDI.StatusStrip.Items(0).Text = "Checked Records Deleted Successfully."
+                ObjMDI.messagelabel.Text = "Checked Records Deleted Successfully."
             End If
             FillList()
             chkall.Checked = False

@@ -164,7 +164,7 @@ Public Class frmSchedule
                     com.Parameters.AddWithValue("@autono", CInt(autono))
                     com.ExecuteNonQuery()
                 Next
-                ObjMDI.StatusStrip.Items(0).Text = "Checked Records Deleted Successfully."
+                ObjMDI.messagelabel.Text = "Checked Records Deleted Successfully."
                 ReadFolder()
                 ' Unticking chkall fires its handler, which unticks every item.
                 chkall.Checked = False
@@ -253,14 +253,14 @@ Public Class frmSchedule
                     ' is compared whole and ends at "Invalid File Type".
                     If str.Substring(str.LastIndexOf(".") + 1).ToLower = "xls" Or str.Substring(str.LastIndexOf(".") + 1).ToLower = "xlsx" Then
                         WriteExcel()
-                        ObjMDI.StatusStrip.Items(0).Text = "Scheduled Calls Details Exported to Excel File."
+                        ObjMDI.messagelabel.Text = "Scheduled Calls Details Exported to Excel File."
                     ElseIf str.Substring(str.LastIndexOf(".") + 1).ToLower = "txt" Then
                         WriteText()
-                        ObjMDI.StatusStrip.Items(0).Text = "Scheduled Calls Details Exported to Text File."
+                        ObjMDI.messagelabel.Text = "Scheduled Calls Details Exported to Text File."
                     ElseIf str.Substring(str.LastIndexOf(".") + 1).ToLower = "csv" Then
                         ' CSV and text share one writer. Both get the same comma-separated lines.
                         WriteText()
-                        ObjMDI.StatusStrip.Items(0).Text = "Scheduled Calls Details Exported to CSV File."
+                        ObjMDI.messagelabel.Text = "Scheduled Calls Details Exported to CSV File."
                     Else
                         MsgBox("Invalid File Type", , "Invalid Type")
                     End If
@@ -381,7 +381,7 @@ Public Class frmSchedule
                 ' Only rows whose status is exactly 'Processed' are removed.
                 com = New OleDbCommand("delete from schedule where status='Processed' ", con)
                 com.ExecuteNonQuery()
-                ObjMDI.StatusStrip.Items(0).Text = "Processed Calls Deleted Successfully."
+                ObjMDI.messagelabel.Text = "Processed Calls Deleted Successfully."
                 ReadFolder()
                 chkall.Checked = False
             End If

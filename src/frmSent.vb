@@ -271,7 +271,7 @@ Public Class frmSent
                     com.Parameters.AddWithValue("@autono", no)
                     com.ExecuteNonQuery()
                 Next
-                ObjMDI.StatusStrip.Items(0).Text = "Checked Records Deleted Successfully."
+                ObjMDI.messagelabel.Text = "Checked Records Deleted Successfully."
                 ReadFolder()
                 chkall.Checked = False
             End If
@@ -397,13 +397,13 @@ Public Class frmSent
                     ' are comma separated.
                     If str.Substring(str.LastIndexOf(".") + 1).ToLower = "xls" Or str.Substring(str.LastIndexOf(".") + 1).ToLower = "xlsx" Then
                         WriteExcel()
-                        ObjMDI.StatusStrip.Items(0).Text = "Success Calls Exported to Excel File."
+                        ObjMDI.messagelabel.Text = "Success Calls Exported to Excel File."
                     ElseIf str.Substring(str.LastIndexOf(".") + 1).ToLower = "txt" Then
                         WriteText()
-                        ObjMDI.StatusStrip.Items(0).Text = "Success Calls Exported to Text File."
+                        ObjMDI.messagelabel.Text = "Success Calls Exported to Text File."
                     ElseIf str.Substring(str.LastIndexOf(".") + 1).ToLower = "csv" Then
                         WriteText()
-                        ObjMDI.StatusStrip.Items(0).Text = "Success Calls Exported to CSV File."
+                        ObjMDI.messagelabel.Text = "Success Calls Exported to CSV File."
                     Else
                         MsgBox("Invalid File Type", , "Invalid Type")
                     End If

@@ -228,7 +228,7 @@ Public Class frmSetting1
 
                     End If
                 Next
-                ObjMDI.StatusStrip.Items(0).Text = "Checked Records Deleted Successfully."
+                ObjMDI.messagelabel.Text = "Checked Records Deleted Successfully."
             End If
             FillList()
             chkall.Checked = False

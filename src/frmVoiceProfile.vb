@@ -88,7 +88,7 @@ Public Class frmVoiceProfile
             com.Parameters.AddWithValue("@channel", cmbchannel.Text)
             com.Parameters.AddWithValue("@priority", Val(cmbpriority.Text))
             com.ExecuteNonQuery()
-            ObjMDI.StatusStrip.Items(0).Text = "Voice Profile Saved."
+            ObjMDI.messagelabel.Text = "Voice Profile Saved."
             RefreshForm()
         Catch ex As Exception
             MsgBox(ex.Message & vbCrLf & ex.StackTrace, , "Error")
@@ -103,7 +103,7 @@ Public Class frmVoiceProfile
                 com.Parameters.AddWithValue("@vprofilename", li.SubItems(1).Text)
                 com.ExecuteNonQuery()
             Next
-            ObjMDI.StatusStrip.Items(0).Text = "Checked Records Deleted Successfully."
+            ObjMDI.messagelabel.Text = "Checked Records Deleted Successfully."
             RefreshForm()
         End If
     End Sub
