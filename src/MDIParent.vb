@@ -308,8 +308,8 @@ Public Class MDIParent
     ''' ends when scheduleflag is set or another Start has replaced it.
     ''' </summary>
     Private Sub RunSchedule()
-        Dim me_thread As System.Threading.Thread = System.Threading.Thread.CurrentThread
-        While scheduleflag = False And objSchThr Is me_thread
+        Dim thisThread As System.Threading.Thread = System.Threading.Thread.CurrentThread
+        While scheduleflag = False And objSchThr Is thisThread
             Try
                 Using cn As New OleDb.OleDbConnection(con.ConnectionString)
                     cn.Open()

@@ -96,8 +96,8 @@ Public Class frmForwardFromDir
     ''' folder, so that it is read once.
     ''' </summary>
     Private Sub ReadFolder()
-        Dim me_thread As System.Threading.Thread = System.Threading.Thread.CurrentThread
-        While fOutFlag = False And objFOutbox Is me_thread
+        Dim thisThread As System.Threading.Thread = System.Threading.Thread.CurrentThread
+        While fOutFlag = False And objFOutbox Is thisThread
             Try
                 Using cn As New OleDbConnection(con.ConnectionString)
                     cn.Open()

@@ -321,7 +321,7 @@ Public Class frmGroup
         ' Data starts at row 2 and stops at the first row whose column A is empty. A blank
         ' first-name cell ends the import even if later rows have data.
         While (xlssheet.Range("A" & k).Value <> Nothing)
-            j = 65
+            j = Asc("A")
             For i = 1 To 3
                 ' Chr(65) to Chr(67) give columns A to C. On row 5 the cells read are A5, B5 and
                 ' C5, and an empty cell becomes "".
@@ -442,7 +442,7 @@ Public Class frmGroup
         dr = com.ExecuteReader
         k = 2
         While dr.Read
-            j = 65
+            j = Asc("A")
             For i = 0 To 2
                 xlssheet.Range(Chr(j) & k).Value = dr(i)
                 j = j + 1

@@ -334,7 +334,7 @@ Public Class frmInbox
             ' record lands in A4:J4.
             k = 2
             While dr.Read
-                j = 65 : i = 0
+                j = Asc("A") : i = 0
                 While i <= 9
                     oSheet.Range(Chr(j) & k).Value = dr(i)
                     j = j + 1 : i = i + 1

@@ -381,7 +381,7 @@ Public Class frmOutbox
             ' Data starts at row 2. Row 1 stays as the template has it.
             k = 2
             While dr.Read
-                j = 65
+                j = Asc("A")
                 For i = 0 To 7
                     ' Chr(65 + i) gives the column letter: i = 0 is A and i = 7 is H.
                     oSheet.Range(Chr(j) & k).Value = dr(i)

@@ -332,7 +332,7 @@ Public Class frmSchedule
                 ' 65 is the character code of "A", so fields 0 to 6 go to columns A to G. For example,
                 ' field 3 is Chr(68), which is "D". Chr gives one letter, so this cannot reach past
                 ' column Z.
-                j = 65
+                j = Asc("A")
                 i = 0
                 Do
                     objsheet.Range(Chr(j) & k).Value = dr(i)

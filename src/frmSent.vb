@@ -468,7 +468,7 @@ Public Class frmSent
             dr = com.ExecuteReader
             k = 2
             Do While dr.Read
-                j = 65
+                j = Asc("A")
                 i = 0
                 ' Writes 14 fields per row into columns A to N. i > 13 must match the field count of
                 ' expquery, and Chr(65 + i) covers columns A to Z only.

@@ -163,8 +163,7 @@ Public Class frmUserManagement
     End Sub
 #Region "Command Delec Control"
     Private Sub txtcredit_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtcredit.KeyPress
-        Dim keyAscii As Integer = Convert.ToInt16(e.KeyChar)
-        If (keyAscii >= 48 And keyAscii <= 57) Or keyAscii = 8 Then
+        If (e.KeyChar >= "0"c And e.KeyChar <= "9"c) Or e.KeyChar = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True
