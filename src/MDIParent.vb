@@ -11,12 +11,7 @@ Public Class MDIParent
     Dim flag As Boolean
     Dim startsch As Boolean
     Dim stopsch As Boolean
-    Dim counter As Integer
     Dim i As Integer
-    Private Sub MDIParent_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-
-    End Sub
-
     Private Sub MDIParent_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim ch As Integer
         Try
@@ -80,7 +75,6 @@ Public Class MDIParent
             cmdcontact.Text = "Contacts"
         End If
         RefreshCaption()
-        counter = 1
         ' Timer1 runs every 5000 ms and calls RefreshCaption on each tick.
         Timer1.Enabled = True
         ' Only the first row's webpath is used. If the table is empty, OutboxWebPath keeps its
@@ -924,10 +918,6 @@ Public Class MDIParent
             ObjSMSSetting.Show()
 
         End If
-    End Sub
-
-    Private Sub MDIParent_AutoSizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.AutoSizeChanged
-
     End Sub
 
     ''' <summary>

@@ -6,9 +6,9 @@ Public Class frmUserManagement
     Dim priority, profile As String
     Dim col As ColumnHeader
     Dim li As ListViewItem
-    Dim check, first, flag As Boolean
+    Dim check, flag As Boolean
     Dim uname, pword, validity As String
-    Dim query, cntquery As String
+    Dim query As String
     Dim searchValues As New System.Collections.Generic.List(Of Object)
     Dim com22 As OleDbCommand
     Dim dr22 As OleDbDataReader
@@ -34,7 +34,6 @@ Public Class frmUserManagement
     End Sub
     Private Sub ReadFolder()
         Try
-            first = True
             lsvsearch.View = View.Details
             lsvsearch.Clear()
             com = New OleDbCommand("select * from UserManagement", con)
@@ -174,7 +173,6 @@ Public Class frmUserManagement
     Private Sub FillListSearch()
         Try
 
-            first = True
             lsvsearch.View = View.Details
             lsvsearch.Clear()
 
@@ -229,7 +227,6 @@ Public Class frmUserManagement
         Try
             ' The full list ends any search, so reactivation shows it again.
             query = ""
-            first = True
             lsvsearch.View = View.Details
             lsvsearch.Clear()
 
@@ -401,9 +398,6 @@ Public Class frmUserManagement
         chkcheck.Checked = False
         cmbprofile.Text = ""
     End Sub
-    Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
-
-    End Sub
     Private Sub SearchTool1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchTool1.Click
         If pnlSearch.Visible = False Then
             txtsearchname.Clear()
@@ -429,14 +423,11 @@ Public Class frmUserManagement
             flag = False
             searchValues.Clear()
             query = "select * from UserManagement where"
-            cntquery = "select count(*) from UserManagement where"
 
             If txtsearchname.Text <> "" Then
                 If flag Then
                     query = query & " and "
-                    cntquery = cntquery & " and "
                 End If
-                cntquery = cntquery & " lcase(UserName) like ?  "
                 query = query & " lcase(UserName) like ?  "
                 searchValues.Add("%" & LCase(txtsearchname.Text) & "%")
                 flag = True
