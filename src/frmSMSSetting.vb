@@ -149,12 +149,10 @@ Public Class frmSMSSetting
     End Sub
     Private Sub DeleteRecords()
         Try
-            Dim sel As ListView.CheckedListViewItemCollection
-            sel = lsvsetting.CheckedItems
             If MessageBox.Show("Really  want to Delete Checked Records?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 ' Each checked row is deleted by its own command. If one fails, the earlier
                 ' deletes remain, and the refresh below is skipped.
-                For Each li In sel
+                For Each li In lsvsetting.CheckedItems
                     ' Sub-item 1 is the first table field, which this code takes to be channel.
                     channel = li.SubItems(1).Text
                     com = New OleDbCommand("delete from smssettings where channel='" & Rep(channel) & "' ", con)

@@ -212,10 +212,9 @@ Public Class frmSetting1
 
     Private Sub DeleteRecords()
         Try
-            Dim ITEMS As Windows.Forms.ListView.CheckedListViewItemCollection = lsvsetting.CheckedItems
             ' The list reloads whether or not the answer is Yes, which also clears the checks.
             If MessageBox.Show("Really  want to Delete Checked Records?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
-                For Each li In ITEMS
+                For Each li In lsvsetting.CheckedItems
                     channel = li.SubItems(1).Text
                     ' The "Default" row is never deleted; any other checked rows are still deleted
                     ' in the same pass.

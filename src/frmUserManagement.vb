@@ -274,7 +274,7 @@ Public Class frmUserManagement
                 If lsvsearch.CheckedItems.Count = 1 Then
                     uname = lsvsearch.CheckedItems(0).SubItems(1).Text
                     pword = lsvsearch.CheckedItems(0).SubItems(2).Text
-                    validity = lsvsearch.CheckedItems(0).SubItems(3).Text.ToString
+                    validity = lsvsearch.CheckedItems(0).SubItems(3).Text
                     credit = lsvsearch.CheckedItems(0).SubItems(4).Text
                     check = lsvsearch.CheckedItems(0).SubItems(5).Text
                     priority = lsvsearch.CheckedItems(0).SubItems(6).Text
